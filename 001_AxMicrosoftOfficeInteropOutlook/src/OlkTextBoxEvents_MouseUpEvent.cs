@@ -1,0 +1,31 @@
+using Microsoft.Win32;
+using System.Windows.Forms;
+using System.Windows.Forms.Design;
+using Microsoft.Office.Interop.Outlook;
+using stdole;
+
+namespace AxMicrosoft.Office.Interop.Outlook
+{
+	/// <summary>
+	/// Carries one mouse-up from the text box control; no change made by a handler returns to the
+	/// control.
+	/// </summary>
+	public class OlkTextBoxEvents_MouseUpEvent
+	{
+		
+		public Microsoft.Office.Interop.Outlook.OlMouseButton button;
+		
+		public Microsoft.Office.Interop.Outlook.OlShiftState shift;
+		
+		public float x;
+		
+		public float y;
+
+        public OlkTextBoxEvents_MouseUpEvent(Microsoft.Office.Interop.Outlook.OlMouseButton button, Microsoft.Office.Interop.Outlook.OlShiftState shift, float x, float y){
+            this.button = button;
+            this.shift = shift;
+            this.x = x;
+            this.y = y;
+        }
+	}
+}

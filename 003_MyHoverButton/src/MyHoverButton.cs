@@ -1,0 +1,680 @@
+using System;
+using System.Collections;
+using System.Runtime.CompilerServices;
+using System.Runtime.InteropServices;
+using System.Runtime.InteropServices.ComTypes;
+using System.Threading;
+
+namespace MyHoverButton
+{
+	[ClassInterface((short)0), ComSourceInterfaces("MyHoverButton.__Button\0\0"), Guid("BB580800-DBD2-11D3-87C1-4C980CC10374"), TypeLibType((short)32), ComImport]
+	public class ButtonClass : _Button, Button, __Button_Event
+	{
+		/// <summary>
+		/// The DispId must equal the one on _Button.StopHover, because calls are dispatched by this
+		/// number.
+		/// </summary>
+		[DispId(1610809366), MethodImpl(MethodImplOptions.InternalCall)]
+		[return: MarshalAs(UnmanagedType.Struct)]
+		public virtual extern object StopHover();
+		/// <summary>
+		/// DispId -552 is the standard OLE DISPID_ABOUTBOX, which the container uses to show the
+		/// control's about box.
+		/// </summary>
+		[MethodImpl(MethodImplOptions.InternalCall), DispId(-552)]
+		public virtual extern void AboutBox();
+	}
+	[ComImport, Guid("BB580801-DBD2-11D3-87C1-4C980CC10374"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType((short)4240)]
+	public interface __Button
+	{
+		/// <summary>
+		/// PreserveSig keeps the event signatures as void, with no HRESULT rewriting.
+		/// </summary>
+		[DispId(1), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+		void Click();
+		[DispId(2), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+		void KeyDown([In, Out] ref short KeyCode, [In, Out] ref short Shift);
+		[DispId(3), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+		void KeyPress([In, Out] ref short KeyAscii);
+		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(4)]
+		void KeyUp([In, Out] ref short KeyCode, [In, Out] ref short Shift);
+		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(5)]
+		void MouseDown([In, Out] ref short Button, [In, Out] ref short Shift, [In, Out] ref float X, [In, Out] ref float Y);
+		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(6)]
+		void MouseMove([In, Out] ref short Button, [In, Out] ref short Shift, [In, Out] ref float X, [In, Out] ref float Y);
+		[DispId(7), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+		void MouseUp([In, Out] ref short Button, [In, Out] ref short Shift, [In, Out] ref float X, [In, Out] ref float Y);
+	}
+	[TypeLibType(TypeLibTypeFlags.FHidden), ClassInterface(ClassInterfaceType.None)]
+	public sealed class __Button_SinkHelper : __Button
+	{
+		public __Button_ClickEventHandler m_ClickDelegate;
+		public __Button_KeyDownEventHandler m_KeyDownDelegate;
+		public __Button_KeyPressEventHandler m_KeyPressDelegate;
+		public __Button_KeyUpEventHandler m_KeyUpDelegate;
+		public __Button_MouseDownEventHandler m_MouseDownDelegate;
+		public __Button_MouseMoveEventHandler m_MouseMoveDelegate;
+		public __Button_MouseUpEventHandler m_MouseUpDelegate;
+		/// <summary>
+		/// This holds the cookie from IConnectionPoint.Advise, which Unadvise needs. It stays 0
+		/// until Advise succeeds.
+		/// </summary>
+		public int m_dwCookie;
+		public void Click()
+		{
+			if (m_ClickDelegate != null)
+			{
+				m_ClickDelegate();
+			}
+		}
+		/// <summary>
+		/// KeyCode and Shift are passed by ref to the handler. A handler that changes them hands
+		/// the new values back to the control through the [In, Out] marshalling.
+		/// </summary>
+		public void KeyDown(ref short KeyCode, ref short Shift)
+		{
+			if (m_KeyDownDelegate != null)
+			{
+				m_KeyDownDelegate(ref KeyCode, ref Shift);
+			}
+		}
+		/// <summary>
+		/// A handler can change KeyAscii, and the new value is returned to the control.
+		/// </summary>
+		public void KeyPress(ref short KeyAscii)
+		{
+			if (m_KeyPressDelegate != null)
+			{
+				m_KeyPressDelegate(ref KeyAscii);
+			}
+		}
+		public void KeyUp(ref short KeyCode, ref short Shift)
+		{
+			if (m_KeyUpDelegate != null)
+			{
+				m_KeyUpDelegate(ref KeyCode, ref Shift);
+			}
+		}
+		/// <summary>
+		/// Button, Shift, X and Y are all by ref, so the handler's changes flow back to the
+		/// control.
+		/// </summary>
+		public void MouseDown(ref short Button, ref short Shift, ref float X, ref float Y)
+		{
+			if (m_MouseDownDelegate != null)
+			{
+				m_MouseDownDelegate(ref Button, ref Shift, ref X, ref Y);
+			}
+		}
+		public void MouseMove(ref short Button, ref short Shift, ref float X, ref float Y)
+		{
+			if (m_MouseMoveDelegate != null)
+			{
+				m_MouseMoveDelegate(ref Button, ref Shift, ref X, ref Y);
+			}
+		}
+		public void MouseUp(ref short Button, ref short Shift, ref float X, ref float Y)
+		{
+			if (m_MouseUpDelegate != null)
+			{
+				m_MouseUpDelegate(ref Button, ref Shift, ref X, ref Y);
+			}
+		}
+		/// <summary>
+		/// Every delegate starts null and the cookie starts at 0. The creating add_* method sets
+		/// one delegate after Advise returns.
+		/// </summary>
+		internal __Button_SinkHelper()
+		{
+			m_dwCookie = 0;
+			m_ClickDelegate = null;
+			m_KeyDownDelegate = null;
+			m_KeyPressDelegate = null;
+			m_KeyUpDelegate = null;
+			m_MouseDownDelegate = null;
+			m_MouseMoveDelegate = null;
+			m_MouseUpDelegate = null;
+		}
+	}
+	/// <summary>
+	/// These delegates are not exposed to COM. Only the sink, through __Button, is visible to the
+	/// control.
+	/// </summary>
+	[ComVisible(false)]
+	public delegate void __Button_ClickEventHandler();
+	[ComVisible(false)]
+	public delegate void __Button_KeyDownEventHandler([In, Out] ref short KeyCode, [In, Out] ref short Shift);
+	[ComVisible(false)]
+	public delegate void __Button_KeyPressEventHandler([In, Out] ref short KeyAscii);
+	[ComVisible(false)]
+	public delegate void __Button_KeyUpEventHandler([In, Out] ref short KeyCode, [In, Out] ref short Shift);
+	[ComVisible(false)]
+	public delegate void __Button_MouseDownEventHandler([In, Out] ref short Button, [In, Out] ref short Shift, [In, Out] ref float X, [In, Out] ref float Y);
+	[ComVisible(false)]
+	public delegate void __Button_MouseMoveEventHandler([In, Out] ref short Button, [In, Out] ref short Shift, [In, Out] ref float X, [In, Out] ref float Y);
+	[ComVisible(false)]
+	public delegate void __Button_MouseUpEventHandler([In, Out] ref short Button, [In, Out] ref short Shift, [In, Out] ref float X, [In, Out] ref float Y);
+	[ComImport, Guid("BB5807FF-DBD2-11D3-87C1-4C980CC10374"), TypeLibType((short)4304)]
+	public interface _Button
+	{
+		/// <summary>
+		/// The same DispId is declared on ButtonClass.StopHover, and the two must stay equal.
+		/// </summary>
+		[DispId(1610809366), MethodImpl(MethodImplOptions.InternalCall)]
+		[return: MarshalAs(UnmanagedType.Struct)]
+		object StopHover();
+		[MethodImpl(MethodImplOptions.InternalCall), DispId(-552)]
+		void AboutBox();
+	}
+	internal sealed partial class __Button_EventProvider : __Button_Event, IDisposable
+	{
+		private IConnectionPointContainer m_ConnectionPointContainer;
+		private ArrayList m_aEventSinkHelpers;
+		private IConnectionPoint m_ConnectionPoint;
+		/// <summary>
+		/// Init runs lazily on the first add_* after construction, or after the last handler was
+		/// removed. It requires m_ConnectionPointContainer, which is set by the constructor.
+		/// </summary>
+		private void Init()
+		{
+			IConnectionPoint connectionPoint = null;
+			Guid gUID = new Guid(new byte[]
+			{
+				1,
+				8,
+				88,
+				187,
+				210,
+				219,
+				211,
+				17,
+				135,
+				193,
+				76,
+				152,
+				12,
+				193,
+				3,
+				116
+			});
+			// The byte array is the event interface IID passed to FindConnectionPoint. The
+			// connection point that comes back is what every Advise and Unadvise call in this
+			// class uses.
+			this.m_ConnectionPointContainer.FindConnectionPoint(ref gUID, out connectionPoint);
+			this.m_ConnectionPoint = (IConnectionPoint)connectionPoint;
+			// A new empty list replaces any earlier one. This is only reached when
+			// m_ConnectionPoint is null, which happens only before the first add or after the list
+			// was nulled.
+			this.m_aEventSinkHelpers = new ArrayList();
+		}
+		public void add_Click(__Button_ClickEventHandler obj0)
+		{
+			// Every add and remove locks on this provider instance. This stops Init, Advise and
+			// list changes from interleaving across threads. The lock is released in the finally
+			// block, even if Advise or Init throws.
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				// Each added handler gets its own sink and its own Advise cookie, even for the
+				// same event kind. Two Click handlers therefore mean two sinks, and the control
+				// calls each of them once per click.
+				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				int dwCookie;
+				// The cookie is stored on the sink and the sink is kept in the list. remove_* must
+				// find it there to pass the cookie to Unadvise. A sink that is advised but missing
+				// from the list could never be unadvised.
+				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
+				_Button_SinkHelper.m_dwCookie = dwCookie;
+				_Button_SinkHelper.m_ClickDelegate = obj0;
+				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void remove_Click(__Button_ClickEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				// The list is null before the first add and after the last removal. Removing in
+				// either state does nothing.
+				if (this.m_aEventSinkHelpers != null)
+				{
+					int count = this.m_aEventSinkHelpers.Count;
+					int num = 0;
+					if (0 < count)
+					{
+						while (true)
+						{
+							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+							// Only the first sink whose Click delegate equals the handler is
+							// unadvised, so a handler added twice must be removed twice. Delegate
+							// equality compares target and method, so a new delegate built from
+							// the same method on the same object also matches.
+							if (_Button_SinkHelper.m_ClickDelegate != null && _Button_SinkHelper.m_ClickDelegate.Equals(obj0))
+							{
+								break;
+							}
+							num++;
+							if (num >= count)
+							{
+								// If no sink matches, the method returns without touching the
+								// connection point. Removing a handler that was never added does
+								// nothing.
+								return;
+							}
+						}
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+						this.m_aEventSinkHelpers.RemoveAt(num);
+						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
+						// count was read before RemoveAt, so count <= 1 means the list is now
+						// empty. The connection point is then released and both fields are nulled,
+						// so the next add_* call runs Init again and gets a fresh connection
+						// point.
+						if (count <= 1 && this.m_ConnectionPoint != null)
+						{
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							this.m_ConnectionPoint = null;
+							this.m_aEventSinkHelpers = null;
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void add_KeyDown(__Button_KeyDownEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				int dwCookie;
+				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
+				_Button_SinkHelper.m_dwCookie = dwCookie;
+				_Button_SinkHelper.m_KeyDownDelegate = obj0;
+				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void remove_KeyDown(__Button_KeyDownEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_aEventSinkHelpers != null)
+				{
+					int count = this.m_aEventSinkHelpers.Count;
+					int num = 0;
+					if (0 < count)
+					{
+						while (true)
+						{
+							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+							if (_Button_SinkHelper.m_KeyDownDelegate != null && _Button_SinkHelper.m_KeyDownDelegate.Equals(obj0))
+							{
+								break;
+							}
+							num++;
+							if (num >= count)
+							{
+								return;
+							}
+						}
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+						this.m_aEventSinkHelpers.RemoveAt(num);
+						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
+						if (count <= 1 && this.m_ConnectionPoint != null)
+						{
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							this.m_ConnectionPoint = null;
+							this.m_aEventSinkHelpers = null;
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void add_KeyPress(__Button_KeyPressEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				int dwCookie;
+				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
+				_Button_SinkHelper.m_dwCookie = dwCookie;
+				_Button_SinkHelper.m_KeyPressDelegate = obj0;
+				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void remove_KeyPress(__Button_KeyPressEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_aEventSinkHelpers != null)
+				{
+					int count = this.m_aEventSinkHelpers.Count;
+					int num = 0;
+					if (0 < count)
+					{
+						while (true)
+						{
+							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+							if (_Button_SinkHelper.m_KeyPressDelegate != null && _Button_SinkHelper.m_KeyPressDelegate.Equals(obj0))
+							{
+								break;
+							}
+							num++;
+							if (num >= count)
+							{
+								return;
+							}
+						}
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+						this.m_aEventSinkHelpers.RemoveAt(num);
+						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
+						if (count <= 1 && this.m_ConnectionPoint != null)
+						{
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							this.m_ConnectionPoint = null;
+							this.m_aEventSinkHelpers = null;
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void add_KeyUp(__Button_KeyUpEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				int dwCookie;
+				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
+				_Button_SinkHelper.m_dwCookie = dwCookie;
+				_Button_SinkHelper.m_KeyUpDelegate = obj0;
+				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void remove_KeyUp(__Button_KeyUpEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_aEventSinkHelpers != null)
+				{
+					int count = this.m_aEventSinkHelpers.Count;
+					int num = 0;
+					if (0 < count)
+					{
+						while (true)
+						{
+							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+							if (_Button_SinkHelper.m_KeyUpDelegate != null && _Button_SinkHelper.m_KeyUpDelegate.Equals(obj0))
+							{
+								break;
+							}
+							num++;
+							if (num >= count)
+							{
+								return;
+							}
+						}
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+						this.m_aEventSinkHelpers.RemoveAt(num);
+						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
+						if (count <= 1 && this.m_ConnectionPoint != null)
+						{
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							this.m_ConnectionPoint = null;
+							this.m_aEventSinkHelpers = null;
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void add_MouseDown(__Button_MouseDownEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				int dwCookie;
+				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
+				_Button_SinkHelper.m_dwCookie = dwCookie;
+				_Button_SinkHelper.m_MouseDownDelegate = obj0;
+				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void remove_MouseDown(__Button_MouseDownEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_aEventSinkHelpers != null)
+				{
+					int count = this.m_aEventSinkHelpers.Count;
+					int num = 0;
+					if (0 < count)
+					{
+						while (true)
+						{
+							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+							if (_Button_SinkHelper.m_MouseDownDelegate != null && _Button_SinkHelper.m_MouseDownDelegate.Equals(obj0))
+							{
+								break;
+							}
+							num++;
+							if (num >= count)
+							{
+								return;
+							}
+						}
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+						this.m_aEventSinkHelpers.RemoveAt(num);
+						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
+						if (count <= 1 && this.m_ConnectionPoint != null)
+						{
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							this.m_ConnectionPoint = null;
+							this.m_aEventSinkHelpers = null;
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void add_MouseMove(__Button_MouseMoveEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				int dwCookie;
+				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
+				_Button_SinkHelper.m_dwCookie = dwCookie;
+				_Button_SinkHelper.m_MouseMoveDelegate = obj0;
+				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void remove_MouseMove(__Button_MouseMoveEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_aEventSinkHelpers != null)
+				{
+					int count = this.m_aEventSinkHelpers.Count;
+					int num = 0;
+					if (0 < count)
+					{
+						while (true)
+						{
+							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+							if (_Button_SinkHelper.m_MouseMoveDelegate != null && _Button_SinkHelper.m_MouseMoveDelegate.Equals(obj0))
+							{
+								break;
+							}
+							num++;
+							if (num >= count)
+							{
+								return;
+							}
+						}
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+						this.m_aEventSinkHelpers.RemoveAt(num);
+						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
+						if (count <= 1 && this.m_ConnectionPoint != null)
+						{
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							this.m_ConnectionPoint = null;
+							this.m_aEventSinkHelpers = null;
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void add_MouseUp(__Button_MouseUpEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint == null)
+				{
+					this.Init();
+				}
+				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				int dwCookie;
+				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
+				_Button_SinkHelper.m_dwCookie = dwCookie;
+				_Button_SinkHelper.m_MouseUpDelegate = obj0;
+				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		public void remove_MouseUp(__Button_MouseUpEventHandler obj0)
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_aEventSinkHelpers != null)
+				{
+					int count = this.m_aEventSinkHelpers.Count;
+					int num = 0;
+					if (0 < count)
+					{
+						while (true)
+						{
+							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+							if (_Button_SinkHelper.m_MouseUpDelegate != null && _Button_SinkHelper.m_MouseUpDelegate.Equals(obj0))
+							{
+								break;
+							}
+							num++;
+							if (num >= count)
+							{
+								return;
+							}
+						}
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+						this.m_aEventSinkHelpers.RemoveAt(num);
+						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
+						if (count <= 1 && this.m_ConnectionPoint != null)
+						{
+							Marshal.ReleaseComObject(this.m_ConnectionPoint);
+							this.m_ConnectionPoint = null;
+							this.m_aEventSinkHelpers = null;
+						}
+					}
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
+		}
+		/// <summary>
+		/// The object passed in must expose IConnectionPointContainer, or this cast throws
+		/// InvalidCastException. The provider needs no connection point until a handler is added.
+		/// </summary>
+		public __Button_EventProvider(object RCWFromCP)
+		{
+			this.m_ConnectionPointContainer = (IConnectionPointContainer)RCWFromCP;
+		}
+		public void Dispose()
+		{
+			this.Finalize();
+			GC.SuppressFinalize(this);
+		}
+	}
+}

@@ -1,0 +1,17 @@
+namespace AxMyHoverButton
+{
+    /// <summary>
+    /// Key codes and the shift state arrive as 16-bit values; a handler may change them.
+    /// </summary>
+    public class __Button_KeyUpEvent
+    {
+        public short keyCode;
+        public short shift;
+
+        public __Button_KeyUpEvent(short keyCode, short shift)
+        {
+            this.keyCode = keyCode;
+            this.shift = shift;
+        }
+    }
+}

@@ -1,0 +1,136 @@
+using System;
+using System.Runtime.InteropServices;
+using System.Runtime.CompilerServices;
+using System.Reflection;
+
+namespace WOW2Lib
+{
+	/// <summary>
+	/// Dispatch interface: calls are bound by DispId, so these ids must stay as declared even if
+	/// methods are reordered.
+	/// </summary>
+	[ComImport]
+	[Guid("7BD82212-A89A-49EF-936A-5B286520D2C7")]
+	[DefaultMember("CurrentHTML")]
+	[TypeLibType(4160)]
+	public interface IWow2Ctl
+	{
+		/// <summary>
+		/// Optional variant arguments are passed by reference; omitted ones arrive as missing
+		/// values rather than null.
+		/// </summary>
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[DispId(2)]
+		void Navigate([In, MarshalAs(UnmanagedType.BStr)] string strUrl, [In][Optional][MarshalAs(UnmanagedType.Struct)] ref object pvtFlags, [In][Optional][MarshalAs(UnmanagedType.Struct)] ref object pvtTargetFrameName, [MarshalAs(UnmanagedType.Struct)][In][Optional] ref object pvtPostData, [MarshalAs(UnmanagedType.Struct)][In][Optional] ref object pvtHeaders);
+
+		/// <summary>
+		/// Unlike Navigate, the target is a variant, so it can carry something other than a plain
+		/// URL string.
+		/// </summary>
+		[DispId(3)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		void Navigate2([In][MarshalAs(UnmanagedType.Struct)] ref object pvtURL, [Optional][MarshalAs(UnmanagedType.Struct)][In] ref object pvtFlags, [MarshalAs(UnmanagedType.Struct)][In][Optional] ref object pvtTargetFrameName, [MarshalAs(UnmanagedType.Struct)][In][Optional] ref object pvtPostData, [MarshalAs(UnmanagedType.Struct)][In][Optional] ref object pvtHeaders);
+
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[DispId(4)]
+		void GoBack();
+
+		[DispId(5)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		void GoForward();
+
+		[DispId(6)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		void RefreshPage();
+
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[DispId(7)]
+		void Stop();
+
+		[DispId(8)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		void PrintPage([In] ePrintOpt eOpt);
+
+		[DispId(9)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		void PrintTemplate([In, MarshalAs(UnmanagedType.BStr)] string strTemplatePath, [In] ePrintTemplateCmd eCmd, [In] ePrintOpt eOpt);
+
+		[DispId(10)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		void InPlaceActivateCtl();
+
+		/// <summary>
+		/// Returns whatever variant the control stores under that name; the caller has to cast it.
+		/// </summary>
+		[DispId(11)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[return: MarshalAs(UnmanagedType.Struct)]
+		object GetProperty([In, MarshalAs(UnmanagedType.BStr)] string strPropName);
+
+		[DispId(12)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[return: MarshalAs(UnmanagedType.Struct)]
+		object ShowHTMLDialog([In, MarshalAs(UnmanagedType.BStr)] string bstrUrl, [In, MarshalAs(UnmanagedType.Struct)] ref object pvarArgs, [In, MarshalAs(UnmanagedType.BStr)] string bstrOptions);
+
+		/// <summary>
+		/// The object given here is what page script reaches as its external object, so it must
+		/// support IDispatch.
+		/// </summary>
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[DispId(13)]
+		void SetExternal([In, MarshalAs(UnmanagedType.IDispatch)] object pObj);
+
+		/// <summary>
+		/// Flag 64 hides this member from type-library browsers while leaving it callable.
+		/// </summary>
+		[DispId(14)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[TypeLibFunc(64)]
+		void RaiseEvent([In, MarshalAs(UnmanagedType.IDispatch)] object pdispObj, [In, MarshalAs(UnmanagedType.Struct)] object vtParam1, [In, MarshalAs(UnmanagedType.Struct)] object vtParam2);
+
+		[TypeLibFunc(64)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[DispId(15)]
+		void RaiseEvent2([In, MarshalAs(UnmanagedType.BStr)] string strParam1, [In, MarshalAs(UnmanagedType.BStr)] string strParam2);
+
+		/// <summary>
+		/// Defaults mean a single key code enables that shortcut with no extended key.
+		/// </summary>
+		[DispId(16)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		void EnableAccelerator([In] int lKeyCode, [In] int lVirtExtKey = 0, [In] bool bState = true);
+
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[DispId(17)]
+		void SetWebBrowser([MarshalAs(UnmanagedType.IDispatch)] object pWebBrowser);
+
+		[DispId(18)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[return: MarshalAs(UnmanagedType.IDispatch)]
+		object GetWebBrowser();
+
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[DispId(19)]
+		void GoHome();
+
+		[DispId(20)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		void GoSearch();
+
+		[DispId(21)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		void LoadHTML([In, MarshalAs(UnmanagedType.Struct)] object vtHTML);
+
+		/// <summary>
+		/// Property-put accessor for the default custom object, exposed as a method by interop.
+		/// </summary>
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		[DispId(22)]
+		[SpecialName]
+		void let_Custom([In, MarshalAs(UnmanagedType.IDispatch)] object ppCustomObj);
+
+		[DispId(23)]
+		[MethodImpl(MethodImplOptions.InternalCall)]
+		void SetFileLicense([In, MarshalAs(UnmanagedType.BStr)] string sLicenseKey);
+	}
+}

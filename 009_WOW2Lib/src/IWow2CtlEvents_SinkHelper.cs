@@ -1,0 +1,638 @@
+namespace WOW2Lib
+{
+    using System;
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// Marked FHidden and exposing no class interface, so COM clients reach this object only
+    /// through IWow2CtlEvents; the control calls the methods below on it once it is registered as
+    /// an event sink.
+    /// </summary>
+    [ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FHidden)]
+    public sealed class IWow2CtlEvents_SinkHelper : IWow2CtlEvents
+    {
+        /// <summary>
+        /// Each field holds the handler for the event of the same name and is null while nothing is
+        /// attached. They are public fields, so code outside this class can set or combine them
+        /// directly, with no locking here.
+        /// </summary>
+        public IWow2CtlEvents_OnRaiseEventEventHandler m_OnRaiseEventDelegate;
+        public IWow2CtlEvents_OnRaiseEvent2EventHandler m_OnRaiseEvent2Delegate;
+        public IWow2CtlEvents_OnCharEventHandler m_OnCharDelegate;
+        public IWow2CtlEvents_OnKeyDownEventHandler m_OnKeyDownDelegate;
+        public IWow2CtlEvents_OnKeyUpEventHandler m_OnKeyUpDelegate;
+        public IWow2CtlEvents_OnShowContextMenuEventHandler m_OnShowContextMenuDelegate;
+        public IWow2CtlEvents_OnGetHostInfoEventHandler m_OnGetHostInfoDelegate;
+        public IWow2CtlEvents_OnShowUIEventHandler m_OnShowUIDelegate;
+        public IWow2CtlEvents_OnHideUIEventHandler m_OnHideUIDelegate;
+        public IWow2CtlEvents_OnUpdateUIEventHandler m_OnUpdateUIDelegate;
+        public IWow2CtlEvents_OnEnableModelessEventHandler m_OnEnableModelessDelegate;
+        public IWow2CtlEvents_OnDocWindowActivateEventHandler m_OnDocWindowActivateDelegate;
+        public IWow2CtlEvents_OnFrameWindowActivateEventHandler m_OnFrameWindowActivateDelegate;
+        public IWow2CtlEvents_OnResizeBorderEventHandler m_OnResizeBorderDelegate;
+        public IWow2CtlEvents_OnTranslateAcceleratorEventHandler m_OnTranslateAcceleratorDelegate;
+        public IWow2CtlEvents_OnGetOptionKeyPathEventHandler m_OnGetOptionKeyPathDelegate;
+        public IWow2CtlEvents_OnTranslateUrlEventHandler m_OnTranslateUrlDelegate;
+        public IWow2CtlEvents_OnGetOverrideKeyPathEventHandler m_OnGetOverrideKeyPathDelegate;
+        public IWow2CtlEvents_OnGetExternalEventHandler m_OnGetExternalDelegate;
+        public IWow2CtlEvents_OnGetDropTargetEventHandler m_OnGetDropTargetDelegate;
+        public IWow2CtlEvents_OnFilterDataObjectEventHandler m_OnFilterDataObjectDelegate;
+        public IWow2CtlEvents_OnBeforeNavigateEventHandler m_OnBeforeNavigateDelegate;
+        public IWow2CtlEvents_OnNavigateCompleteEventHandler m_OnNavigateCompleteDelegate;
+        public IWow2CtlEvents_OnDownloadCompleteEventHandler m_OnDownloadCompleteDelegate;
+        public IWow2CtlEvents_OnDownloadBeginEventHandler m_OnDownloadBeginDelegate;
+        public IWow2CtlEvents_OnDocumentCompleteEventHandler m_OnDocumentCompleteDelegate;
+        public IWow2CtlEvents_OnStatusTextChangeEventHandler m_OnStatusTextChangeDelegate;
+        public IWow2CtlEvents_OnCommandStateChangeEventHandler m_OnCommandStateChangeDelegate;
+        public IWow2CtlEvents_OnProgressChangeEventHandler m_OnProgressChangeDelegate;
+        public IWow2CtlEvents_OnFileDownloadEventHandler m_OnFileDownloadDelegate;
+        public IWow2CtlEvents_OnNavigateErrorEventHandler m_OnNavigateErrorDelegate;
+        public IWow2CtlEvents_OnNewWindowEventHandler m_OnNewWindowDelegate;
+        public IWow2CtlEvents_OnPrivacyImpactedStateChangeEventHandler m_OnPrivacyImpactedStateChangeDelegate;
+        public IWow2CtlEvents_OnSetSecureLockIconEventHandler m_OnSetSecureLockIconDelegate;
+        public IWow2CtlEvents_OnClientToHostWindowEventHandler m_OnClientToHostWindowDelegate;
+        public IWow2CtlEvents_OnFullScreenEventHandler m_OnFullScreenDelegate;
+        public IWow2CtlEvents_OnMenuBarEventHandler m_OnMenuBarDelegate;
+        public IWow2CtlEvents_OnQuitEventHandler m_OnQuitDelegate;
+        public IWow2CtlEvents_OnTheaterModeEventHandler m_OnTheaterModeDelegate;
+        public IWow2CtlEvents_OnToolBarEventHandler m_OnToolBarDelegate;
+        public IWow2CtlEvents_OnStatusBarEventHandler m_OnStatusBarDelegate;
+        public IWow2CtlEvents_OnVisibleEventHandler m_OnVisibleDelegate;
+        public IWow2CtlEvents_OnPropertyChangeEventHandler m_OnPropertyChangeDelegate;
+        public IWow2CtlEvents_OnTitleChangeEventHandler m_OnTitleChangeDelegate;
+        public IWow2CtlEvents_OnWindowClosingEventHandler m_OnWindowClosingDelegate;
+        public IWow2CtlEvents_OnWindowSetResizableEventHandler m_OnWindowSetResizableDelegate;
+        public IWow2CtlEvents_OnWindowSetLeftEventHandler m_OnWindowSetLeftDelegate;
+        public IWow2CtlEvents_OnWindowSetTopEventHandler m_OnWindowSetTopDelegate;
+        public IWow2CtlEvents_OnWindowSetWidthEventHandler m_OnWindowSetWidthDelegate;
+        public IWow2CtlEvents_OnWindowSetHeightEventHandler m_OnWindowSetHeightDelegate;
+        public IWow2CtlEvents_OnPrintTemplateInstantiationEventHandler m_OnPrintTemplateInstantiationDelegate;
+        public IWow2CtlEvents_OnPrintTemplateTeardownEventHandler m_OnPrintTemplateTeardownDelegate;
+        public IWow2CtlEvents_OnNewWindow3EventHandler m_OnNewWindow3Delegate;
+        /// <summary>
+        /// Cookie for this sink's registration with the control. It is zero until something outside
+        /// this class stores the registration value, and that same value is needed to take the sink
+        /// off the control again.
+        /// </summary>
+        public int m_dwCookie;
+
+        /// <summary>
+        /// Internal, so only code in this assembly can create a sink. The handler fields start out
+        /// null, so a new sink ignores every event until handlers are attached.
+        /// </summary>
+        internal IWow2CtlEvents_SinkHelper()
+        {
+            // Zero marks a sink that has not yet been registered.
+            this.m_dwCookie = 0;
+        }
+
+        public void OnRaiseEvent(object a, object b, object c)
+        {
+            // The handler field is read twice, once for the check and once for the call, so if it
+            // is cleared in between from another thread the call throws. Exceptions from a handler
+            // are not caught here and pass back out to the caller of this method.
+            if (this.m_OnRaiseEventDelegate != null)
+            {
+                this.m_OnRaiseEventDelegate(a, b, c);
+                return;
+            }
+        }
+
+        public void OnRaiseEvent2(string a, string b)
+        {
+            if (this.m_OnRaiseEvent2Delegate != null)
+            {
+                this.m_OnRaiseEvent2Delegate(a, b);
+                return;
+            }
+        }
+
+        public void OnChar(short a)
+        {
+            if (this.m_OnCharDelegate != null)
+            {
+                this.m_OnCharDelegate(a);
+                return;
+            }
+        }
+
+        public void OnKeyDown(short a, short b)
+        {
+            if (this.m_OnKeyDownDelegate != null)
+            {
+                this.m_OnKeyDownDelegate(a, b);
+                return;
+            }
+        }
+
+        public void OnKeyUp(short a, short b)
+        {
+            if (this.m_OnKeyUpDelegate != null)
+            {
+                this.m_OnKeyUpDelegate(a, b);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The last argument is passed by ref so the handler can write a result back to the
+        /// control. When no handler is attached, the control gets back whatever value it passed in.
+        /// </summary>
+        public void OnShowContextMenu(uint a, int b, int c, ref int d)
+        {
+            if (this.m_OnShowContextMenuDelegate != null)
+            {
+                this.m_OnShowContextMenuDelegate(a, b, c, ref d);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The structure and the int are both passed by ref, so the handler can fill in host
+        /// settings and a result. Without a handler, both come back exactly as they went in.
+        /// </summary>
+        public void OnGetHostInfo(ref WOWDOCHOSTUIINFO a, ref int b)
+        {
+            if (this.m_OnGetHostInfoDelegate != null)
+            {
+                this.m_OnGetHostInfoDelegate(ref a, ref b);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The four interface arguments are passed straight to the handler, and only the last int
+        /// can carry a value back. Without a handler, that int is returned as it came in.
+        /// </summary>
+        public void OnShowUI(uint a, IOleInPlaceActiveObject b, IOleCommandTarget c, IOleInPlaceFrame d, IOleInPlaceUIWindow e, ref int f)
+        {
+            if (this.m_OnShowUIDelegate != null)
+            {
+                this.m_OnShowUIDelegate(a, b, c, d, e, ref f);
+                return;
+            }
+        }
+
+        public void OnHideUI(ref int a)
+        {
+            if (this.m_OnHideUIDelegate != null)
+            {
+                this.m_OnHideUIDelegate(ref a);
+                return;
+            }
+        }
+
+        public void OnUpdateUI(ref int a)
+        {
+            if (this.m_OnUpdateUIDelegate != null)
+            {
+                this.m_OnUpdateUIDelegate(ref a);
+                return;
+            }
+        }
+
+        public void OnEnableModeless(bool a, ref int b)
+        {
+            if (this.m_OnEnableModelessDelegate != null)
+            {
+                this.m_OnEnableModelessDelegate(a, ref b);
+                return;
+            }
+        }
+
+        public void OnDocWindowActivate(bool a, ref int b)
+        {
+            if (this.m_OnDocWindowActivateDelegate != null)
+            {
+                this.m_OnDocWindowActivateDelegate(a, ref b);
+                return;
+            }
+        }
+
+        public void OnFrameWindowActivate(bool a, ref int b)
+        {
+            if (this.m_OnFrameWindowActivateDelegate != null)
+            {
+                this.m_OnFrameWindowActivateDelegate(a, ref b);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The rectangle goes to the handler by ref, so the handler may change it, and the final
+        /// int can carry a result back.
+        /// </summary>
+        public void OnResizeBorder(ref tagRECT a, IOleInPlaceUIWindow b, bool c, ref int d)
+        {
+            if (this.m_OnResizeBorderDelegate != null)
+            {
+                this.m_OnResizeBorderDelegate(ref a, b, c, ref d);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The message and the Guid are passed by ref together with the result int. The handler may
+        /// change any of them, and each change is seen by the caller.
+        /// </summary>
+        public void OnTranslateAccelerator(ref tagMSG a, ref Guid b, uint c, ref int d)
+        {
+            if (this.m_OnTranslateAcceleratorDelegate != null)
+            {
+                this.m_OnTranslateAcceleratorDelegate(ref a, ref b, c, ref d);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The path string is passed by ref, so the handler supplies the path by assigning to it.
+        /// Without a handler the string is returned as it came in, which may be null.
+        /// </summary>
+        public void OnGetOptionKeyPath(ref string a, uint b, ref int c)
+        {
+            if (this.m_OnGetOptionKeyPathDelegate != null)
+            {
+                this.m_OnGetOptionKeyPathDelegate(ref a, b, ref c);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The second string is input only. The third is passed by ref and takes any value the
+        /// handler writes, and the int takes the result.
+        /// </summary>
+        public void OnTranslateUrl(uint a, string b, ref string c, ref int d)
+        {
+            if (this.m_OnTranslateUrlDelegate != null)
+            {
+                this.m_OnTranslateUrlDelegate(a, b, ref c, ref d);
+                return;
+            }
+        }
+
+        public void OnGetOverrideKeyPath(ref string a, uint b, ref int c)
+        {
+            if (this.m_OnGetOverrideKeyPathDelegate != null)
+            {
+                this.m_OnGetOverrideKeyPathDelegate(ref a, b, ref c);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The handler supplies the object by assigning to the ref argument. When no handler is
+        /// attached, that argument is left exactly as the caller passed it.
+        /// </summary>
+        public void OnGetExternal(ref object a, ref int b)
+        {
+            if (this.m_OnGetExternalDelegate != null)
+            {
+                this.m_OnGetExternalDelegate(ref a, ref b);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The first drop target is the one passed in. The second is passed by ref and can be
+        /// replaced by the handler, and if it is not replaced the caller keeps its own value.
+        /// </summary>
+        public void OnGetDropTarget(IDropTarget a, ref IDropTarget b, ref int c)
+        {
+            if (this.m_OnGetDropTargetDelegate != null)
+            {
+                this.m_OnGetDropTargetDelegate(a, ref b, ref c);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The second data object is passed by ref, so the handler can substitute a different one.
+        /// Without a handler, nothing is substituted.
+        /// </summary>
+        public void OnFilterDataObject(IDataObject a, ref IDataObject b, ref int c)
+        {
+            if (this.m_OnFilterDataObjectDelegate != null)
+            {
+                this.m_OnFilterDataObjectDelegate(a, ref b, ref c);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// Every argument after the first is passed by ref. The final bool goes back to the caller,
+        /// so a handler that sets it can influence whether the navigation proceeds; without a
+        /// handler it keeps the value it came in with.
+        /// </summary>
+        public void OnBeforeNavigate(object a, ref object b, ref object c, ref object d, ref object e, ref object f, ref bool g)
+        {
+            if (this.m_OnBeforeNavigateDelegate != null)
+            {
+                this.m_OnBeforeNavigateDelegate(a, ref b, ref c, ref d, ref e, ref f, ref g);
+                return;
+            }
+        }
+
+        public void OnNavigateComplete(object a, ref object b)
+        {
+            if (this.m_OnNavigateCompleteDelegate != null)
+            {
+                this.m_OnNavigateCompleteDelegate(a, ref b);
+                return;
+            }
+        }
+
+        public void OnDownloadComplete()
+        {
+            if (this.m_OnDownloadCompleteDelegate != null)
+            {
+                this.m_OnDownloadCompleteDelegate();
+                return;
+            }
+        }
+
+        public void OnDownloadBegin()
+        {
+            if (this.m_OnDownloadBeginDelegate != null)
+            {
+                this.m_OnDownloadBeginDelegate();
+                return;
+            }
+        }
+
+        public void OnDocumentComplete(object a, ref object b)
+        {
+            if (this.m_OnDocumentCompleteDelegate != null)
+            {
+                this.m_OnDocumentCompleteDelegate(a, ref b);
+                return;
+            }
+        }
+
+        public void OnStatusTextChange(string a)
+        {
+            if (this.m_OnStatusTextChangeDelegate != null)
+            {
+                this.m_OnStatusTextChangeDelegate(a);
+                return;
+            }
+        }
+
+        public void OnCommandStateChange(int a, bool b)
+        {
+            if (this.m_OnCommandStateChangeDelegate != null)
+            {
+                this.m_OnCommandStateChangeDelegate(a, b);
+                return;
+            }
+        }
+
+        public void OnProgressChange(int a, int b)
+        {
+            if (this.m_OnProgressChangeDelegate != null)
+            {
+                this.m_OnProgressChangeDelegate(a, b);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The bool is passed by ref and returned to the caller. Whatever the handler sets it to is
+        /// what the caller sees.
+        /// </summary>
+        public void OnFileDownload(ref bool a)
+        {
+            if (this.m_OnFileDownloadDelegate != null)
+            {
+                this.m_OnFileDownloadDelegate(ref a);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// As with OnBeforeNavigate, the final bool passed by ref is returned to the caller. If
+        /// there is no handler it is left as it came in.
+        /// </summary>
+        public void OnNavigateError(object a, ref object b, ref object c, ref object d, ref bool e)
+        {
+            if (this.m_OnNavigateErrorDelegate != null)
+            {
+                this.m_OnNavigateErrorDelegate(a, ref b, ref c, ref d, ref e);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The handler may replace the object and set the bool. Both are passed by ref, and without
+        /// a handler they keep the values the caller passed.
+        /// </summary>
+        public void OnNewWindow(ref object a, ref bool b)
+        {
+            if (this.m_OnNewWindowDelegate != null)
+            {
+                this.m_OnNewWindowDelegate(ref a, ref b);
+                return;
+            }
+        }
+
+        public void OnPrivacyImpactedStateChange(bool a)
+        {
+            if (this.m_OnPrivacyImpactedStateChangeDelegate != null)
+            {
+                this.m_OnPrivacyImpactedStateChangeDelegate(a);
+                return;
+            }
+        }
+
+        public void OnSetSecureLockIcon(object a)
+        {
+            if (this.m_OnSetSecureLockIconDelegate != null)
+            {
+                this.m_OnSetSecureLockIconDelegate(a);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The two ints are passed by ref, so the handler can adjust them in place before they
+        /// return to the caller.
+        /// </summary>
+        public void OnClientToHostWindow(ref int a, ref int b)
+        {
+            if (this.m_OnClientToHostWindowDelegate != null)
+            {
+                this.m_OnClientToHostWindowDelegate(ref a, ref b);
+                return;
+            }
+        }
+
+        public void OnFullScreen(bool a)
+        {
+            if (this.m_OnFullScreenDelegate != null)
+            {
+                this.m_OnFullScreenDelegate(a);
+                return;
+            }
+        }
+
+        public void OnMenuBar(bool a)
+        {
+            if (this.m_OnMenuBarDelegate != null)
+            {
+                this.m_OnMenuBarDelegate(a);
+                return;
+            }
+        }
+
+        public void OnQuit()
+        {
+            if (this.m_OnQuitDelegate != null)
+            {
+                this.m_OnQuitDelegate();
+                return;
+            }
+        }
+
+        public void OnTheaterMode(bool a)
+        {
+            if (this.m_OnTheaterModeDelegate != null)
+            {
+                this.m_OnTheaterModeDelegate(a);
+                return;
+            }
+        }
+
+        public void OnToolBar(bool a)
+        {
+            if (this.m_OnToolBarDelegate != null)
+            {
+                this.m_OnToolBarDelegate(a);
+                return;
+            }
+        }
+
+        public void OnStatusBar(bool a)
+        {
+            if (this.m_OnStatusBarDelegate != null)
+            {
+                this.m_OnStatusBarDelegate(a);
+                return;
+            }
+        }
+
+        public void OnVisible(bool a)
+        {
+            if (this.m_OnVisibleDelegate != null)
+            {
+                this.m_OnVisibleDelegate(a);
+                return;
+            }
+        }
+
+        public void OnPropertyChange(string a)
+        {
+            if (this.m_OnPropertyChangeDelegate != null)
+            {
+                this.m_OnPropertyChangeDelegate(a);
+                return;
+            }
+        }
+
+        public void OnTitleChange(string a)
+        {
+            if (this.m_OnTitleChangeDelegate != null)
+            {
+                this.m_OnTitleChangeDelegate(a);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The first bool is input only. The second is passed by ref and returned to the caller, so
+        /// a handler that sets it affects the closing.
+        /// </summary>
+        public void OnWindowClosing(bool a, ref bool b)
+        {
+            if (this.m_OnWindowClosingDelegate != null)
+            {
+                this.m_OnWindowClosingDelegate(a, ref b);
+                return;
+            }
+        }
+
+        public void OnWindowSetResizable(bool a)
+        {
+            if (this.m_OnWindowSetResizableDelegate != null)
+            {
+                this.m_OnWindowSetResizableDelegate(a);
+                return;
+            }
+        }
+
+        public void OnWindowSetLeft(int a)
+        {
+            if (this.m_OnWindowSetLeftDelegate != null)
+            {
+                this.m_OnWindowSetLeftDelegate(a);
+                return;
+            }
+        }
+
+        public void OnWindowSetTop(int a)
+        {
+            if (this.m_OnWindowSetTopDelegate != null)
+            {
+                this.m_OnWindowSetTopDelegate(a);
+                return;
+            }
+        }
+
+        public void OnWindowSetWidth(int a)
+        {
+            if (this.m_OnWindowSetWidthDelegate != null)
+            {
+                this.m_OnWindowSetWidthDelegate(a);
+                return;
+            }
+        }
+
+        public void OnWindowSetHeight(int a)
+        {
+            if (this.m_OnWindowSetHeightDelegate != null)
+            {
+                this.m_OnWindowSetHeightDelegate(a);
+                return;
+            }
+        }
+
+        public void OnPrintTemplateInstantiation(object a)
+        {
+            if (this.m_OnPrintTemplateInstantiationDelegate != null)
+            {
+                this.m_OnPrintTemplateInstantiationDelegate(a);
+                return;
+            }
+        }
+
+        public void OnPrintTemplateTeardown(object a)
+        {
+            if (this.m_OnPrintTemplateTeardownDelegate != null)
+            {
+                this.m_OnPrintTemplateTeardownDelegate(a);
+                return;
+            }
+        }
+
+        /// <summary>
+        /// The object and the bool are passed by ref as in OnNewWindow. The int and the two strings
+        /// that follow are input only and carry extra details to the handler.
+        /// </summary>
+        public void OnNewWindow3(ref object a, ref bool b, int c, string d, string e)
+        {
+            if (this.m_OnNewWindow3Delegate != null)
+            {
+                this.m_OnNewWindow3Delegate(ref a, ref b, c, d, e);
+                return;
+            }
+        }
+    }
+}

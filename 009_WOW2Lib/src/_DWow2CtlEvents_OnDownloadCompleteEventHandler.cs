@@ -1,0 +1,11 @@
+namespace WOW2Lib
+{
+    using System.Runtime.CompilerServices;
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// Delegate for DispId 0x18, raised with no arguments as a download finishes.
+    /// </summary>
+    [ComVisible(false)]
+    public delegate void _DWow2CtlEvents_OnDownloadCompleteEventHandler();
+}

@@ -1,0 +1,11 @@
+namespace WOW2Lib
+{
+    using System.Runtime.CompilerServices;
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// Delegate for DispId 0x12; replacing pstrKey changes the key path used.
+    /// </summary>
+    [ComVisible(false)]
+    public delegate void _DWow2CtlEvents_OnGetOverrideKeyPathEventHandler([MarshalAs(UnmanagedType.BStr)] ref string pstrKey, int lReserved, ref int pRet);
+}
