@@ -1,8 +1,9 @@
 Public Class Form10
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Stores the typed text unchanged; Fermer closes without storing anything.
-        My.Settings.Lang = TextBox1.Text
+        ' Stores the typed text unchanged as the home page that Artemis Explorer opens; Fermer
+        ' closes without storing anything.
+        My.Settings.Home = TextBox1.Text
         Me.Close()
     End Sub
 

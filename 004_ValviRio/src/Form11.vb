@@ -169,7 +169,7 @@ Public Partial Class Form11
     End Sub
 
     Private Sub Form11_Close(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Enter
-        Form14.Show()
+        Form1.Show()
         Form15.Close()
 
     End Sub

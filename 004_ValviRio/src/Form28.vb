@@ -224,4 +224,11 @@ Public Class Form28
 
     End Sub
 
+    ''' <summary>
+    ''' Cancel closes the dialog and stores nothing.
+    ''' </summary>
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        Me.Close()
+    End Sub
+
 End Class

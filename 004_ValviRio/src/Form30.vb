@@ -79,14 +79,14 @@ Public Class Form30
 
     End Sub
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
-        Form14.Show()
+        Form1.Show()
         ' The query is escaped so spaces, "&" and "#" stay inside the q parameter. For example,
-        ' "a&b c" becomes "a%26b%20c". Go opens the results in Form14.
-        Form14.WebBrowser1.Navigate("http://www.google.ca/search?hl=en&q=" + Uri.EscapeDataString(TextBox2.Text) + "&btnG=Google+Search&meta=")
+        ' "a&b c" becomes "a%26b%20c". Go opens the results in Form1.
+        Form1.WebBrowser1.Navigate("http://www.google.ca/search?hl=en&q=" + Uri.EscapeDataString(TextBox2.Text) + "&btnG=Google+Search&meta=")
 
     End Sub
     ''' <summary>
-    ''' Enter sends the same escaped query to Form4 rather than Form14.
+    ''' Enter sends the same escaped query to Form4 rather than Form1.
     ''' </summary>
     Private Sub TextBox2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyDown
         If e.KeyCode = Keys.Enter Then
