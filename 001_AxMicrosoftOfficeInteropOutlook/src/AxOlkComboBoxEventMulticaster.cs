@@ -360,7 +360,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
 			DispId(-512),
 			ComAliasName("stdole.StdFont")
 		]
-		public override Font Font
+		public override System.Drawing.Font Font
 		{
 			// Read-only override; no setter is defined, so the font is not pushed to the control
 			// through this property.

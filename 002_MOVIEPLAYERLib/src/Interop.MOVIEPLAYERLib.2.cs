@@ -146,6 +146,16 @@ namespace MOVIEPLAYERLib {
     }
     
     /// <summary>
+    /// Coclass interface: the control's default interface and its events under one name, so
+    /// "new MoviePlayer()" creates a MoviePlayerClass. It shares _DMoviePlayer's interface id.
+    /// </summary>
+    [System.Runtime.InteropServices.ComImport]
+    [System.Runtime.InteropServices.GuidAttribute("4764E363-C107-4D2E-AEFD-50F8F8122375")]
+    [System.Runtime.InteropServices.CoClassAttribute(typeof(MoviePlayerClass))]
+    public interface MoviePlayer : _DMoviePlayer, _DMoviePlayerEvents_Event {
+    }
+    
+    /// <summary>
     /// Event interface for _DMoviePlayer
     /// </summary>
     [System.Runtime.InteropServices.ComImport]
@@ -223,5 +233,22 @@ namespace MOVIEPLAYERLib {
     /// </summary>
     [System.Runtime.InteropServices.ComVisible(false)]
     public delegate void _DMoviePlayerEvents_OnPlayingEventHandler(double iCurrent, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string strTime);
+    
+    /// <summary>
+    /// _DMoviePlayerEvents as .NET events. Adding or removing a handler on the control goes to a
+    /// _DMoviePlayerEvents_EventProvider, which advises or unadvises one sink per handler.
+    /// </summary>
+    [System.Runtime.InteropServices.ComEventInterfaceAttribute(typeof(_DMoviePlayerEvents), typeof(_DMoviePlayerEvents_EventProvider))]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
+    [System.Runtime.InteropServices.ComVisible(false)]
+    public interface _DMoviePlayerEvents_Event {
+        event _DMoviePlayerEvents_OnCompletedEventHandler OnCompleted;
+        event _DMoviePlayerEvents_DblClickEventHandler DblClick;
+        event _DMoviePlayerEvents_ClickEventHandler Click;
+        event _DMoviePlayerEvents_MouseMoveEventHandler MouseMove;
+        event _DMoviePlayerEvents_MouseDownEventHandler MouseDown;
+        event _DMoviePlayerEvents_MouseUpEventHandler MouseUp;
+        event _DMoviePlayerEvents_OnPlayingEventHandler OnPlaying;
+    }
 }
 #pragma warning restore 1591

@@ -446,12 +446,39 @@ namespace MOVIEPLAYERLib {
             }
         }
             
+        // The interface's events, each handed to the add and remove methods above.
+        event _DMoviePlayerEvents_OnCompletedEventHandler _DMoviePlayerEvents_Event.OnCompleted { add { add_OnCompleted(value); } remove { remove_OnCompleted(value); } }
+        event _DMoviePlayerEvents_DblClickEventHandler _DMoviePlayerEvents_Event.DblClick { add { add_DblClick(value); } remove { remove_DblClick(value); } }
+        event _DMoviePlayerEvents_ClickEventHandler _DMoviePlayerEvents_Event.Click { add { add_Click(value); } remove { remove_Click(value); } }
+        event _DMoviePlayerEvents_MouseMoveEventHandler _DMoviePlayerEvents_Event.MouseMove { add { add_MouseMove(value); } remove { remove_MouseMove(value); } }
+        event _DMoviePlayerEvents_MouseDownEventHandler _DMoviePlayerEvents_Event.MouseDown { add { add_MouseDown(value); } remove { remove_MouseDown(value); } }
+        event _DMoviePlayerEvents_MouseUpEventHandler _DMoviePlayerEvents_Event.MouseUp { add { add_MouseUp(value); } remove { remove_MouseUp(value); } }
+        event _DMoviePlayerEvents_OnPlayingEventHandler _DMoviePlayerEvents_Event.OnPlaying { add { add_OnPlaying(value); } remove { remove_OnPlaying(value); } }
+
         /// <summary>
         /// The source must implement IConnectionPointContainer, or the cast throws
         /// InvalidCastException. No connection is made here; it is made on the first add.
         /// </summary>
         public _DMoviePlayerEvents_EventProvider(object objSource) {
             m_ConnectionPointContainer = (IConnectionPointContainer) objSource;
+        }
+
+        /// <summary>
+        /// Unadvises every sink still advised and releases the connection point, as removing the
+        /// last handler does. Dispose calls it; it is a plain method, not the GC's finalizer.
+        /// </summary>
+        public void Finalize()
+        {
+            lock(this)
+            {
+                if (m_ConnectionPoint == null)
+                    return;
+                foreach (_DMoviePlayerEvents_SinkHelper helper in m_aEventSinkHelpers)
+                    m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                m_ConnectionPoint = null;
+                m_aEventSinkHelpers = null;
+            }
         }
 
 
@@ -580,6 +607,13 @@ namespace MOVIEPLAYERLib {
         [DispId(0x2f)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         public virtual extern bool ChangeLightness(short iR, short iG, short iB);
+        public virtual extern event _DMoviePlayerEvents_OnCompletedEventHandler OnCompleted;
+        public virtual extern event _DMoviePlayerEvents_DblClickEventHandler DblClick;
+        public virtual extern event _DMoviePlayerEvents_ClickEventHandler Click;
+        public virtual extern event _DMoviePlayerEvents_MouseMoveEventHandler MouseMove;
+        public virtual extern event _DMoviePlayerEvents_MouseDownEventHandler MouseDown;
+        public virtual extern event _DMoviePlayerEvents_MouseUpEventHandler MouseUp;
+        public virtual extern event _DMoviePlayerEvents_OnPlayingEventHandler OnPlaying;
     }
     #endregion
 

@@ -23,6 +23,64 @@ namespace MyHoverButton
 		/// </summary>
 		[MethodImpl(MethodImplOptions.InternalCall), DispId(-552)]
 		public virtual extern void AboutBox();
+		[DispId(1745027072)]
+		public virtual extern string Caption { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(1745027073)]
+		public virtual extern string DownCaption { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(1745027074)]
+		public virtual extern string HoverCaption { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(1745027075)]
+		public virtual extern stdole.StdPicture MouseIcon { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027076)]
+		public virtual extern VBRUN.MousePointerConstants MousePointer { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027077)]
+		public virtual extern stdole.StdPicture DownPicture { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027078)]
+		public virtual extern stdole.StdPicture DisabledPicture { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027079)]
+		public virtual extern stdole.StdPicture HoverPicture { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027080)]
+		public virtual extern stdole.StdPicture Picture { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027081)]
+		public virtual extern stdole.StdFont Font { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027082)]
+		public virtual extern bool Enabled { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027083), ComAliasName("stdole.OLE_COLOR")]
+		public virtual extern uint BackColor { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027084), ComAliasName("stdole.OLE_COLOR")]
+		public virtual extern uint DownBackColor { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027085), ComAliasName("stdole.OLE_COLOR")]
+		public virtual extern uint HoverBackColor { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		public virtual extern event __Button_ClickEventHandler Click;
+		public virtual extern event __Button_KeyDownEventHandler KeyDown;
+		public virtual extern event __Button_KeyPressEventHandler KeyPress;
+		public virtual extern event __Button_KeyUpEventHandler KeyUp;
+		public virtual extern event __Button_MouseDownEventHandler MouseDown;
+		public virtual extern event __Button_MouseMoveEventHandler MouseMove;
+		public virtual extern event __Button_MouseUpEventHandler MouseUp;
+	}
+	/// <summary>
+	/// The coclass interface: _Button's members and __Button's events on one type. "new Button()"
+	/// creates ButtonClass.
+	/// </summary>
+	[ComImport, Guid("BB5807FF-DBD2-11D3-87C1-4C980CC10374"), CoClass(typeof(ButtonClass))]
+	public interface Button : _Button, __Button_Event
+	{
+	}
+	/// <summary>
+	/// One .NET event per __Button method; __Button_EventProvider serves them through the
+	/// control's __Button connection point.
+	/// </summary>
+	[ComEventInterface(typeof(__Button), typeof(__Button_EventProvider)), TypeLibType((short)16), ComVisible(false)]
+	public interface __Button_Event
+	{
+		event __Button_ClickEventHandler Click;
+		event __Button_KeyDownEventHandler KeyDown;
+		event __Button_KeyPressEventHandler KeyPress;
+		event __Button_KeyUpEventHandler KeyUp;
+		event __Button_MouseDownEventHandler MouseDown;
+		event __Button_MouseMoveEventHandler MouseMove;
+		event __Button_MouseUpEventHandler MouseUp;
 	}
 	[ComImport, Guid("BB580801-DBD2-11D3-87C1-4C980CC10374"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType((short)4240)]
 	public interface __Button
@@ -157,6 +215,38 @@ namespace MyHoverButton
 	[ComImport, Guid("BB5807FF-DBD2-11D3-87C1-4C980CC10374"), TypeLibType((short)4304)]
 	public interface _Button
 	{
+		/// <summary>
+		/// The properties the wrapper AxButton reads and writes, in DispId order; the DispIds are the
+		/// ones AxButton declares on its own properties.
+		/// </summary>
+		[DispId(1745027072)]
+		string Caption { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(1745027073)]
+		string DownCaption { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(1745027074)]
+		string HoverCaption { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(1745027075)]
+		stdole.StdPicture MouseIcon { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027076)]
+		VBRUN.MousePointerConstants MousePointer { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027077)]
+		stdole.StdPicture DownPicture { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027078)]
+		stdole.StdPicture DisabledPicture { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027079)]
+		stdole.StdPicture HoverPicture { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027080)]
+		stdole.StdPicture Picture { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027081)]
+		stdole.StdFont Font { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: In, MarshalAs(UnmanagedType.Interface)] set; }
+		[DispId(1745027082)]
+		bool Enabled { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027083), ComAliasName("stdole.OLE_COLOR")]
+		uint BackColor { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027084), ComAliasName("stdole.OLE_COLOR")]
+		uint DownBackColor { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(1745027085), ComAliasName("stdole.OLE_COLOR")]
+		uint HoverBackColor { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
 		/// <summary>
 		/// The same DispId is declared on ButtonClass.StopHover, and the two must stay equal.
 		/// </summary>
@@ -675,6 +765,45 @@ namespace MyHoverButton
 		{
 			this.Finalize();
 			GC.SuppressFinalize(this);
+		}
+	}
+	/// <summary>
+	/// The __Button_Event events map onto the add_* and remove_* methods above.
+	/// </summary>
+	internal sealed partial class __Button_EventProvider
+	{
+		event __Button_ClickEventHandler __Button_Event.Click { add { add_Click(value); } remove { remove_Click(value); } }
+		event __Button_KeyDownEventHandler __Button_Event.KeyDown { add { add_KeyDown(value); } remove { remove_KeyDown(value); } }
+		event __Button_KeyPressEventHandler __Button_Event.KeyPress { add { add_KeyPress(value); } remove { remove_KeyPress(value); } }
+		event __Button_KeyUpEventHandler __Button_Event.KeyUp { add { add_KeyUp(value); } remove { remove_KeyUp(value); } }
+		event __Button_MouseDownEventHandler __Button_Event.MouseDown { add { add_MouseDown(value); } remove { remove_MouseDown(value); } }
+		event __Button_MouseMoveEventHandler __Button_Event.MouseMove { add { add_MouseMove(value); } remove { remove_MouseMove(value); } }
+		event __Button_MouseUpEventHandler __Button_Event.MouseUp { add { add_MouseUp(value); } remove { remove_MouseUp(value); } }
+		/// <summary>
+		/// Unadvises every sink still advised and releases the connection point, as removing the
+		/// last handler does. Dispose calls it; it is a plain method, not the GC's finalizer (C#
+		/// lets no code call that one).
+		/// </summary>
+		private void Finalize()
+		{
+			Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint != null)
+				{
+					foreach (__Button_SinkHelper sink in this.m_aEventSinkHelpers)
+					{
+						this.m_ConnectionPoint.Unadvise(sink.m_dwCookie);
+					}
+					Marshal.ReleaseComObject(this.m_ConnectionPoint);
+					this.m_ConnectionPoint = null;
+					this.m_aEventSinkHelpers = null;
+				}
+			}
+			finally
+			{
+				Monitor.Exit(this);
+			}
 		}
 	}
 }

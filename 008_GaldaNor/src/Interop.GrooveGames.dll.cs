@@ -5,6 +5,15 @@ namespace GaldaNor {
     
     
     /// <summary>
+    /// The coclass interface of GrooveChessEngineClass. Its default interface is
+    /// GrooveComponents.IGrooveComponent (the interface whose DispIds the class carries); that
+    /// interface's IID belongs to Groove's own type library, which is not at hand, so the
+    /// interface carries no [ComImport, Guid, CoClass] here and cannot be created with new.
+    /// </summary>
+    public interface GrooveChessEngine : GrooveComponents.IGrooveComponent, IGrooveChessCommandSink_Event {
+    }
+    
+    /// <summary>
     /// The engine raises its events through IGrooveChessCommandSink. Managed handlers attach
     /// through the _Event interface this class implements.
     /// </summary>
@@ -49,19 +58,25 @@ namespace GaldaNor {
         
         // Summary:
         // Return the URL for use when a bind request is made.
-        [MethodImpl(MethodImplOptions.InternalCall)]
-        [SpecialName]
         [DispId(0x60020005)]
-        [return: MarshalAs(UnmanagedType.BStr)]
-        public virtual extern string get_BindableURL();
+        public virtual extern string BindableURL
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [SpecialName]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
         
         // Summary:
         // Return the URL for use when communicating the component back in a Delta.
-        [MethodImpl(MethodImplOptions.InternalCall)]
-        [SpecialName]
         [DispId(0x60020006)]
-        [return: MarshalAs(UnmanagedType.BStr)]
-        public virtual extern string get_CanonicalURL();
+        public virtual extern string CanonicalURL
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [SpecialName]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
         
         // Summary:
         // Inform the GrooveView of the impending disconnection.
@@ -93,6 +108,8 @@ namespace GaldaNor {
         /// </summary>
         [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void GenerateResetCommand([In()] [MarshalAs(UnmanagedType.Interface)] GrooveDynamicsMgr.IGrooveDelta i_pIDelta);
+        
+        public virtual extern event IGrooveChessCommandSink_OnPositionsChangedEventHandler OnPositionsChanged;
     }
     
     /// <summary>
@@ -215,6 +232,14 @@ namespace GaldaNor {
     }
     
     /// <summary>
+    /// The coclass interface of GrooveChessViewClass. As with GrooveChessEngine, its default
+    /// interface is GrooveComponents.IGrooveComponent, the type AxGrooveChessView holds its control
+    /// as, and it carries no [ComImport, Guid, CoClass] either.
+    /// </summary>
+    public interface GrooveChessView : GrooveComponents.IGrooveComponent {
+    }
+    
+    /// <summary>
     /// The view implements both the component and UI-component contracts. Its lifecycle calls and
     /// UI property calls reach the same instance.
     /// </summary>
@@ -258,19 +283,25 @@ namespace GaldaNor {
         
         // Summary:
         // Return the URL for use when a bind request is made.
-        [MethodImpl(MethodImplOptions.InternalCall)]
-        [SpecialName]
         [DispId(0x60020005)]
-        [return: MarshalAs(UnmanagedType.BStr)]
-        public virtual extern string get_BindableURL();
+        public virtual extern string BindableURL
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [SpecialName]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
         
         // Summary:
         // Return the URL for use when communicating the component back in a Delta.
-        [MethodImpl(MethodImplOptions.InternalCall)]
-        [SpecialName]
         [DispId(0x60020006)]
-        [return: MarshalAs(UnmanagedType.BStr)]
-        public virtual extern string get_CanonicalURL();
+        public virtual extern string CanonicalURL
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [SpecialName]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
         
         // Summary:
         // Inform the GrooveView of the impending disconnection.
@@ -386,15 +417,27 @@ namespace GaldaNor {
     }
     
     /// <summary>
+    /// The coclass interface of GrooveTicTacToeEngineClass: its default interface and its default
+    /// source interface's events.
+    /// </summary>
+    [Guid("2AB0E061-AFC3-11D2-A5E5-00105A0D058F")]
+    [CoClass(typeof(GrooveTicTacToeEngineClass))]
+    [ComImport()]
+    public interface GrooveTicTacToeEngine : IGrooveTicTacToeEngine, IGrooveTicTacToeCommandSink_Event {
+    }
+    
+    /// <summary>
     /// This engine raises events through both the command sink and the engine event interface named
-    /// in ComSourceInterfaces. Both event interfaces are listed among the implemented types.
+    /// in ComSourceInterfaces. Only the command sink's _Event interface is listed among the
+    /// implemented types: IGrooveTicTacToeEngine_Event's events carry the names of this class's
+    /// own methods, which C# cannot give one class twice; cast the object to it to attach.
     /// </summary>
     [TypeLibType(TypeLibTypeFlags.FCanCreate)]
     [Guid("2AB0E062-AFC3-11D2-A5E5-00105A0D058F")]
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces("GaldaNor.IGrooveTicTacToeCommandSink\0GaldaNor.IGrooveTicTacToeEngine\0\0")]
     [ComImport()]
-    public class GrooveTicTacToeEngineClass : GrooveTicTacToeEngine, IGrooveTicTacToeEngine, IGrooveTicTacToeCommandSink_Event, GrooveComponents.IGrooveComponent, IGrooveTicTacToeEngine_Event {
+    public class GrooveTicTacToeEngineClass : GrooveTicTacToeEngine, IGrooveTicTacToeEngine, IGrooveTicTacToeCommandSink_Event, GrooveComponents.IGrooveComponent {
 
         /// <summary>
         /// The row and column are shorts. The board constants give three rows and three columns, so
@@ -445,17 +488,23 @@ namespace GaldaNor {
         
         // Summary:
         // Return the URL for use when a bind request is made.
-        [MethodImpl(MethodImplOptions.InternalCall)]
-        [SpecialName]
-        [return: MarshalAs(UnmanagedType.BStr)]
-        public virtual extern string get_BindableURL();
+        public virtual extern string BindableURL
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [SpecialName]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
         
         // Summary:
         // Return the URL for use when communicating the component back in a delta.
-        [MethodImpl(MethodImplOptions.InternalCall)]
-        [SpecialName]
-        [return: MarshalAs(UnmanagedType.BStr)]
-        public virtual extern string get_CanonicalURL();
+        public virtual extern string CanonicalURL
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [SpecialName]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
         
         // Summary:
         // Client informs the GrooveView of the impending unconnection.
@@ -471,6 +520,12 @@ namespace GaldaNor {
         // Terminate the component, releasing all resources.
         [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Terminate();
+        
+        public virtual extern event IGrooveTicTacToeCommandSink_OnMoveEventHandler OnMove;
+        
+        public virtual extern event IGrooveTicTacToeCommandSink_OnStartGameEventHandler OnStartGame;
+        
+        public virtual extern event IGrooveTicTacToeCommandSink_OnResetEventHandler OnReset;
     }
     
     [Guid("388C85A5-76C0-11D4-80E6-00C04F682BA6")]
@@ -497,6 +552,16 @@ namespace GaldaNor {
     }
     
     /// <summary>
+    /// The coclass interface of GrooveTicTacToeViewClass: its default interface and its source
+    /// interface's events.
+    /// </summary>
+    [Guid("54986000-83C7-11D2-A5D3-00105A0D058F")]
+    [CoClass(typeof(GrooveTicTacToeViewClass))]
+    [ComImport()]
+    public interface GrooveTicTacToeView : IGrooveTicTacToeView, IGrooveTicTacToeViewSink_Event {
+    }
+    
+    /// <summary>
     /// This view raises its events through IGrooveTicTacToeViewSink, while its game commands arrive
     /// through Move, Reset and StartGame.
     /// </summary>
@@ -506,6 +571,19 @@ namespace GaldaNor {
     [ComSourceInterfaces(typeof(IGrooveTicTacToeViewSink))]
     [ComImport()]
     public class GrooveTicTacToeViewClass : GrooveTicTacToeView, IGrooveTicTacToeView, IGrooveTicTacToeViewSink_Event, GrooveComponents.IGrooveComponent {
+        
+        [DispId(0x60020000)]
+        public virtual extern GrooveTicTacToeWinType GameState {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [return: ComAliasName("GaldaNor.GrooveTicTacToeWinType")]
+            get;
+        }
+        
+        [DispId(0x60020001)]
+        public virtual extern bool InGame {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            get;
+        }
 
         /// <summary>
         /// Move takes the player explicitly, rather than working it out from the turn, along with a
@@ -556,17 +634,23 @@ namespace GaldaNor {
         
         // Summary:
         // Return the URL for use when a bind request is made.
-        [MethodImpl(MethodImplOptions.InternalCall)]
-        [SpecialName]
-        [return: MarshalAs(UnmanagedType.BStr)]
-        public virtual extern string get_BindableURL();
+        public virtual extern string BindableURL
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [SpecialName]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
         
         // Summary:
         // Return the URL for use when communicating the component back in a Delta.
-        [MethodImpl(MethodImplOptions.InternalCall)]
-        [SpecialName]
-        [return: MarshalAs(UnmanagedType.BStr)]
-        public virtual extern string get_CanonicalURL();
+        public virtual extern string CanonicalURL
+        {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [SpecialName]
+            [return: MarshalAs(UnmanagedType.BStr)]
+            get;
+        }
         
         // Summary:
         // Inform the GrooveView of the impending disconnection.
@@ -582,6 +666,8 @@ namespace GaldaNor {
         // Release all resources used by the GrooveView.
         [MethodImpl(MethodImplOptions.InternalCall)]
         public virtual extern void Terminate();
+        
+        public virtual extern event IGrooveTicTacToeViewSink_OnPlayersChangeEventHandler OnPlayersChange;
     }
     
     [Guid("388C85A6-76C0-11D4-80E6-00C04F682BA6")]
@@ -638,6 +724,16 @@ namespace GaldaNor {
     // This the the IGrooveChessEngine's sink interface.
     [ComVisible(false)]
     public delegate void IGrooveChessCommandSink_OnPositionsChangedEventHandler([In()] ref System.Array i_PositionArray);
+    
+    // Summary:
+    // The .NET events of IGrooveChessCommandSink; IGrooveChessCommandSink_EventProvider connects them.
+    [ComEventInterface(typeof(IGrooveChessCommandSink), typeof(IGrooveChessCommandSink_EventProvider))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public interface IGrooveChessCommandSink_Event {
+        
+        event IGrooveChessCommandSink_OnPositionsChangedEventHandler OnPositionsChanged;
+    }
     
     // Summary:
     // This the the IGrooveChessEngine interface.
@@ -732,8 +828,55 @@ namespace GaldaNor {
     public delegate void IGrooveTicTacToeCommandSink_OnMoveEventHandler([In()] ref System.Array i_pMoveArray, [In()] [ComAliasName("GaldaNor.GrooveTicTacToeWinType")] GrooveTicTacToeWinType i_WinType, [In()] [ComAliasName("GaldaNor.GrooveTicTacToePlayer")] GrooveTicTacToePlayer i_PlayerTurn);
     
     // Summary:
+    // This is the IGrooveTicTacToeEngine's sink interface.
+    [ComVisible(false)]
+    public delegate void IGrooveTicTacToeCommandSink_OnStartGameEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string i_XPlayer, [In()] [MarshalAs(UnmanagedType.BStr)] string i_OPlayer);
+    
+    // Summary:
     // This the the IGrooveTicTacToeEngine's sink interface.
     [ComVisible(false)]
     public delegate void IGrooveTicTacToeCommandSink_OnResetEventHandler([In()] ref System.Array i_pMoveArray);
+    
+    // Summary:
+    // The .NET events of IGrooveTicTacToeCommandSink; IGrooveTicTacToeCommandSink_EventProvider connects them.
+    [ComEventInterface(typeof(IGrooveTicTacToeCommandSink), typeof(IGrooveTicTacToeCommandSink_EventProvider))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public interface IGrooveTicTacToeCommandSink_Event {
+        
+        event IGrooveTicTacToeCommandSink_OnMoveEventHandler OnMove;
+        
+        event IGrooveTicTacToeCommandSink_OnStartGameEventHandler OnStartGame;
+        
+        event IGrooveTicTacToeCommandSink_OnResetEventHandler OnReset;
+    }
+    
+    // Summary:
+    // This is the IGrooveTicTacToeView's sink interface. Its IID is the one
+    // IGrooveTicTacToeViewSink_EventProvider looks up.
+    [Guid("DBCCFBA1-B2F1-11D3-816B-0050DA5F0829")]
+    [InterfaceType(ComInterfaceType.InterfaceIsIUnknown)]
+    [TypeLibType(TypeLibTypeFlags.FOleAutomation)]
+    [ComImport()]
+    public interface IGrooveTicTacToeViewSink {
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        void OnPlayersChange([In()] [MarshalAs(UnmanagedType.BStr)] string i_XPlayer, [In()] [MarshalAs(UnmanagedType.BStr)] string i_OPlayer);
+    }
+    
+    // Summary:
+    // This is the IGrooveTicTacToeView's sink interface.
+    [ComVisible(false)]
+    public delegate void IGrooveTicTacToeViewSink_OnPlayersChangeEventHandler([In()] [MarshalAs(UnmanagedType.BStr)] string i_XPlayer, [In()] [MarshalAs(UnmanagedType.BStr)] string i_OPlayer);
+    
+    // Summary:
+    // The .NET events of IGrooveTicTacToeViewSink; IGrooveTicTacToeViewSink_EventProvider connects them.
+    [ComEventInterface(typeof(IGrooveTicTacToeViewSink), typeof(IGrooveTicTacToeViewSink_EventProvider))]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
+    public interface IGrooveTicTacToeViewSink_Event {
+        
+        event IGrooveTicTacToeViewSink_OnPlayersChangeEventHandler OnPlayersChange;
+    }
     
 }

@@ -16,6 +16,28 @@ namespace WOW2Lib
 	public interface IWow2Ctl
 	{
 		/// <summary>
+		/// Properties, with the DispIds AxWOW2Ctl gives them; CurrentHTML (DispId 0) is the default
+		/// member.
+		/// </summary>
+		[DispId(0)]
+		string CurrentHTML
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+		}
+
+		[DispId(1)]
+		string CurrentURL
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(1)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+		}
+
+		/// <summary>
 		/// Optional variant arguments are passed by reference; omitted ones arrive as missing
 		/// values rather than null.
 		/// </summary>
@@ -122,6 +144,22 @@ namespace WOW2Lib
 		void LoadHTML([In, MarshalAs(UnmanagedType.Struct)] object vtHTML);
 
 		/// <summary>
+		/// Custom's get and set (by reference) sit beside let_Custom, the by-value put of DispId 22.
+		/// </summary>
+		[DispId(22)]
+		object Custom
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(22)]
+			[return: MarshalAs(UnmanagedType.IDispatch)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(22)]
+			[param: MarshalAs(UnmanagedType.IDispatch)]
+			set;
+		}
+
+		/// <summary>
 		/// Property-put accessor for the default custom object, exposed as a method by interop.
 		/// </summary>
 		[MethodImpl(MethodImplOptions.InternalCall)]
@@ -132,5 +170,160 @@ namespace WOW2Lib
 		[DispId(23)]
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		void SetFileLicense([In, MarshalAs(UnmanagedType.BStr)] string sLicenseKey);
+
+		[DispId(-517)]
+		string HTML
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-517)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-517)]
+			[param: MarshalAs(UnmanagedType.BStr)]
+			set;
+		}
+
+		[DispId(100)]
+		string URL
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(100)]
+			[return: MarshalAs(UnmanagedType.BStr)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(100)]
+			[param: MarshalAs(UnmanagedType.BStr)]
+			set;
+		}
+
+		[DispId(-520)]
+		eAppearance Appearance
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-520)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-520)]
+			set;
+		}
+
+		[DispId(-514)]
+		bool Enabled
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-514)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-514)]
+			set;
+		}
+
+		[DispId(-516)]
+		bool TabStop
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-516)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-516)]
+			set;
+		}
+
+		[DispId(-519)]
+		bool BorderVisible
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-519)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-519)]
+			set;
+		}
+
+		[DispId(-503)]
+		uint BorderColor
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-503)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(-503)]
+			set;
+		}
+
+		[DispId(0x67)]
+		bool EnableContextMenu
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x67)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x67)]
+			set;
+		}
+
+		[DispId(0x68)]
+		bool EnableAllAccelerators
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x68)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x68)]
+			set;
+		}
+
+		[DispId(0x66)]
+		eScrollbarStyle ScrollbarStyle
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x66)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x66)]
+			set;
+		}
+
+		[DispId(0x69)]
+		bool AllowTextSelect
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x69)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x69)]
+			set;
+		}
+
+		[DispId(0x6a)]
+		eMode WowMode
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x6a)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x6a)]
+			set;
+		}
+
+		[DispId(0x6b)]
+		bool Offline
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x6b)]
+			get;
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x6b)]
+			set;
+		}
+
+		[DispId(0x6c)]
+		bool Busy
+		{
+			[MethodImpl(MethodImplOptions.InternalCall)]
+			[DispId(0x6c)]
+			get;
+		}
 	}
 }

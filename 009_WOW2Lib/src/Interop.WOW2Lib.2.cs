@@ -344,6 +344,9 @@ namespace WOW2Lib
     /// parameter lists must stay identical to the matching interface methods.
     /// </summary>
     [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnBeforeNavigateEventHandler([In, MarshalAs(UnmanagedType.IDispatch)] object pDisp, [In, MarshalAs(UnmanagedType.Struct)] ref object pvtURL, [In, MarshalAs(UnmanagedType.Struct)] ref object pvtFlags, [In, MarshalAs(UnmanagedType.Struct)] ref object pvtTargetFrameName, [In, MarshalAs(UnmanagedType.Struct)] ref object pvtPostData, [In, MarshalAs(UnmanagedType.Struct)] ref object pvtHeaders, [In, Out] ref bool pbCancel);
+
+    [ComVisible(false)]
     public delegate void IWow2CtlEvents_OnCharEventHandler([In] short sChar);
 
     [ComVisible(false)]
@@ -354,6 +357,9 @@ namespace WOW2Lib
 
     [ComVisible(false)]
     public delegate void IWow2CtlEvents_OnDocWindowActivateEventHandler([In] bool bActivate, [In, Out] ref int pRet);
+
+    [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnDocumentCompleteEventHandler([In, MarshalAs(UnmanagedType.IDispatch)] object pDisp, [In, MarshalAs(UnmanagedType.Struct)] ref object pvtURL);
 
     [ComVisible(false)]
     public delegate void IWow2CtlEvents_OnDownloadBeginEventHandler();
@@ -390,6 +396,12 @@ namespace WOW2Lib
     public delegate void IWow2CtlEvents_OnGetHostInfoEventHandler([In, Out] ref WOWDOCHOSTUIINFO pInfo, [In, Out] ref int pRet);
 
     [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnGetOptionKeyPathEventHandler([In, Out, MarshalAs(UnmanagedType.BStr)] ref string pchKey, [In] uint dw, [In, Out] ref int pRet);
+
+    [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnGetOverrideKeyPathEventHandler([In, Out, MarshalAs(UnmanagedType.BStr)] ref string pchKey, [In] uint dw, [In, Out] ref int pRet);
+
+    [ComVisible(false)]
     public delegate void IWow2CtlEvents_OnHideUIEventHandler([In, Out] ref int pRet);
 
     [ComVisible(false)]
@@ -402,9 +414,39 @@ namespace WOW2Lib
     public delegate void IWow2CtlEvents_OnMenuBarEventHandler([In] bool bMenuBar);
 
     [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnNavigateCompleteEventHandler([In, MarshalAs(UnmanagedType.IDispatch)] object pDisp, [In, MarshalAs(UnmanagedType.Struct)] ref object pvtURL);
+
+    [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnNavigateErrorEventHandler([In, MarshalAs(UnmanagedType.IDispatch)] object pDisp, [In, MarshalAs(UnmanagedType.Struct)] ref object pvtURL, [In, MarshalAs(UnmanagedType.Struct)] ref object pvtTargetFrameName, [In, MarshalAs(UnmanagedType.Struct)] ref object pvtStatusCode, [In, Out] ref bool pbCancel);
+
+    [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnNewWindowEventHandler([In, Out, MarshalAs(UnmanagedType.IDispatch)] ref object ppDisp, [In, Out] ref bool pbCancel);
+
+    [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnNewWindow3EventHandler([In, Out, MarshalAs(UnmanagedType.IDispatch)] ref object ppDisp, [In, Out] ref bool pbCancel, [In] int nFlags, [In, MarshalAs(UnmanagedType.BStr)] string bstrUrlContext, [In, MarshalAs(UnmanagedType.BStr)] string bstrUrl);
+
+    [ComVisible(false)]
     public delegate void IWow2CtlEvents_OnPrintTemplateInstantiationEventHandler([In, MarshalAs(UnmanagedType.IDispatch)] object pDisp);
 
     [ComVisible(false)]
     public delegate void IWow2CtlEvents_OnPrintTemplateTeardownEventHandler([In, MarshalAs(UnmanagedType.IDispatch)] object pDisp);
+
+    [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnPropertyChangeEventHandler([In, MarshalAs(UnmanagedType.BStr)] string strProperty);
+
+    [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnSetSecureLockIconEventHandler([In, MarshalAs(UnmanagedType.Struct)] object vtSecureLockIcon);
+
+    [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnShowUIEventHandler([In] uint dwID, [In, MarshalAs(UnmanagedType.Interface)] IOleInPlaceActiveObject pActiveObject, [In, MarshalAs(UnmanagedType.Interface)] IOleCommandTarget pCommandTarget, [In, MarshalAs(UnmanagedType.Interface)] IOleInPlaceFrame pFrame, [In, MarshalAs(UnmanagedType.Interface)] IOleInPlaceUIWindow pDoc, [In, Out] ref int pRet);
+
+    [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnStatusTextChangeEventHandler([In, MarshalAs(UnmanagedType.BStr)] string strText);
+
+    [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnTitleChangeEventHandler([In, MarshalAs(UnmanagedType.BStr)] string strTitle);
+
+    [ComVisible(false)]
+    public delegate void IWow2CtlEvents_OnTranslateUrlEventHandler([In] uint dwTranslate, [In, MarshalAs(UnmanagedType.BStr)] string pchURLIn, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string ppchURLOut, [In, Out] ref int pRet);
 }
 #pragma warning restore CS1591

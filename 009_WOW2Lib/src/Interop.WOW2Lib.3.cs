@@ -158,6 +158,130 @@ namespace WOW2Lib
     }
 
     /// <summary>
+    /// The unions named by the _user*, _GDI_OBJECT and _STGMEDIUM_UNION structs. Every member
+    /// sits at offset 0; the enclosing struct's fContext or tymed says which one is meant.
+    /// Pointer members are raw IntPtrs, so no object reference overlaps a value field.
+    /// </summary>
+    [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Explicit, Pack = 4)]
+    [System.Runtime.InteropServices.ComConversionLoss]
+    public struct __MIDL_IAdviseSink_0002
+    {
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hBitmap;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hPalette;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hGeneric;
+    }
+
+    [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Explicit, Pack = 4)]
+    [System.Runtime.InteropServices.ComConversionLoss]
+    public struct __MIDL_IAdviseSink_0003
+    {
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hMetaFilePict;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hHEnhMetaFile;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hGdiHandle;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hGlobal;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr lpszFileName;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr pstm;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr pstg;
+    }
+
+    [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Explicit, Pack = 4)]
+    [System.Runtime.InteropServices.ComConversionLoss]
+    public struct __MIDL_IWinTypes_0001
+    {
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        public uint dwValue;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr pwszName;
+    }
+
+    [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Explicit, Pack = 4)]
+    [System.Runtime.InteropServices.ComConversionLoss]
+    public struct __MIDL_IWinTypes_0003
+    {
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        public int hInproc;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hRemote;
+    }
+
+    [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Explicit, Pack = 4)]
+    [System.Runtime.InteropServices.ComConversionLoss]
+    public struct __MIDL_IWinTypes_0004
+    {
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        public int hInproc;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hRemote;
+    }
+
+    [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Explicit, Pack = 4)]
+    [System.Runtime.InteropServices.ComConversionLoss]
+    public struct __MIDL_IWinTypes_0005
+    {
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        public int hInproc;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hRemote;
+    }
+
+    [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Explicit, Pack = 4)]
+    [System.Runtime.InteropServices.ComConversionLoss]
+    public struct __MIDL_IWinTypes_0006
+    {
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        public int hInproc;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hRemote;
+    }
+
+    [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Explicit, Pack = 4)]
+    [System.Runtime.InteropServices.ComConversionLoss]
+    public struct __MIDL_IWinTypes_0007
+    {
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        public int hInproc;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hRemote;
+    }
+
+    [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Explicit, Pack = 4)]
+    [System.Runtime.InteropServices.ComConversionLoss]
+    public struct __MIDL_IWinTypes_0008
+    {
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        public int hInproc;
+        [System.Runtime.InteropServices.FieldOffset(0)]
+        [System.Runtime.InteropServices.ComConversionLoss]
+        public System.IntPtr hRemote;
+    }
+
+    /// <summary>
     /// Both members share offset 0, so writing one overwrites the other; read only the member that
     /// matches the context flag in the enclosing struct.
     /// </summary>
@@ -388,6 +512,18 @@ namespace WOW2Lib
         public int y;
     }
 
+    /// <summary>
+    /// Rectangle edges in pixels; right and bottom lie just outside the area.
+    /// </summary>
+    [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential, Pack = 4)]
+    public struct tagRECT
+    {
+        public int left;
+        public int top;
+        public int right;
+        public int bottom;
+    }
+
     [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential, Pack = 4)]
     public struct tagSTATDATA
     {
@@ -396,6 +532,27 @@ namespace WOW2Lib
         [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
         public IAdviseSink pAdvSink;
         public uint dwConnection;
+    }
+
+    /// <summary>
+    /// What IStream.Stat reports. Pack is 8 for the 64-bit cbSize; pwcsName is a string the callee
+    /// allocates.
+    /// </summary>
+    [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential, Pack = 8)]
+    public struct tagSTATSTG
+    {
+        [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPWStr)]
+        public string pwcsName;
+        public uint type;
+        public _ULARGE_INTEGER cbSize;
+        public _FILETIME mtime;
+        public _FILETIME ctime;
+        public _FILETIME atime;
+        public uint grfMode;
+        public uint grfLocksSupported;
+        public System.Guid clsid;
+        public uint grfStateBits;
+        public uint reserved;
     }
 
     /// <summary>

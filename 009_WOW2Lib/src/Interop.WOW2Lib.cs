@@ -7,6 +7,82 @@ namespace WOW2Lib
     
     
     /// <summary>
+    /// OLE advise sink, held by tagSTATDATA.pAdvSink.
+    /// Only the identity is declared, since no file here calls a member of it. Members added
+    /// later must follow the native vtable order after IUnknown.
+    /// </summary>
+    [ComImportAttribute()]
+    [InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIUnknown)]
+    [GuidAttribute("0000010F-0000-0000-C000-000000000046")]
+    public interface IAdviseSink
+    {
+    }
+    
+    /// <summary>
+    /// OLE data object, passed to and handed back from IWow2CtlEvents.OnFilterDataObject.
+    /// Only the identity is declared, since no file here calls a member of it. Members added
+    /// later must follow the native vtable order after IUnknown.
+    /// </summary>
+    [ComImportAttribute()]
+    [InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIUnknown)]
+    [GuidAttribute("0000010E-0000-0000-C000-000000000046")]
+    public interface IDataObject
+    {
+    }
+    
+    /// <summary>
+    /// Dispatch view of a window message, passed as pMsg to _DWow2CtlEvents.OnTranslateAccelerator.
+    /// No file of this project gives its interface id or names a member of it, so it is declared
+    /// without ComImport, Guid or members: .NET code can only hold it and pass it on.
+    /// </summary>
+    [TypeLibTypeAttribute(((System.Int16)(4160)))]
+    public interface IDispMsg
+    {
+    }
+    
+    /// <summary>
+    /// Dispatch view of a rectangle, returned by IOnResizeBorderEventArgs.DispRect.
+    /// No file of this project gives its interface id or names a member of it, so it is declared
+    /// without ComImport, Guid or members: .NET code can only hold it and pass it on.
+    /// </summary>
+    [TypeLibTypeAttribute(((System.Int16)(4160)))]
+    public interface IDispRect
+    {
+    }
+    
+    /// <summary>
+    /// OLE drop target, passed to and handed back from IWow2CtlEvents.OnGetDropTarget.
+    /// Only the identity is declared, since no file here calls a member of it. Members added
+    /// later must follow the native vtable order after IUnknown.
+    /// </summary>
+    [ComImportAttribute()]
+    [InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIUnknown)]
+    [GuidAttribute("00000122-0000-0000-C000-000000000046")]
+    public interface IDropTarget
+    {
+    }
+    
+    /// <summary>
+    /// Arguments object of _DWow2CtlEvents.OnFilterDataObject.
+    /// No file of this project gives its interface id or names a member of it, so it is declared
+    /// without ComImport, Guid or members: .NET code can only hold it and pass it on.
+    /// </summary>
+    [TypeLibTypeAttribute(((System.Int16)(4160)))]
+    public interface IFilterDataObjectEventArgs
+    {
+    }
+    
+    /// <summary>
+    /// Arguments object of _DWow2CtlEvents.OnGetDropTarget.
+    /// No file of this project gives its interface id or names a member of it, so it is declared
+    /// without ComImport, Guid or members: .NET code can only hold it and pass it on.
+    /// </summary>
+    [TypeLibTypeAttribute(((System.Int16)(4160)))]
+    public interface IGetDropTargetEventArgs
+    {
+    }
+    
+    /// <summary>
     /// COM identity comes from the Guid attribute, not from the .NET name, so the Guid must stay
     /// exactly as it is. The inherited IPersistStream members are declared again with "new" so that
     /// the vtable slots keep IPersist, IPersistStream, then IMoniker order. Reordering or removing

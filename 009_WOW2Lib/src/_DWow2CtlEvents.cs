@@ -1,145 +1,201 @@
 namespace WOW2Lib
 {
     using System;
+    using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
 
     /// <summary>
+    /// Dispatch-only event source interface: the control calls these members by DispId through
+    /// IDispatch, so each DispId and parameter type must stay as declared or events arrive at the
+    /// wrong handler or fail to bind.
     /// Event interface the control raises into. Each event reaches the sink through IDispatch under
     /// its DispId, so these numbers must stay equal to the ones the control sends. If one is
     /// changed, that event no longer reaches its handler.
     /// </summary>
-    [ComImport, TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FDual), Guid("275E9B19-225B-4F1B-B2CA-AC34927744AA")]
+    [ComImport, Guid("75CEB6F8-10D9-4242-A3EE-636FC3EECF15"), TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface _DWow2CtlEvents
     {
         /// <summary>
-        /// The three arguments are marshaled as VARIANTs (UnmanagedType.Struct). A handler receives
-        /// boxed values whose runtime types are decided by the control.
+        /// DispId 1 carries a document object plus two variant parameters whose meaning is set by
+        /// the raiser; handlers must type-check both variants.
         /// </summary>
-        [DispId(-2)]
-        void OnRaiseEvent([MarshalAs(UnmanagedType.Struct)] object a, [MarshalAs(UnmanagedType.Struct)] object b, [MarshalAs(UnmanagedType.Struct)] object c);
-        [DispId(-605)]
-        void OnRaiseEvent2(string a, string b);
-        [DispId(-606)]
-        void OnChar(short a);
-        [DispId(-603)]
-        void OnKeyDown(short a, short b);
-        [DispId(-602)]
-        void OnKeyUp(short a, short b);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(1)]
+        void OnRaiseEvent([MarshalAs(UnmanagedType.IDispatch)] object pHtmlObj, [MarshalAs(UnmanagedType.Struct)] object vtParam1, [MarshalAs(UnmanagedType.Struct)] object vtParam2);
         /// <summary>
+        /// DispId 2 passes two BSTRs, which marshal as .NET strings and may arrive null.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(2)]
+        void OnRaiseEvent2([MarshalAs(UnmanagedType.BStr)] string strParam1, [MarshalAs(UnmanagedType.BStr)] string strParam2);
+        /// <summary>
+        /// The character arrives as a 16-bit short; cast to char to get the UTF-16 code unit.
+        /// </summary>
+        [DispId(3), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnChar(short sChar);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(4)]
+        void OnKeyDown(short sChar, short sKeyState);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(5)]
+        void OnKeyUp(short sChar, short sKeyState);
+        /// <summary>
+        /// Hosting callbacks that take ref int pRet let the handler write a result back to the
+        /// control; leaving it untouched returns whatever value the control preset.
         /// The last parameter is passed by reference, so whatever the handler leaves in it goes
         /// back to the control when the call returns. The same holds for every ref parameter in
         /// this interface.
         /// </summary>
-        [DispId(-607)]
-        void OnShowContextMenu(int a, int b, int c, ref int d);
-        [DispId(-608)]
-        void OnGetHostInfo([MarshalAs(UnmanagedType.Interface)] IWowDocHostUiInfo a, ref int b);
-        [DispId(-609)]
-        void OnShowUI([MarshalAs(UnmanagedType.Interface)] IOnShowUIEventArgs a, ref int b);
-        [DispId(-610)]
-        void OnHideUI(ref int a);
-        [DispId(-611)]
-        void OnUpdateUI(ref int a);
+        [DispId(6), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnShowContextMenu(int lID, int lx, int ly, ref int pRet);
         /// <summary>
-        /// VariantBool marshals as a COM VARIANT_BOOL, where true is -1 and false is 0, not as a
-        /// four-byte Win32 BOOL.
+        /// pInfo is an interface the handler fills in for the control; it is only meaningful during
+        /// the call.
         /// </summary>
-        [DispId(-618)]
-        void OnEnableModeless([MarshalAs(UnmanagedType.VariantBool)] bool a, ref int b);
-        [DispId(-616)]
-        void OnDocWindowActivate([MarshalAs(UnmanagedType.VariantBool)] bool a, ref int b);
-        [DispId(-617)]
-        void OnFrameWindowActivate([MarshalAs(UnmanagedType.VariantBool)] bool a, ref int b);
-        [DispId(-621)]
-        void OnResizeBorder([MarshalAs(UnmanagedType.Interface)] IOnResizeBorderEventArgs a, ref int b);
-        [DispId(-622)]
-        void OnTranslateAccelerator([MarshalAs(UnmanagedType.Interface)] IDispMsg a, string b, int c, ref int d);
-        [DispId(-623)]
-        void OnGetOptionKeyPath(ref string a, int b, ref int c);
-        [DispId(-624)]
-        void OnTranslateUrl(int a, string b, ref string c, ref int d);
-        [DispId(-625)]
-        void OnGetOverrideKeyPath(ref string a, int b, ref int c);
-        [DispId(-626)]
-        void OnGetExternal([MarshalAs(UnmanagedType.IDispatch)] ref object a, ref int b);
-        [DispId(-627)]
-        void OnGetDropTarget([MarshalAs(UnmanagedType.Interface)] IGetDropTargetEventArgs a, ref int b);
-        [DispId(-628)]
-        void OnFilterDataObject([MarshalAs(UnmanagedType.Interface)] IFilterDataObjectEventArgs a, ref int b);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(7)]
+        void OnGetHostInfo([MarshalAs(UnmanagedType.Interface)] IWowDocHostUiInfo pInfo, ref int pRet);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(8)]
+        void OnShowUI([MarshalAs(UnmanagedType.Interface)] IOnShowUIEventArgs pOnShowUIEventArgs, ref int pRet);
+        [DispId(9), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnHideUI(ref int pRet);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(10)]
+        void OnUpdateUI(ref int pRet);
+        [DispId(11), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnEnableModeless(bool bEnable, ref int pRet);
+        [DispId(12), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnDocWindowActivate(bool bActivate, ref int pRet);
+        [DispId(13), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnFrameWindowActivate(bool bActivate, ref int pRet);
+        [DispId(14), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnResizeBorder([MarshalAs(UnmanagedType.Interface)] IOnResizeBorderEventArgs pOnResizeBorderArgs, ref int pRet);
         /// <summary>
+        /// The command group GUID arrives as a string, so parse it before comparing with Guid
+        /// values.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(15)]
+        void OnTranslateAccelerator([MarshalAs(UnmanagedType.Interface)] IDispMsg pMsg, [MarshalAs(UnmanagedType.BStr)] string strGuidCmdGroup, int lCmdID, ref int pRet);
+        /// <summary>
+        /// pstrKey is in and out: assigning a new string replaces the key path the control will
+        /// use.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x10)]
+        void OnGetOptionKeyPath([MarshalAs(UnmanagedType.BStr)] ref string pstrKey, int lReserved, ref int pRet);
+        /// <summary>
+        /// pstrURLOut is the only way to hand back a rewritten URL; pRet tells the control whether
+        /// to use it.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x11)]
+        void OnTranslateUrl(int lTranslate, [MarshalAs(UnmanagedType.BStr)] string strURLIn, [MarshalAs(UnmanagedType.BStr)] ref string pstrURLOut, ref int pRet);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x12)]
+        void OnGetOverrideKeyPath([MarshalAs(UnmanagedType.BStr)] ref string pstrKey, int lReserved, ref int pRet);
+        /// <summary>
+        /// Assigning ppDispatch exposes that object to page script as its external object; it must
+        /// be IDispatch-capable.
+        /// </summary>
+        [DispId(0x13), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnGetExternal([MarshalAs(UnmanagedType.IDispatch)] ref object ppDispatch, ref int pRet);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(20)]
+        void OnGetDropTarget([MarshalAs(UnmanagedType.Interface)] IGetDropTargetEventArgs pGetDropTargetArgs, ref int pRet);
+        [DispId(0x15), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnFilterDataObject([MarshalAs(UnmanagedType.Interface)] IFilterDataObjectEventArgs pFilterDataObjectArgs, ref int pRet);
+        /// <summary>
+        /// Every navigation detail is a ref variant; setting pbCancel to true stops the navigation
+        /// before it starts.
         /// Only the first argument is input-only. The other six, including the trailing bool, are
         /// returned to the control after the call.
         /// </summary>
-        [DispId(0x67)]
-        void OnBeforeNavigate([MarshalAs(UnmanagedType.IDispatch)] object a, ref object b, ref object c, ref object d, ref object e, ref object f, ref bool g);
-        [DispId(0x69)]
-        void OnNavigateComplete([MarshalAs(UnmanagedType.IDispatch)] object a, ref object b);
-        [DispId(0x6a)]
+        [DispId(0x16), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnBeforeNavigate([MarshalAs(UnmanagedType.IDispatch)] object pDisp, [MarshalAs(UnmanagedType.Struct)] ref object pvtURL, [MarshalAs(UnmanagedType.Struct)] ref object pvtFlags, [MarshalAs(UnmanagedType.Struct)] ref object pvtTargetFrameName, [MarshalAs(UnmanagedType.Struct)] ref object pvtPostData, [MarshalAs(UnmanagedType.Struct)] ref object pvtHeaders, ref bool pbCancel);
+        [DispId(0x17), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnNavigateComplete([MarshalAs(UnmanagedType.IDispatch)] object pDisp, [MarshalAs(UnmanagedType.Struct)] ref object pvtURL);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x18)]
         void OnDownloadComplete();
-        [DispId(0x68)]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x19)]
         void OnDownloadBegin();
-        [DispId(0x103)]
-        void OnDocumentComplete([MarshalAs(UnmanagedType.IDispatch)] object a, ref object b);
+        /// <summary>
+        /// pDisp identifies which frame or document finished, so a page with frames fires this more
+        /// than once.
+        /// </summary>
+        [DispId(0x1a), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnDocumentComplete([MarshalAs(UnmanagedType.IDispatch)] object pDisp, [MarshalAs(UnmanagedType.Struct)] ref object pvtURL);
         /// <summary>
         /// BStr strings cross as length-prefixed COM strings. A null BSTR from the control arrives
         /// here as a null string.
         /// </summary>
-        [DispId(0x66)]
-        void OnStatusTextChange([MarshalAs(UnmanagedType.BStr)] string a);
-        [DispId(0x69)]
-        void OnCommandStateChange(int a, [MarshalAs(UnmanagedType.VariantBool)] bool b);
-        [DispId(0x6c)]
-        void OnProgressChange(int a, int b);
-        [DispId(0x6e)]
-        void OnFileDownload(ref bool a);
-        [DispId(0x6f)]
-        void OnNavigateError([MarshalAs(UnmanagedType.IDispatch)] object a, ref object b, ref object c, ref object d, ref bool e);
-        [DispId(0x71)]
-        void OnNewWindow(ref object a, ref bool b);
-        [DispId(0x106)]
-        void OnPrivacyImpactedStateChange([MarshalAs(UnmanagedType.VariantBool)] bool a);
-        [DispId(0x107)]
-        void OnSetSecureLockIcon(object a);
-        [DispId(-601)]
-        void OnClientToHostWindow(ref int a, ref int b);
-        [DispId(-604)]
-        void OnFullScreen([MarshalAs(UnmanagedType.VariantBool)] bool a);
-        [DispId(-613)]
-        void OnMenuBar([MarshalAs(UnmanagedType.VariantBool)] bool a);
-        [DispId(-612)]
-        void OnQuit();
-        [DispId(-615)]
-        void OnTheaterMode([MarshalAs(UnmanagedType.VariantBool)] bool a);
-        [DispId(-619)]
-        void OnToolBar([MarshalAs(UnmanagedType.VariantBool)] bool a);
-        [DispId(-620)]
-        void OnStatusBar([MarshalAs(UnmanagedType.VariantBool)] bool a);
-        [DispId(-614)]
-        void OnVisible([MarshalAs(UnmanagedType.VariantBool)] bool a);
-        [DispId(0x272)]
-        void OnPropertyChange([MarshalAs(UnmanagedType.BStr)] string a);
-        [DispId(0x275)]
-        void OnTitleChange([MarshalAs(UnmanagedType.BStr)] string a);
-        [DispId(0x276)]
-        void OnWindowClosing([MarshalAs(UnmanagedType.VariantBool)] bool a, ref bool b);
-        [DispId(0x277)]
-        void OnWindowSetResizable([MarshalAs(UnmanagedType.VariantBool)] bool a);
-        [DispId(0x279)]
-        void OnWindowSetLeft(int a);
-        [DispId(0x278)]
-        void OnWindowSetTop(int a);
-        [DispId(0x27a)]
-        void OnWindowSetWidth(int a);
-        [DispId(0x27b)]
-        void OnWindowSetHeight(int a);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x1b)]
+        void OnStatusTextChange([MarshalAs(UnmanagedType.BStr)] string strText);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x1c)]
+        void OnCommandStateChange(int lCommand, bool bEnable);
         /// <summary>
-        /// 650 is 0x28A, the id just before OnPrintTemplateTeardown's 0x28B.
+        /// lProgressMax can be zero or less, so guard any percentage computed as lProgress * 100 /
+        /// lProgressMax; for example 50 of 200 gives 25.
         /// </summary>
-        [DispId(650)]
-        void OnPrintTemplateInstantiation([MarshalAs(UnmanagedType.IDispatch)] object a);
-        [DispId(0x28b)]
-        void OnPrintTemplateTeardown([MarshalAs(UnmanagedType.IDispatch)] object a);
-        [DispId(0x86)]
-        void OnNewWindow3([MarshalAs(UnmanagedType.IDispatch)] ref object a, ref bool b, int c, [MarshalAs(UnmanagedType.BStr)] string d, [MarshalAs(UnmanagedType.BStr)] string e);
+        [DispId(0x1d), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnProgressChange(int lProgress, int lProgressMax);
+        /// <summary>
+        /// Setting pbCancel to true suppresses the download.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(30)]
+        void OnFileDownload(ref bool pbCancel);
+        /// <summary>
+        /// pvtStatusCode is a variant, so unbox it before comparing codes; pbCancel set to true
+        /// suppresses the error page.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x1f)]
+        void OnNavigateError([MarshalAs(UnmanagedType.IDispatch)] object pDisp, [MarshalAs(UnmanagedType.Struct)] ref object pvtURL, [MarshalAs(UnmanagedType.Struct)] ref object pvtTargetFrameName, [MarshalAs(UnmanagedType.Struct)] ref object pvtStatusCode, ref bool pbCancel);
+        /// <summary>
+        /// Assigning ppDisp supplies the browser object that receives the new window, and pbCancel
+        /// blocks it.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x20)]
+        void OnNewWindow([MarshalAs(UnmanagedType.IDispatch)] ref object ppDisp, ref bool pbCancel);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x21)]
+        void OnPrivacyImpactedStateChange(bool bPrivacyImpacted);
+        [DispId(0x22), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnSetSecureLockIcon([MarshalAs(UnmanagedType.Struct)] object vtSecureLockIcon);
+        /// <summary>
+        /// pCX and pCY arrive as client size and are replaced in place with the host window size.
+        /// </summary>
+        [DispId(0x23), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnClientToHostWindow(ref int pCX, ref int pCY);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x24)]
+        void OnFullScreen(bool bFullScreen);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x25)]
+        void OnMenuBar(bool bMenuBar);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x26)]
+        void OnQuit();
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x27)]
+        void OnTheaterMode(bool bTheaterMode);
+        [DispId(40), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnToolBar(bool bToolBar);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x29)]
+        void OnStatusBar(bool bStatusBar);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x2a)]
+        void OnVisible(bool bVisible);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x2b)]
+        void OnPropertyChange([MarshalAs(UnmanagedType.BStr)] string strProperty);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x2c)]
+        void OnTitleChange([MarshalAs(UnmanagedType.BStr)] string strTitle);
+        /// <summary>
+        /// Setting pbCancel to true keeps the window open.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x2d)]
+        void OnWindowClosing(bool bIsChildWindow, ref bool pbCancel);
+        [DispId(0x2e), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnWindowSetResizable(bool bResizable);
+        [DispId(0x2f), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnWindowSetLeft(int lLeft);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x30)]
+        void OnWindowSetTop(int lTop);
+        [DispId(0x31), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnWindowSetWidth(int lWidth);
+        [DispId(50), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnWindowSetHeight(int lHeight);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x33)]
+        void OnPrintTemplateInstantiation([MarshalAs(UnmanagedType.IDispatch)] object pDisp);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(0x34)]
+        void OnPrintTemplateTeardown([MarshalAs(UnmanagedType.IDispatch)] object pDisp);
+        /// <summary>
+        /// Extended new-window event: it adds the flags, the referring URL and the target URL to
+        /// the plain OnNewWindow arguments.
+        /// </summary>
+        [DispId(0x35), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        void OnNewWindow3([MarshalAs(UnmanagedType.IDispatch)] ref object ppDisp, ref bool pbCancel, int nFlags, [MarshalAs(UnmanagedType.BStr)] string bstrUrlContext, [MarshalAs(UnmanagedType.BStr)] string bstrUrl);
     }
 }

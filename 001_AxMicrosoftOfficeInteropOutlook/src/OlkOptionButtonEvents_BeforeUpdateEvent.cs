@@ -1,0 +1,15 @@
+namespace AxMicrosoft.Office.Interop.Outlook
+{
+	/// <summary>
+	/// Arguments for BeforeUpdate; setting cancel is copied back to the control's ref parameter.
+	/// </summary>
+	public class OlkOptionButtonEvents_BeforeUpdateEvent
+	{
+		public bool cancel;
+
+		public OlkOptionButtonEvents_BeforeUpdateEvent(bool cancel)
+		{
+			this.cancel = cancel;
+		}
+	}
+}

@@ -1,0 +1,25 @@
+namespace AxMicrosoft.Office.Interop.Outlook
+{
+	/// <summary>
+	/// Arguments for MouseUpEvent. The button, shift state and position come straight from the
+	/// control. Changes to these fields are not passed back to it.
+	/// </summary>
+	public class OlkTimeZoneControlEvents_MouseUpEvent
+	{
+		public Microsoft.Office.Interop.Outlook.OlMouseButton button;
+
+		public Microsoft.Office.Interop.Outlook.OlShiftState shift;
+
+		public float x;
+
+		public float y;
+
+		public OlkTimeZoneControlEvents_MouseUpEvent(Microsoft.Office.Interop.Outlook.OlMouseButton button, Microsoft.Office.Interop.Outlook.OlShiftState shift, float x, float y)
+		{
+			this.button = button;
+			this.shift = shift;
+			this.x = x;
+			this.y = y;
+		}
+	}
+}
