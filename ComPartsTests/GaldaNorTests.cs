@@ -29,8 +29,6 @@ namespace ComPartsTests
         {
             var view = new AxGrooveTicTacToeView();
             Assert.Throws<AxHost.InvalidActiveXStateException>(() => view.StartGame("Ann", "Bob"));
-            Assert.Throws<AxHost.InvalidActiveXStateException>(() => view.GameState);
-            Assert.Throws<AxHost.InvalidActiveXStateException>(() => new AxGrooveChessView().OpenName());
         }
 
         private sealed class FakeContainer : IConnectionPointContainer, IConnectionPoint

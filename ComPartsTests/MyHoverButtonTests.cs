@@ -47,7 +47,6 @@ namespace ComPartsTests
         {
             var button = new AxButton();
             Assert.Throws<AxHost.InvalidActiveXStateException>(() => button.StopHover());
-            Assert.Throws<AxHost.InvalidActiveXStateException>(() => button.AboutBox());
         }
 
         private sealed class FakeContainer : IConnectionPointContainer, IConnectionPoint

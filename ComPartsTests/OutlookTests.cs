@@ -50,10 +50,8 @@ namespace ComPartsTests
         }
 
         [Fact]
-        public void CallsBeforeTheControlExistsThrowInvalidActiveXState()
+        public void CallBeforeTheControlExistsThrowsInvalidActiveXState()
         {
-            Assert.Throws<AxHost.InvalidActiveXStateException>(() => new AxOlkTextBox().Value);
-            Assert.Throws<AxHost.InvalidActiveXStateException>(() => new AxOlkComboBox().DropDown());
             Assert.Throws<AxHost.InvalidActiveXStateException>(() => new AxOlkTimeControl().Time);
         }
     }

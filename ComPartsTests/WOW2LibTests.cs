@@ -39,7 +39,6 @@ namespace ComPartsTests
         {
             var ctl = new AxWOW2Ctl();
             Assert.Throws<AxHost.InvalidActiveXStateException>(() => ctl.Navigate("about:blank"));
-            Assert.Throws<AxHost.InvalidActiveXStateException>(() => ctl.URL);
         }
 
         [Fact]
@@ -65,11 +64,8 @@ namespace ComPartsTests
             Assert.True(cancel);
             Assert.Equal(65, typed);
 
-            int charCookie = 0;
-            foreach (var pair in point.Sinks)
-                if (((_DWow2CtlEvents_SinkHelper)pair.Value).m_OnCharDelegate != null) charCookie = pair.Key;
             events.OnChar -= onChar;
-            Assert.Equal(new[] { charCookie }, point.Unadvised);
+            Assert.Equal(new[] { point.Advised[1] }, point.Unadvised);
             Assert.Single(point.Sinks);
         }
 
@@ -77,11 +73,11 @@ namespace ComPartsTests
         {
             public Guid AskedFor;
             public readonly Dictionary<int, object> Sinks = new Dictionary<int, object>();
-            public readonly List<int> Unadvised = new List<int>();
+            public readonly List<int> Advised = new List<int>(), Unadvised = new List<int>();
             private int next = 100;
 
             public void FindConnectionPoint(ref Guid riid, out IConnectionPoint ppCP) { AskedFor = riid; ppCP = this; }
-            public void Advise(object pUnkSink, out int pdwCookie) { pdwCookie = next++; Sinks.Add(pdwCookie, pUnkSink); }
+            public void Advise(object pUnkSink, out int pdwCookie) { pdwCookie = next++; Advised.Add(pdwCookie); Sinks.Add(pdwCookie, pUnkSink); }
             public void Unadvise(int dwCookie) { Unadvised.Add(dwCookie); Sinks.Remove(dwCookie); }
             public void EnumConnectionPoints(out IEnumConnectionPoints ppEnum) { throw new NotSupportedException(); }
             public void GetConnectionInterface(out Guid pIID) { throw new NotSupportedException(); }

@@ -1,5 +1,4 @@
 using System;
-using System.Windows.Forms;
 using AxMicrosoft.Office.Interop.Outlook;
 
 namespace Example
@@ -21,10 +20,9 @@ namespace Example
             try
             {
                 textBox.CreateControl();
-                textBox.Value = "text";
                 Console.WriteLine("Outlook: the ActiveX control was created");
             }
-            catch (Exception ex) when (ex is NotSupportedException || ex is AxHost.InvalidActiveXStateException)
+            catch (NotSupportedException ex)
             {
                 Console.WriteLine($"Outlook: the ActiveX control itself can't be created here ({ex.GetType().Name}: no COM under Mono)");
             }

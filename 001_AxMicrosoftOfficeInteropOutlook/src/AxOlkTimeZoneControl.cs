@@ -1,22 +1,18 @@
 namespace AxMicrosoft.Office.Interop.Outlook {
     using System;
     using System.ComponentModel;
-    using System.Drawing;
-    using System.Runtime.InteropServices;
     using System.Windows.Forms;
     
     /// <summary>
     /// Windows Forms host for Outlook's time zone form control, a drop-down edit field like
     /// AxOlkTimeControl. Its events come in through AxOlkTimeZoneControlEventMulticaster.
     /// </summary>
-    [DefaultProperty("Value")]
     [DesignTimeVisible(true)]
     [AxHost.ClsidAttribute("{00000000-0000-0000-0000-000000000000}")]
     public class AxOlkTimeZoneControl : AxHost {
         
         /// <summary>
-        /// Null until AttachInterfaces succeeds; the members below that reach the control check it
-        /// first and throw InvalidActiveXStateException while it is null.
+        /// Null until AttachInterfaces succeeds; CreateSink connects the multicaster to it.
         /// </summary>
         private Microsoft.Office.Interop.Outlook._OlkTimeZoneControl ocx;
         
@@ -30,269 +26,6 @@ namespace AxMicrosoft.Office.Interop.Outlook {
         /// </summary>
         public AxOlkTimeZoneControl() : 
                 base("00000000-0000-0000-0000-000000000000") {
-        }
-        
-        [DispId(-500)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        public virtual bool CtlAutoSize {
-            get {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("CtlAutoSize", AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.AutoSize;
-            }
-            set {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("CtlAutoSize", AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.AutoSize = value;
-            }
-        }
-        
-        [DispId(218)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        public virtual bool AutoWordSelect {
-            get {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("AutoWordSelect", AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.AutoWordSelect;
-            }
-            set {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("AutoWordSelect", AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.AutoWordSelect = value;
-            }
-        }
-        
-        [DispId(-501)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        [ComAliasName("System.UInt32")]
-        [Browsable(true)]
-        public override Color BackColor {
-            get {
-                if (((this.ocx != null) 
-                            && this.PropsValid())) {
-                    return AxHost.GetColorFromOleColor(this.ocx.BackColor);
-                }
-                return base.BackColor;
-            }
-            set {
-                base.BackColor = value;
-                if ((this.ocx != null)) {
-                    this.ocx.BackColor = AxHost.GetOleColorFromColor(value);
-                }
-            }
-        }
-        
-        [DispId(-502)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        public virtual Microsoft.Office.Interop.Outlook.OlBackStyle BackStyle {
-            get {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("BackStyle", AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.BackStyle;
-            }
-            set {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("BackStyle", AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.BackStyle = value;
-            }
-        }
-        
-        [DispId(-514)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        [Browsable(true)]
-        public override bool Enabled {
-            get {
-                if (((this.ocx != null) 
-                            && this.PropsValid())) {
-                    return this.ocx.Enabled;
-                }
-                return base.Enabled;
-            }
-            set {
-                base.Enabled = value;
-                if ((this.ocx != null)) {
-                    this.ocx.Enabled = value;
-                }
-            }
-        }
-        
-        [DispId(224)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        public virtual Microsoft.Office.Interop.Outlook.OlEnterFieldBehavior EnterFieldBehavior {
-            get {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("EnterFieldBehavior", AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.EnterFieldBehavior;
-            }
-            set {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("EnterFieldBehavior", AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.EnterFieldBehavior = value;
-            }
-        }
-        
-        [DispId(-512)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        [ComAliasName("stdole.StdFont")]
-        [Browsable(true)]
-        public override System.Drawing.Font Font {
-            get {
-                if (((this.ocx != null) 
-                            && this.PropsValid())) {
-                    return AxHost.GetFontFromIFont(this.ocx.Font);
-                }
-                return base.Font;
-            }
-        }
-        
-        [DispId(-513)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        [ComAliasName("System.UInt32")]
-        [Browsable(true)]
-        public override Color ForeColor {
-            get {
-                if (((this.ocx != null) 
-                            && this.PropsValid())) {
-                    return AxHost.GetColorFromOleColor(this.ocx.ForeColor);
-                }
-                return base.ForeColor;
-            }
-            set {
-                base.ForeColor = value;
-                if ((this.ocx != null)) {
-                    this.ocx.ForeColor = AxHost.GetOleColorFromColor(value);
-                }
-            }
-        }
-        
-        [DispId(207)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        public virtual bool HideSelection {
-            get {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("HideSelection", AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.HideSelection;
-            }
-            set {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("HideSelection", AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.HideSelection = value;
-            }
-        }
-        
-        [DispId(10)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        public virtual bool Locked {
-            get {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("Locked", AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.Locked;
-            }
-            set {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("Locked", AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.Locked = value;
-            }
-        }
-        
-        [DispId(-522)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        [ComAliasName("stdole.StdPicture")]
-        public virtual System.Drawing.Image MouseIcon {
-            get {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return ((System.Drawing.Image)(AxHost.GetPictureFromIPicture(this.ocx.MouseIcon)));
-            }
-            set {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.MouseIcon = ((stdole.StdPicture)(AxHost.GetIPictureFromPicture(value)));
-            }
-        }
-        
-        [DispId(-521)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        public virtual Microsoft.Office.Interop.Outlook.OlMousePointer MousePointer {
-            get {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("MousePointer", AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.MousePointer;
-            }
-            set {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("MousePointer", AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.MousePointer = value;
-            }
-        }
-        
-        [DispId(-517)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        [Browsable(true)]
-        public override string Text {
-            get {
-                if (((this.ocx != null) 
-                            && this.PropsValid())) {
-                    return this.ocx.Text;
-                }
-                return base.Text;
-            }
-            set {
-                base.Text = value;
-                if ((this.ocx != null)) {
-                    this.ocx.Text = value;
-                }
-            }
-        }
-        
-        [DispId(10004)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        public virtual Microsoft.Office.Interop.Outlook.OlTextAlign TextAlign {
-            get {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("TextAlign", AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.TextAlign;
-            }
-            set {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("TextAlign", AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.TextAlign = value;
-            }
-        }
-        
-        [DispId(0)]
-        [DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-        public virtual object Value {
-            get {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("Value", AxHost.ActiveXInvokeKind.PropertyGet);
-                }
-                return this.ocx.Value;
-            }
-            set {
-                if ((this.ocx == null)) {
-                    throw new AxHost.InvalidActiveXStateException("Value", AxHost.ActiveXInvokeKind.PropertySet);
-                }
-                this.ocx.Value = value;
-            }
         }
         
         public event System.EventHandler ClickEvent;
@@ -322,13 +55,6 @@ namespace AxMicrosoft.Office.Interop.Outlook {
         public event System.EventHandler AfterUpdate;
         
         public event OlkTimeZoneControlEvents_BeforeUpdateEventHandler BeforeUpdate;
-        
-        public virtual void DropDown() {
-            if ((this.ocx == null)) {
-                throw new AxHost.InvalidActiveXStateException("DropDown", AxHost.ActiveXInvokeKind.MethodInvoke);
-            }
-            this.ocx.DropDown();
-        }
         
         protected override void CreateSink() {
             try {

@@ -467,7 +467,9 @@ namespace MOVIEPLAYERLib {
         /// Unadvises every sink still advised and releases the connection point, as removing the
         /// last handler does. Dispose calls it; it is a plain method, not the GC's finalizer.
         /// </summary>
-        public void Finalize()
+#pragma warning disable CS0465 // Dispose calls this by name; C# lets no class override object.Finalize.
+        private void Finalize()
+#pragma warning restore CS0465
         {
             lock(this)
             {

@@ -784,7 +784,9 @@ namespace MyHoverButton
 		/// last handler does. Dispose calls it; it is a plain method, not the GC's finalizer (C#
 		/// lets no code call that one).
 		/// </summary>
+#pragma warning disable CS0465 // Dispose calls this by name; C# lets no class override object.Finalize.
 		private void Finalize()
+#pragma warning restore CS0465
 		{
 			Monitor.Enter(this);
 			try

@@ -10,27 +10,21 @@ namespace WOW2Lib
     {
 #pragma warning disable CS0465 // Dispose calls this by name; C# lets no class override object.Finalize.
         /// <summary>
-        /// Unadvises every sink still registered and lets go of the connection point. Errors are
-        /// swallowed, since this runs while the object is being torn down.
+        /// Unadvises every sink still registered and lets go of the connection point. Dispose
+        /// calls it; it is a plain method, not the GC's finalizer.
         /// </summary>
-        public void Finalize()
+        private void Finalize()
 #pragma warning restore CS0465
         {
             lock (this)
             {
-                try
-                {
-                    if (m_ConnectionPoint == null)
-                        return;
-                    foreach (IWow2CtlEvents_SinkHelper helper in m_aEventSinkHelpers)
-                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
-                    Marshal.ReleaseComObject(m_ConnectionPoint);
-                    m_ConnectionPoint = null;
-                    m_aEventSinkHelpers = null;
-                }
-                catch (Exception)
-                {
-                }
+                if (m_ConnectionPoint == null)
+                    return;
+                foreach (IWow2CtlEvents_SinkHelper helper in m_aEventSinkHelpers)
+                    m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                Marshal.ReleaseComObject(m_ConnectionPoint);
+                m_ConnectionPoint = null;
+                m_aEventSinkHelpers = null;
             }
         }
     }

@@ -2543,12 +2543,12 @@ namespace WOW2Lib
 
         /// <summary>
         /// Calls Finalize directly, then GC.SuppressFinalize. Because the suppress comes second, an
-        /// exception from Finalize leaves this object registered for finalization.
+        /// exception from Finalize (a plain method that unadvises the sinks) skips the harmless suppress.
         /// </summary>
         public void Dispose()
         {
             Finalize();
-            // After this call the garbage collector does not run this object's finalizer.
+            // Harmless: the class declares no finalizer for the garbage collector to run.
             GC.SuppressFinalize(this);
         }
     }

@@ -8,9 +8,6 @@ namespace WOW2Lib
     /// Dispatch-only event source interface: the control calls these members by DispId through
     /// IDispatch, so each DispId and parameter type must stay as declared or events arrive at the
     /// wrong handler or fail to bind.
-    /// Event interface the control raises into. Each event reaches the sink through IDispatch under
-    /// its DispId, so these numbers must stay equal to the ones the control sends. If one is
-    /// changed, that event no longer reaches its handler.
     /// </summary>
     [ComImport, Guid("75CEB6F8-10D9-4242-A3EE-636FC3EECF15"), TypeLibType(TypeLibTypeFlags.FDispatchable), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface _DWow2CtlEvents
@@ -36,8 +33,6 @@ namespace WOW2Lib
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(5)]
         void OnKeyUp(short sChar, short sKeyState);
         /// <summary>
-        /// Hosting callbacks that take ref int pRet let the handler write a result back to the
-        /// control; leaving it untouched returns whatever value the control preset.
         /// The last parameter is passed by reference, so whatever the handler leaves in it goes
         /// back to the control when the call returns. The same holds for every ref parameter in
         /// this interface.
@@ -95,8 +90,6 @@ namespace WOW2Lib
         [DispId(0x15), MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         void OnFilterDataObject([MarshalAs(UnmanagedType.Interface)] IFilterDataObjectEventArgs pFilterDataObjectArgs, ref int pRet);
         /// <summary>
-        /// Every navigation detail is a ref variant; setting pbCancel to true stops the navigation
-        /// before it starts.
         /// Only the first argument is input-only. The other six, including the trailing bool, are
         /// returned to the control after the call.
         /// </summary>

@@ -67,10 +67,10 @@ namespace WOW2Lib
 
 #pragma warning disable CS0465 // Dispose calls this by name; C# lets no class override object.Finalize.
         /// <summary>
-        /// Unadvises every sink still registered and lets go of the connection point. Errors are
-        /// swallowed, since this runs while the object is being torn down.
+        /// Unadvises every sink still registered and lets go of the connection point. Dispose
+        /// calls it; it is a plain method, not the GC's finalizer.
         /// </summary>
-        public void Finalize()
+        private void Finalize()
 #pragma warning restore CS0465
         {
             Monitor.Enter(this);
@@ -86,9 +86,6 @@ namespace WOW2Lib
                     this.m_ConnectionPoint = null;
                     this.m_aEventSinkHelpers = null;
                 }
-            }
-            catch (Exception)
-            {
             }
             finally
             {

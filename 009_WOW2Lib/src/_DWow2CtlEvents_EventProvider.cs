@@ -3336,9 +3336,9 @@ namespace WOW2Lib
 
         public void Dispose()
         {
-            // Runs the finalization cleanup now instead of waiting for the collector.
+            // Runs the clean-up in Finalize, a plain method that unadvises the sinks.
             this.Finalize();
-            // Stops the finalizer from running later, so the cleanup above happens only once.
+            // The class declares no finalizer, so this call is harmless.
             GC.SuppressFinalize(this);
         }
     }

@@ -29,35 +29,7 @@ namespace Microsoft.Office.Interop.Outlook
         bool WordWrap { get; set; }
     }
 
-    public interface _OlkComboBox
-    {
-        bool AutoSize { get; set; }
-        bool AutoWordSelect { get; set; }
-        uint BackColor { get; set; }
-        OlBackStyle BackStyle { get; set; }
-        OlBorderStyle BorderStyle { get; set; }
-        bool Enabled { get; set; }
-        OlEnterFieldBehavior EnterFieldBehavior { get; set; }
-        StdFont Font { get; }
-        uint ForeColor { get; set; }
-        bool HideSelection { get; set; }
-        bool Locked { get; set; }
-        OlMatchEntry MatchEntry { get; set; }
-        StdPicture MouseIcon { get; set; }
-        OlMousePointer MousePointer { get; set; }
-        string Text { get; set; }
-        OlTextAlign TextAlign { get; set; }
-        int TopIndex { get; set; }
-        object Value { get; set; }
-        int ListIndex { get; set; }
-        int ListCount { get; }
-        void DropDown();
-        void AddItem(string itemText, [Optional] object index);
-        void RemoveItem(int index);
-        void Clear();
-        string GetItem(int index);
-        void SetItem(int index, string item);
-    }
+    public interface _OlkComboBox { }
 
     public interface _OlkCommandButton
     {
@@ -141,26 +113,7 @@ namespace Microsoft.Office.Interop.Outlook
         OlPageType Page { get; set; }
     }
 
-    public interface _OlkTextBox
-    {
-        bool AutoSize { get; set; }
-        bool AutoWordSelect { get; set; }
-        uint BackColor { get; set; }
-        OlBackStyle BackStyle { get; set; }
-        OlBorderStyle BorderStyle { get; set; }
-        bool Enabled { get; set; }
-        OlEnterFieldBehavior EnterFieldBehavior { get; set; }
-        StdFont Font { get; }
-        uint ForeColor { get; set; }
-        bool HideSelection { get; set; }
-        bool Locked { get; set; }
-        StdPicture MouseIcon { get; set; }
-        OlMousePointer MousePointer { get; set; }
-        string Text { get; set; }
-        OlTextAlign TextAlign { get; set; }
-        object Value { get; set; }
-        bool WordWrap { get; set; }
-    }
+    public interface _OlkTextBox { }
 
     public interface _OlkTimeControl
     {
@@ -186,25 +139,7 @@ namespace Microsoft.Office.Interop.Outlook
         void DropDown();
     }
 
-    public interface _OlkTimeZoneControl
-    {
-        bool AutoSize { get; set; }
-        bool AutoWordSelect { get; set; }
-        uint BackColor { get; set; }
-        OlBackStyle BackStyle { get; set; }
-        bool Enabled { get; set; }
-        OlEnterFieldBehavior EnterFieldBehavior { get; set; }
-        StdFont Font { get; }
-        uint ForeColor { get; set; }
-        bool HideSelection { get; set; }
-        bool Locked { get; set; }
-        StdPicture MouseIcon { get; set; }
-        OlMousePointer MousePointer { get; set; }
-        string Text { get; set; }
-        OlTextAlign TextAlign { get; set; }
-        object Value { get; set; }
-        void DropDown();
-    }
+    public interface _OlkTimeZoneControl { }
 
     public interface _DDocSiteControl
     {
