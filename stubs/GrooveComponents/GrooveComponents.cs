@@ -21,12 +21,8 @@ namespace GrooveComponents
         void Terminate();
     }
 
+    // Only listed among GrooveChessViewClass's interfaces; nothing calls through it.
     public interface IGrooveUIComponent
     {
-        void SetUIProperties(IGroovePropertyList i_pIPropertyList);
-        void RevokeUIProperties();
-        void ConnectToExternalObject(ref object i_pObject, int i_ConnectionID);
-        void UnconnectFromExternalObjects();
-        void TranslateAccelerator(int i_Message, int i_wParam, int i_lParam, int i_KeyModifiers);
     }
 }
