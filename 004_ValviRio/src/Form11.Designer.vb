@@ -181,6 +181,7 @@ Partial Class Form11
         '
         'PrintDialog1
         '
+        Me.PrintDialog1.Document = Me.PrintDocument1
         Me.PrintDialog1.UseEXDialog = True
         '
         'PrintPreviewDialog1

@@ -51,9 +51,10 @@ Public Partial Class Form11
         t.Title = "Save File..."
         t.ShowDialog(Me)
 
-        ' On Cancel the file name is empty, so AppendText throws and nothing is written.
+        ' On Cancel the file name is empty, so CreateText throws and nothing is written. An
+        ' existing file is overwritten with the editor's text.
         Try
-            sw = IO.File.AppendText(t.FileName)
+            sw = IO.File.CreateText(t.FileName)
             sw.Write(TextBox1.Text)
             sw.Flush()
             sw.Close()
@@ -118,7 +119,17 @@ Public Partial Class Form11
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         If (PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             PrintDialog1.Tag = TextBox1.Text
+            PrintDocument1.Print()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Draws the editor's text in its font and colour inside the page margins.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Using brush As New SolidBrush(TextBox1.ForeColor)
+            e.Graphics.DrawString(TextBox1.Text, TextBox1.Font, brush, e.MarginBounds)
+        End Using
     End Sub
 
     Private Sub ToolStripButton6_Click(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -225,6 +225,29 @@ Public Class Form28
     End Sub
 
     ''' <summary>
+    ''' Each row shows the path stored in its setting mediaN, so OK keeps the rows left untouched.
+    ''' </summary>
+    Private Sub Form28_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TextBox1.Text = My.Settings.media1
+        TextBox2.Text = My.Settings.media2
+        TextBox3.Text = My.Settings.media3
+        TextBox4.Text = My.Settings.media4
+        TextBox5.Text = My.Settings.media5
+        TextBox6.Text = My.Settings.media6
+        TextBox7.Text = My.Settings.media7
+        TextBox8.Text = My.Settings.media8
+        TextBox9.Text = My.Settings.media9
+        TextBox10.Text = My.Settings.media10
+        TextBox11.Text = My.Settings.media11
+        TextBox12.Text = My.Settings.media12
+        TextBox13.Text = My.Settings.media13
+        TextBox14.Text = My.Settings.media14
+        TextBox15.Text = My.Settings.media15
+        TextBox16.Text = My.Settings.media16
+        TextBox17.Text = My.Settings.media17
+    End Sub
+
+    ''' <summary>
     ''' Cancel closes the dialog and stores nothing.
     ''' </summary>
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
