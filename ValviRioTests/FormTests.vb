@@ -155,10 +155,11 @@ Public Class FormTests
         Dim culture = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-CA")
         Try
-            ' Two slots, a second apart, so a tick that skips one second still meets the other.
+            ' Two slots two seconds apart: a tick that skips one second meets the other, and the first
+            ' box, answered at once, cannot last into the second one's second.
             Dim due = Now.AddSeconds(2)
             Settings.h1 = due.ToLongTimeString()
-            Settings.h2 = due.AddSeconds(1).ToLongTimeString()
+            Settings.h2 = due.AddSeconds(2).ToLongTimeString()
             Settings.m11 = due.ToString("MMMM") : Settings.t11 = CStr(due.Day) : Settings.t1 = CStr(due.Year)
             Settings.m12 = Settings.m11 : Settings.t12 = Settings.t11 : Settings.t2 = Settings.t1
             Settings.mes1 = "Dentist" : Settings.mes2 = "Dentist"
@@ -166,11 +167,11 @@ Public Class FormTests
             ' Mono's message box keeps its text in msgbox_text.
             WhenDialogOpens(Sub(box)
                                 shown = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
-                                Forms.Form30.Close()
                                 Press(box, "OK")
                             End Sub)
             Forms.Form30.Show()
             WaitFor(Function() shown IsNot Nothing)
+            Forms.Form30.Close()
             Assert.Equal("Dentist", shown)
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = culture
