@@ -152,14 +152,19 @@ namespace AxMicrosoft.Office.Interop.Outlook {
         [ComAliasName("stdole.StdFont")]
         [Browsable(true)]
         public override System.Drawing.Font Font {
-            // Read-only here. There is no setter override, so assigning Font goes to the base
-            // Control and is not pushed to the control through this wrapper.
+            // Mirrors ForeColor: the base keeps the font, and the control gets it once attached.
             get {
                 if (((this.ocx != null) 
                             && this.PropsValid())) {
                     return AxHost.GetFontFromIFont(this.ocx.Font);
                 }
                 return base.Font;
+            }
+            set {
+                base.Font = value;
+                if ((this.ocx != null)) {
+                    this.ocx.Font = ((stdole.StdFont)(AxHost.GetIFontFromFont(value)));
+                }
             }
         }
         

@@ -148,13 +148,17 @@ namespace AxMicrosoft.Office.Interop.Outlook
 		[ComAliasName("stdole.StdFont")]
 		public override Font Font 
 		{
-			// Font has no setter here, so a font assigned through the base class is not pushed to
-			// the ActiveX control by this property.
 			get 
 			{ 
 				if (ocx != null && PropsValid()) 
 					return GetFontFromIFont(ocx.Font);
 				return base.Font;
+			}
+			set 
+			{ 
+				base.Font = value;
+				if (ocx != null) 
+					ocx.Font = (stdole.StdFont)GetIFontFromFont(value);
 			}
 		}
 		

@@ -362,8 +362,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
 		]
 		public override System.Drawing.Font Font
 		{
-			// Read-only override; no setter is defined, so the font is not pushed to the control
-			// through this property.
+			// Like Enabled, the font is kept on the base control and sent to the ActiveX control.
 			get
 			{
 				if ((null != ocx) && PropsValid())
@@ -373,6 +372,14 @@ namespace AxMicrosoft.Office.Interop.Outlook
 				else
 				{
 					return base.Font;
+				}
+			}
+			set
+			{
+				base.Font = value;
+				if (null != ocx)
+				{
+					ocx.Font = (stdole.StdFont)GetIFontFromFont(value);
 				}
 			}
 		}

@@ -143,8 +143,8 @@ namespace AxMicrosoft.Office.Interop.Outlook {
         }
 
         /// <summary>
-        /// Only a getter is overridden. Setting Font goes to the base Control, and once the control
-        /// is live the getter returns the control's font, not the value that was set.
+        /// Setting Font stores it on the base Control and, once the control is live, sends it to the
+        /// control, whose font the getter then returns.
         /// </summary>
         [DispId(-512)]
         [Browsable(true)]
@@ -158,6 +158,12 @@ namespace AxMicrosoft.Office.Interop.Outlook {
                     return GetFontFromIFont(this.ocx.Font);
                 }
                 return base.Font;
+            }
+            set {
+                base.Font = value;
+                if (this.ocx != null) {
+                    this.ocx.Font = (stdole.StdFont)GetIFontFromFont(value);
+                }
             }
         }
 

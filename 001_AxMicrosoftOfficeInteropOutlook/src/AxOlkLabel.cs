@@ -222,14 +222,20 @@ namespace AxMicrosoft.Office.Interop.Outlook
         [DispId(-512)]
         [ComAliasName("stdole.StdFont")]
         public override System.Drawing.Font Font{
-            // Only a getter is given, so the font is read from the control when it is live and
-            // from the base otherwise.
+            // The font is read from the control when it is live and from the base otherwise; a
+            // new font goes to both.
             get {
                 if (((ocx != null)
                             && PropsValid())){
                     return AxHost.GetFontFromIFont(ocx.Font);
                 }
                 return base.Font;
+            }
+            set {
+                base.Font = value;
+                if ((ocx != null)){
+                    ocx.Font = (stdole.StdFont)AxHost.GetIFontFromFont(value);
+                }
             }
         }
 

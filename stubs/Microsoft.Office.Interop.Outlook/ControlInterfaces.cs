@@ -20,7 +20,7 @@ namespace Microsoft.Office.Interop.Outlook
         OlBackStyle BackStyle { get; set; }
         string Caption { get; set; }
         bool Enabled { get; set; }
-        StdFont Font { get; }
+        StdFont Font { get; set; }
         uint ForeColor { get; set; }
         StdPicture MouseIcon { get; set; }
         OlMousePointer MousePointer { get; set; }
@@ -38,7 +38,7 @@ namespace Microsoft.Office.Interop.Outlook
         string Caption { get; set; }
         bool DisplayDropArrow { get; set; }
         bool Enabled { get; set; }
-        StdFont Font { get; }
+        StdFont Font { get; set; }
         StdPicture MouseIcon { get; set; }
         OlMousePointer MousePointer { get; set; }
         StdPicture Picture { get; set; }
@@ -69,7 +69,7 @@ namespace Microsoft.Office.Interop.Outlook
         OlBorderStyle BorderStyle { get; set; }
         string Caption { get; set; }
         bool Enabled { get; set; }
-        StdFont Font { get; }
+        StdFont Font { get; set; }
         uint ForeColor { get; set; }
         StdPicture MouseIcon { get; set; }
         OlMousePointer MousePointer { get; set; }
@@ -84,7 +84,7 @@ namespace Microsoft.Office.Interop.Outlook
         uint BackColor { get; set; }
         OlBorderStyle BorderStyle { get; set; }
         bool Enabled { get; set; }
-        StdFont Font { get; }
+        StdFont Font { get; set; }
         uint ForeColor { get; set; }
         bool Locked { get; set; }
         OlMatchEntry MatchEntry { get; set; }
@@ -123,7 +123,7 @@ namespace Microsoft.Office.Interop.Outlook
         OlBackStyle BackStyle { get; set; }
         bool Enabled { get; set; }
         OlEnterFieldBehavior EnterFieldBehavior { get; set; }
-        StdFont Font { get; }
+        StdFont Font { get; set; }
         uint ForeColor { get; set; }
         bool HideSelection { get; set; }
         bool Locked { get; set; }
