@@ -92,6 +92,21 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub MemoFontAndColourDialogsCancelledKeepTheNotesFontAndColour()
+        Forms.Form30.Show()
+        Dim memo = Forms.Form30.RichTextBox1
+        memo.Font = New Font(FontFamily.GenericSerif, 15)
+        memo.ForeColor = Color.DarkRed
+        WhenDialogOpens(Sub(box) Press(box, "Cancel"))
+        Forms.Form30.Button12.PerformClick()
+        WhenDialogOpens(Sub(box) Press(box, "Cancel"))
+        Forms.Form30.Button13.PerformClick()
+        Assert.Equal(15.0F, memo.Font.Size)
+        Assert.Equal(Color.DarkRed, memo.ForeColor)
+        Forms.Form30.Close()
+    End Sub
+
+    <Fact>
     Public Sub LatestSongPlaysTheStoredSong()
         Settings.play1 = "/music/latest.mp3"
         Forms.Form30.Show()
@@ -265,6 +280,32 @@ Public Class FormTests
     End Sub
 
     ''' <summary>
+    ''' /dev/full takes no data, so the save fails as on a full disk.
+    ''' </summary>
+    <Fact>
+    Public Sub TextEditSaveThatCannotBeWrittenSaysSo()
+        Dim editor As New Form11()
+        editor.Show()
+        editor.TextBox1.Text = "Shopping list"
+        Dim shown As String = Nothing
+        WhenDialogOpens(Sub(box)
+                            WhenDialogOpens(Sub(overwrite)
+                                                WhenDialogOpens(Sub(failed)
+                                                                    shown = CStr(failed.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(failed))
+                                                                    Press(failed, "OK")
+                                                                End Sub)
+                                                Press(overwrite, "OK")
+                                            End Sub)
+                            ' All files, so no extension is added to the name.
+                            Find(Of ComboBox)(box).Single(Function(c) c.Items.Cast(Of Object)().Any(Function(i) i.ToString().Contains("All files"))).SelectedIndex = 2
+                            PickFile(box, "/dev/full", "Save")
+                        End Sub)
+        editor.ToolStripButton8.PerformClick()
+        editor.Close()
+        Assert.Contains("/dev/full", shown)
+    End Sub
+
+    ''' <summary>
     ''' No printer is installed here, so the print itself is stopped at BeginPrint, and the page is
     ''' drawn onto a bitmap by raising PrintPage as the print would.
     ''' </summary>
@@ -360,7 +401,7 @@ Public Class FormTests
         For n = 1 To 17
             Assert.Equal("song" & n & ".mp3", CStr(Settings("media" & n)))
         Next
-        Assert.Equal("song1.mp3song2.mp3song3.mp3", Forms.Form20.AxWindowsMediaPlayer1.URL)
+        Assert.Equal("song1.mp3", Forms.Form20.AxWindowsMediaPlayer1.URL)
 
         Forms.Form28.Show()
         Forms.Form28.TextBox1.Text = "other.mp3"

@@ -191,11 +191,11 @@ Public Class Form1
     ''' </summary>
     Private Sub WebBrowser1_Navigating_2(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles WebBrowser1.Navigating
         ' All four assignments run on the UI thread with no repaint between them, so normally only
-        ' the final 100 is seen.
+        ' the final 90 is seen until DocumentCompleted fills and resets the bar.
         Form2.progress.Value = 25
         Form2.progress.Value = 50
         Form2.progress.Value = 75
-        Form2.progress.Value = 100
+        Form2.progress.Value = 90
     End Sub
 
 End Class

@@ -52,14 +52,20 @@ Public Partial Class Form11
         t.ShowDialog(Me)
 
         ' On Cancel the file name is empty, so CreateText throws and nothing is written. An
-        ' existing file is overwritten with the editor's text.
+        ' existing file is overwritten with the editor's text; a failed write is shown.
         Try
             sw = IO.File.CreateText(t.FileName)
             sw.Write(TextBox1.Text)
             sw.Flush()
             sw.Close()
         Catch exp As Exception
-
+            If t.FileName <> "" Then MsgBox(exp.Message, MsgBoxStyle.Exclamation, t.Title)
+            ' A writer left open after a failed write tries it again when collected, which ends the
+            ' program; closing it releases the file (and raises the same error once more).
+            Try
+                If sw IsNot Nothing Then sw.Close()
+            Catch
+            End Try
         End Try
     End Sub
 
@@ -72,11 +78,11 @@ Public Partial Class Form11
     End Sub
 
     Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        PrintPreviewDialog1.ShowDialog(TextBox1.Text)
+        PrintPreviewDialog1.ShowDialog(Me)
     End Sub
 
     Private Sub PrintToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        PrintDialog1.ShowDialog(TextBox1.Text)
+        PrintDialog1.ShowDialog(Me)
     End Sub
 
     Private Sub ToolStripButton1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
@@ -137,8 +143,9 @@ Public Partial Class Form11
     End Sub
 
     Private Sub ToolStripButton6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
-        ColorDialog1.ShowDialog()
-        TextBox1.ForeColor = ColorDialog1.Color
+        If (ColorDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+            TextBox1.ForeColor = ColorDialog1.Color
+        End If
     End Sub
 
 

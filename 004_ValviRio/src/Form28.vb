@@ -13,11 +13,11 @@ Public Class Form28
         ' one row to another.
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         ' The text box changes only when the user confirms a file. Cancelling leaves any path
         ' already typed or chosen in place.
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             ' FileName holds the full path of the chosen file, and that path is what later goes
             ' into the settings.
             TextBox1.Text = OpenFileDialog1.FileName
@@ -34,9 +34,9 @@ Public Class Form28
 
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox12.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -44,9 +44,9 @@ Public Class Form28
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox2.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -54,9 +54,9 @@ Public Class Form28
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox3.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -64,9 +64,9 @@ Public Class Form28
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox4.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -74,9 +74,9 @@ Public Class Form28
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox5.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -84,9 +84,9 @@ Public Class Form28
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox6.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -94,9 +94,9 @@ Public Class Form28
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox7.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -104,9 +104,9 @@ Public Class Form28
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox8.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -114,9 +114,9 @@ Public Class Form28
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox9.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -124,9 +124,9 @@ Public Class Form28
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox10.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -134,9 +134,9 @@ Public Class Form28
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox11.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -144,9 +144,9 @@ Public Class Form28
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox13.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -154,9 +154,9 @@ Public Class Form28
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox14.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -164,9 +164,9 @@ Public Class Form28
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox15.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -174,9 +174,9 @@ Public Class Form28
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox16.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -184,9 +184,9 @@ Public Class Form28
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         Dim OpenFileDialog1 As OpenFileDialog
         OpenFileDialog1 = New OpenFileDialog
+        OpenFileDialog1.RestoreDirectory = True
+        OpenFileDialog1.Title = "Open Location of a Media File..."
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            OpenFileDialog1.RestoreDirectory = True
-            OpenFileDialog1.Title = "Open Location of a Media File..."
             TextBox17.Text = OpenFileDialog1.FileName
         End If
     End Sub
@@ -216,7 +216,7 @@ Public Class Form28
         My.Settings.media15 = TextBox15.Text
         My.Settings.media16 = TextBox16.Text
         My.Settings.media17 = TextBox17.Text
-        Form20.AxWindowsMediaPlayer1.URL = TextBox1.Text + TextBox2.Text + TextBox3.Text
+        Form20.AxWindowsMediaPlayer1.URL = TextBox1.Text
         ' Close comes after all the reads from the text boxes, so the values are taken before the
         ' form goes away.
         Me.Close()

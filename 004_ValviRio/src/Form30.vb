@@ -35,14 +35,16 @@ Public Class Form30
 
     End Sub
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        FontDialog1.ShowDialog()
-        RichTextBox1.Font = FontDialog1.Font
+        If FontDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            RichTextBox1.Font = FontDialog1.Font
+        End If
 
 
     End Sub
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
-        ColorDialog1.ShowDialog()
-        RichTextBox1.ForeColor = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            RichTextBox1.ForeColor = ColorDialog1.Color
+        End If
 
 
     End Sub

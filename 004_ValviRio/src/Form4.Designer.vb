@@ -499,7 +499,7 @@ Partial Class Form4
         'SaveFileDialog1
         '
         Me.SaveFileDialog1.CreatePrompt = True
-        Me.SaveFileDialog1.DefaultExt = "*.txt"
+        Me.SaveFileDialog1.DefaultExt = "txt"
         Me.SaveFileDialog1.Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
         '
         'OpenFileDialog1

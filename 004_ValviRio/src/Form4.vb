@@ -208,19 +208,19 @@ Public Class Form4
     End Sub
 
     Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        WebBrowser1.Navigate("http://www.google.ca/search?source=ig&hl=en&q=" & ToolStripTextBox2.Text & "&btnG=Google+Search&meta=")
+        WebBrowser1.Navigate("http://www.google.ca/search?source=ig&hl=en&q=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&btnG=Google+Search&meta=")
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        WebBrowser1.Navigate("http://search.yahoo.com/search?p=" & ToolStripTextBox2.Text & "&fr=yfp-t-471&toggle=1&cop=mss&ei=UTF-8&vc=&fp_ip=CA")
+        WebBrowser1.Navigate("http://search.yahoo.com/search?p=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&fr=yfp-t-471&toggle=1&cop=mss&ei=UTF-8&vc=&fp_ip=CA")
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        WebBrowser1.Navigate("http://www.altavista.com/web/results?itag=ody&q=" & ToolStripTextBox2.Text & "&kgs=1&kls=0")
+        WebBrowser1.Navigate("http://www.altavista.com/web/results?itag=ody&q=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&kgs=1&kls=0")
     End Sub
 
     Private Sub WindowsLiveSearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        WebBrowser1.Navigate("http://search.live.com/results.aspx?q=" & ToolStripTextBox2.Text & "&mkt=en-ca&FORM=LIVSOP&go.x=0&go.y=0&go=Search")
+        WebBrowser1.Navigate("http://search.live.com/results.aspx?q=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&mkt=en-ca&FORM=LIVSOP&go.x=0&go.y=0&go=Search")
     End Sub
 
     Private Sub PrintNowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -260,7 +260,7 @@ Public Class Form4
     End Sub
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        WebBrowser1.Navigate("http://www.google.ca/search?source=ig&hl=en&q=" & ToolStripTextBox2.Text & "&btnG=Google+Search&meta=")
+        WebBrowser1.Navigate("http://www.google.ca/search?source=ig&hl=en&q=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&btnG=Google+Search&meta=")
     End Sub
 
     Private Sub ToolStripMenuItem1_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
@@ -341,19 +341,19 @@ Public Class Form4
 
         ' The engine is picked by exact text: "Google", "Yahoo", "AltaVista" or "Windows Live".
         ' These must match the combo items. Any other text means Enter does nothing. The query is
-        ' added as typed; for example "cats" with Google gives
-        ' "...q=cats&btnG=Google+Search&meta=".
+        ' escaped, as on the hub; for example "a&b c" with Google gives
+        ' "...q=a%26b%20c&btnG=Google+Search&meta=".
         If e.KeyCode = Windows.Forms.Keys.Enter And ToolStripComboBox1.Text = "Google" Then
-            WebBrowser1.Navigate("http://www.google.ca/search?source=ig&hl=en&q=" & ToolStripTextBox2.Text & "&btnG=Google+Search&meta=")
+            WebBrowser1.Navigate("http://www.google.ca/search?source=ig&hl=en&q=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&btnG=Google+Search&meta=")
         End If
         If e.KeyCode = Windows.Forms.Keys.Enter And ToolStripComboBox1.Text = "Yahoo" Then
-            WebBrowser1.Navigate("http://search.yahoo.com/search?p=" & ToolStripTextBox2.Text & "&fr=yfp-t-471&toggle=1&cop=mss&ei=UTF-8&vc=&fp_ip=CA")
+            WebBrowser1.Navigate("http://search.yahoo.com/search?p=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&fr=yfp-t-471&toggle=1&cop=mss&ei=UTF-8&vc=&fp_ip=CA")
         End If
         If e.KeyCode = Windows.Forms.Keys.Enter And ToolStripComboBox1.Text = "AltaVista" Then
-            WebBrowser1.Navigate("http://www.altavista.com/web/results?itag=ody&q=" & ToolStripTextBox2.Text & "&kgs=1&kls=0")
+            WebBrowser1.Navigate("http://www.altavista.com/web/results?itag=ody&q=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&kgs=1&kls=0")
         End If
         If e.KeyCode = Windows.Forms.Keys.Enter And ToolStripComboBox1.Text = "Windows Live" Then
-            WebBrowser1.Navigate("http://search.live.com/results.aspx?q=" & ToolStripTextBox2.Text & "&mkt=en-ca&FORM=LIVSOP&go.x=0&go.y=0&go=Search")
+            WebBrowser1.Navigate("http://search.live.com/results.aspx?q=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&mkt=en-ca&FORM=LIVSOP&go.x=0&go.y=0&go=Search")
         End If
 
 
@@ -405,16 +405,16 @@ Public Class Form4
     ''' </summary>
     Private Sub ToolStripButton7_Click_4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
         If ToolStripComboBox1.Text = "Google" Then
-            WebBrowser1.Navigate("http://www.google.ca/search?source=ig&hl=en&q=" & ToolStripTextBox2.Text & "&btnG=Google+Search&meta=")
+            WebBrowser1.Navigate("http://www.google.ca/search?source=ig&hl=en&q=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&btnG=Google+Search&meta=")
         End If
         If ToolStripComboBox1.Text = "Yahoo" Then
-            WebBrowser1.Navigate("http://search.yahoo.com/search?p=" & ToolStripTextBox2.Text & "&fr=yfp-t-471&toggle=1&cop=mss&ei=UTF-8&vc=&fp_ip=CA")
+            WebBrowser1.Navigate("http://search.yahoo.com/search?p=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&fr=yfp-t-471&toggle=1&cop=mss&ei=UTF-8&vc=&fp_ip=CA")
         End If
         If ToolStripComboBox1.Text = "AltaVista" Then
-            WebBrowser1.Navigate("http://www.altavista.com/web/results?itag=ody&q=" & ToolStripTextBox2.Text & "&kgs=1&kls=0")
+            WebBrowser1.Navigate("http://www.altavista.com/web/results?itag=ody&q=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&kgs=1&kls=0")
         End If
         If ToolStripComboBox1.Text = "Windows Live" Then
-            WebBrowser1.Navigate("http://search.live.com/results.aspx?q=" & ToolStripTextBox2.Text & "&mkt=en-ca&FORM=LIVSOP&go.x=0&go.y=0&go=Search")
+            WebBrowser1.Navigate("http://search.live.com/results.aspx?q=" & Uri.EscapeDataString(ToolStripTextBox2.Text) & "&mkt=en-ca&FORM=LIVSOP&go.x=0&go.y=0&go=Search")
         End If
     End Sub
 
