@@ -43,6 +43,13 @@ Public Class FormTests
         Press(box, caption)
     End Sub
 
+    ''' <summary>
+    ''' The text of a message box; Mono's keeps it in msgbox_text.
+    ''' </summary>
+    Private Shared Function MessageText(ByVal box As Form) As String
+        Return CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+    End Function
+
     Private Shared Sub WaitFor(ByVal condition As Func(Of Boolean))
         Dim until = Now.AddSeconds(5)
         While Not condition() AndAlso Now < until
@@ -179,9 +186,8 @@ Public Class FormTests
             Settings.m12 = Settings.m11 : Settings.t12 = Settings.t11 : Settings.t2 = Settings.t1
             Settings.mes1 = "Dentist" : Settings.mes2 = "Dentist"
             Dim shown As String = Nothing
-            ' Mono's message box keeps its text in msgbox_text.
             WhenDialogOpens(Sub(box)
-                                shown = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                                shown = MessageText(box)
                                 Press(box, "OK")
                             End Sub)
             Forms.Form30.Show()
@@ -291,7 +297,7 @@ Public Class FormTests
         WhenDialogOpens(Sub(box)
                             WhenDialogOpens(Sub(overwrite)
                                                 WhenDialogOpens(Sub(failed)
-                                                                    shown = CStr(failed.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(failed))
+                                                                    shown = MessageText(failed)
                                                                     Press(failed, "OK")
                                                                 End Sub)
                                                 Press(overwrite, "OK")
