@@ -13,24 +13,24 @@ Public Partial Class Form11
     ''' failure the Catch leaves the current text untouched.
     ''' </summary>
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
-        Dim t As New System.Windows.Forms.OpenFileDialog
+        Dim dialog As New System.Windows.Forms.OpenFileDialog
         Dim sr As IO.StreamReader
         'Filtering
-        t.Filter = " Plain Text Files (*.txt)|*.txt" & _
+        dialog.Filter = " Plain Text Files (*.txt)|*.txt" & _
             "| Rich Text Files (*.rtf)|*.rtf" & _
             "| All files (*.*)|*.*"
         'Validation
-        t.CheckFileExists = True
+        dialog.CheckFileExists = True
 
-        t.Title = "Open File..."
-        t.ShowDialog(Me)
+        dialog.Title = "Open File..."
+        dialog.ShowDialog(Me)
 
         Try
             ' If the dialog was cancelled the file name is empty, so OpenFile throws and nothing
             ' after it runs. The stream is closed at once, and the text is read through a separate
             ' reader below.
-            t.OpenFile().Close()
-            sr = IO.File.OpenText(t.FileName)
+            dialog.OpenFile().Close()
+            sr = IO.File.OpenText(dialog.FileName)
             TextBox1.Text = sr.ReadToEnd()
             sr.Close()
 
@@ -39,27 +39,27 @@ Public Partial Class Form11
     End Sub
 
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
-        Dim t As New System.Windows.Forms.SaveFileDialog()
+        Dim dialog As New System.Windows.Forms.SaveFileDialog()
         Dim sw As IO.StreamWriter
         'Filtering
-        t.Filter = " Plain Text Files (*.txt)|*.txt" & _
+        dialog.Filter = " Plain Text Files (*.txt)|*.txt" & _
             "| Rich Text Files (*.rtf)|*.rtf" & _
             "| All files (*.*)|*.*"
 
         'Validation
-        t.CheckPathExists = True
-        t.Title = "Save File..."
-        t.ShowDialog(Me)
+        dialog.CheckPathExists = True
+        dialog.Title = "Save File..."
+        dialog.ShowDialog(Me)
 
         ' On Cancel the file name is empty, so CreateText throws and nothing is written. An
         ' existing file is overwritten with the editor's text; a failed write is shown.
         Try
-            sw = IO.File.CreateText(t.FileName)
+            sw = IO.File.CreateText(dialog.FileName)
             sw.Write(TextBox1.Text)
             sw.Flush()
             sw.Close()
         Catch exp As Exception
-            If t.FileName <> "" Then MsgBox(exp.Message, MsgBoxStyle.Exclamation, t.Title)
+            If dialog.FileName <> "" Then MsgBox(exp.Message, MsgBoxStyle.Exclamation, dialog.Title)
             ' A writer left open after a failed write tries it again when collected, which ends the
             ' program; closing it releases the file (and raises the same error once more).
             Try
@@ -102,9 +102,9 @@ Public Partial Class Form11
     End Sub
 
     Private Sub ToolStripSplitButton1_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim s As New System.Windows.Forms.PrintDialog
+        Dim dialog As New System.Windows.Forms.PrintDialog
         Dim sr As IO.StreamReader
-        s.ShowDialog(Me)
+        dialog.ShowDialog(Me)
 
         Try
             TextBox1.Text = sr.ReadToEnd()
