@@ -435,9 +435,9 @@ Public Class Form4
     ''' Load, so it fills its own link captions and opens Home.
     ''' </summary>
     Private Sub ToolStripButton12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton12.Click
-        Dim p4 As New Form4
+        Dim window As New Form4
 
-        p4.Show()
+        window.Show()
     End Sub
 
     Private Sub ToolStripButton15_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs)
