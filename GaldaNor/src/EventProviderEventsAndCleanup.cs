@@ -3,7 +3,7 @@ namespace GaldaNor
     using System.Runtime.InteropServices;
     using System.Threading;
 
-    // The other halves of the event providers in Interop.GaldaNor.cs: each _Event interface's events
+    // The other halves of the event providers in SinkHelpersAndEventProviders.cs: each _Event interface's events
     // are implemented here over the provider's add_/remove_ methods, and Finalize is the clean-up
     // that the provider's Dispose calls. It is a plain method of that name (hence CS0465), so the
     // garbage collector does not run it: a provider's connections end on Dispose or on the last remove.
