@@ -18,10 +18,10 @@ namespace GaldaNor
         /// If no delegate is set on this sink, the event is dropped. The array is passed by ref, so
         /// any reassignment made by the handler is seen by the COM caller.
         /// </summary>
-        public void OnPositionsChanged(ref Array a)
+        public void OnPositionsChanged(ref Array i_PositionArray)
         {
             if (m_OnPositionsChangedDelegate != null)
-                m_OnPositionsChangedDelegate(ref a);
+                m_OnPositionsChangedDelegate(ref i_PositionArray);
         }
 
         internal IGrooveChessCommandSink_SinkHelper()
@@ -165,22 +165,22 @@ namespace GaldaNor
         /// Each of the three event methods checks only its own delegate. A sink made for OnMove
         /// stays silent when the source raises OnStart or OnReset.
         /// </summary>
-        public void OnMove(ref Array a, GrooveTicTacToeWinType b, GrooveTicTacToePlayer c)
+        public void OnMove(ref Array i_pMoveArray, GrooveTicTacToeWinType i_WinType, GrooveTicTacToePlayer i_PlayerTurn)
         {
             if (m_OnMoveDelegate != null)
-                m_OnMoveDelegate(ref a, b, c);
+                m_OnMoveDelegate(ref i_pMoveArray, i_WinType, i_PlayerTurn);
         }
 
-        public void OnStartGame(string a, string b)
+        public void OnStartGame(string i_XPlayer, string i_OPlayer)
         {
             if (m_OnStartGameDelegate != null)
-                m_OnStartGameDelegate(a, b);
+                m_OnStartGameDelegate(i_XPlayer, i_OPlayer);
         }
 
-        public void OnReset(ref Array a)
+        public void OnReset(ref Array i_pMoveArray)
         {
             if (m_OnResetDelegate != null)
-                m_OnResetDelegate(ref a);
+                m_OnResetDelegate(ref i_pMoveArray);
         }
 
         internal IGrooveTicTacToeCommandSink_SinkHelper()
@@ -402,10 +402,10 @@ namespace GaldaNor
         public int m_dwCookie;
         public IGrooveTicTacToeViewSink_OnPlayersChangeEventHandler m_OnPlayersChangeDelegate;
 
-        public void OnPlayersChange(string a, string b)
+        public void OnPlayersChange(string i_XPlayer, string i_OPlayer)
         {
             if (m_OnPlayersChangeDelegate != null)
-                m_OnPlayersChangeDelegate(a, b);
+                m_OnPlayersChangeDelegate(i_XPlayer, i_OPlayer);
         }
 
         internal IGrooveTicTacToeViewSink_SinkHelper()
@@ -518,22 +518,22 @@ namespace GaldaNor
         /// The delta, row and column values reach the handler unchanged. The sink does no range
         /// checks of its own.
         /// </summary>
-        public void GenerateMoveCommand(GrooveDynamicsMgr.IGrooveDelta a, short b, short c)
+        public void GenerateMoveCommand(GrooveDynamicsMgr.IGrooveDelta i_pIDelta, short i_Row, short i_Col)
         {
             if (m_GenerateMoveCommandDelegate != null)
-                m_GenerateMoveCommandDelegate(a, b, c);
+                m_GenerateMoveCommandDelegate(i_pIDelta, i_Row, i_Col);
         }
 
-        public void GenerateStartGameCommand(GrooveDynamicsMgr.IGrooveDelta a, string b, string c)
+        public void GenerateStartGameCommand(GrooveDynamicsMgr.IGrooveDelta i_pIDelta, string i_XPlayer, string i_OPlayer)
         {
             if (m_GenerateStartGameCommandDelegate != null)
-                m_GenerateStartGameCommandDelegate(a, b, c);
+                m_GenerateStartGameCommandDelegate(i_pIDelta, i_XPlayer, i_OPlayer);
         }
 
-        public void GenerateResetCommand(GrooveDynamicsMgr.IGrooveDelta a)
+        public void GenerateResetCommand(GrooveDynamicsMgr.IGrooveDelta i_pIDelta)
         {
             if (m_GenerateResetCommandDelegate != null)
-                m_GenerateResetCommandDelegate(a);
+                m_GenerateResetCommandDelegate(i_pIDelta);
         }
 
         internal IGrooveTicTacToeEngine_SinkHelper()
