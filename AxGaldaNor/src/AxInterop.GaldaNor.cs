@@ -256,8 +256,7 @@ namespace AxGaldaNor
             {
 				throw new AxHost.InvalidActiveXStateException("OpenName", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			string s = ocx.OpenName();
-			return s;
+			return ocx.OpenName();
 		}
 		
 		public virtual void PreUnconnectFromComponents()
