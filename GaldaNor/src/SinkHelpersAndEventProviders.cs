@@ -42,13 +42,13 @@ namespace GaldaNor
             // This is the interface id of the outgoing sink interface whose connection point this
             // provider attaches to. It must match the id the COM object publishes, or
             // FindConnectionPoint will not return the point.
-            Guid g = new Guid(new byte[] {
+            Guid IID_IGrooveChessCommandSink = new Guid(new byte[] {
 		0x71, 0xe7, 0x9a, 0xef, 0x22, 0x83, 0xd2, 0x11,
 		0x89, 0x04, 0x00, 0x10, 0x5a, 0x27, 0x2d, 0xcf
 	});
                 // The container is the COM object passed to the constructor. The connection point
                 // found here is shared by every sink this provider creates.
-                m_ConnectionPointContainer.FindConnectionPoint(ref g, out pCP);
+                m_ConnectionPointContainer.FindConnectionPoint(ref IID_IGrooveChessCommandSink, out pCP);
             m_ConnectionPoint = pCP;
 
 
@@ -202,11 +202,11 @@ namespace GaldaNor
             System.Runtime.InteropServices.ComTypes.IConnectionPoint pCP = null;
             // This is the interface id of the tic-tac-toe command sink's connection point. It must
             // match the id the source publishes.
-            Guid g = new Guid(new byte[] {
+            Guid IID_IGrooveTicTacToeCommandSink = new Guid(new byte[] {
 		0x63, 0xe0, 0xb0, 0x2a, 0xc3, 0xaf, 0xd2, 0x11,
 		0xa5, 0xe5, 0x00, 0x10, 0x5a, 0x0d, 0x05, 0x8f
 	});
-                m_ConnectionPointContainer.FindConnectionPoint(ref g, out pCP);
+                m_ConnectionPointContainer.FindConnectionPoint(ref IID_IGrooveTicTacToeCommandSink, out pCP);
             m_ConnectionPoint = pCP;
 
 
@@ -425,11 +425,11 @@ namespace GaldaNor
             System.Runtime.InteropServices.ComTypes.IConnectionPoint pCP = null;
             // This is the interface id of the view sink's connection point, and it is separate
             // from the command sink's id.
-            Guid g = new Guid(new byte[] {
+            Guid IID_IGrooveTicTacToeViewSink = new Guid(new byte[] {
 		0xa1, 0xfb, 0xcc, 0xdb, 0xf1, 0xb2, 0xd3, 0x11,
 		0x81, 0x6b, 0x00, 0x50, 0xda, 0x5f, 0x08, 0x29
 	});
-                m_ConnectionPointContainer.FindConnectionPoint(ref g, out pCP);
+                m_ConnectionPointContainer.FindConnectionPoint(ref IID_IGrooveTicTacToeViewSink, out pCP);
             m_ConnectionPoint = pCP;
 
 
@@ -555,11 +555,11 @@ namespace GaldaNor
             System.Runtime.InteropServices.ComTypes.IConnectionPoint pCP = null;
             // This is the interface id of the engine's outgoing interface. It must match what the
             // engine's connection point container publishes.
-            Guid g = new Guid(new byte[] {
+            Guid IID_IGrooveTicTacToeEngine = new Guid(new byte[] {
 		0x61, 0xe0, 0xb0, 0x2a, 0xc3, 0xaf, 0xd2, 0x11,
 		0xa5, 0xe5, 0x00, 0x10, 0x5a, 0x0d, 0x05, 0x8f
 	});
-                m_ConnectionPointContainer.FindConnectionPoint(ref g, out pCP);
+                m_ConnectionPointContainer.FindConnectionPoint(ref IID_IGrooveTicTacToeEngine, out pCP);
             m_ConnectionPoint = pCP;
 
 
