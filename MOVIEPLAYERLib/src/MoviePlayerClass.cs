@@ -101,9 +101,9 @@ namespace MOVIEPLAYERLib {
         private void Init() {
             IConnectionPoint tempConnectionPoint = null;
             // Interface id of the player's event interface, passed to FindConnectionPoint.
-            Guid CLSID__DMoviePlayerEvents = new Guid(new byte[] { 
+            Guid IID__DMoviePlayerEvents = new Guid(new byte[] { 
                     0x04, 0x34, 0xAA, 0x18, 0xCB, 0x79, 0x33, 0x43, 0x82, 0xCE, 0xA9, 0x81, 0x5E, 0x81, 0x15, 0xDB});
-	        m_ConnectionPointContainer.FindConnectionPoint(ref CLSID__DMoviePlayerEvents, out tempConnectionPoint);
+	        m_ConnectionPointContainer.FindConnectionPoint(ref IID__DMoviePlayerEvents, out tempConnectionPoint);
             m_ConnectionPoint = tempConnectionPoint;
 	        m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
@@ -147,14 +147,14 @@ namespace MOVIEPLAYERLib {
                 int count = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
-                    _DMoviePlayerEvents_SinkHelper tempVar = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
+                    _DMoviePlayerEvents_SinkHelper helper = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
                     // Only the first matching sink is removed. Delegate Equals compares target and
                     // method, so a new delegate made from the same method and instance still
                     // matches.
-                    if (tempVar.m_OnCompletedDelegate != null && ((_DMoviePlayerEvents_OnCompletedEventHandler) (tempVar.m_OnCompletedDelegate)).Equals(value))
+                    if (helper.m_OnCompletedDelegate != null && helper.m_OnCompletedDelegate.Equals(value))
                     {
                         m_aEventSinkHelpers.RemoveAt(i);
-                        m_ConnectionPoint.Unadvise(tempVar.m_dwCookie);
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
 
                         // count was read before RemoveAt, so 1 here means the list has just become
                         // empty. The connection point is released, both fields go back to null,
@@ -203,11 +203,11 @@ namespace MOVIEPLAYERLib {
                 int count = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
-                    _DMoviePlayerEvents_SinkHelper tempVar = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
-                    if (tempVar.m_DblClickDelegate != null && ((_DMoviePlayerEvents_DblClickEventHandler) (tempVar.m_DblClickDelegate)).Equals(value))
+                    _DMoviePlayerEvents_SinkHelper helper = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
+                    if (helper.m_DblClickDelegate != null && helper.m_DblClickDelegate.Equals(value))
                     {
                         m_aEventSinkHelpers.RemoveAt(i);
-                        m_ConnectionPoint.Unadvise(tempVar.m_dwCookie);
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
 
                         if (count == 1)
                         {
@@ -248,11 +248,11 @@ namespace MOVIEPLAYERLib {
                 int count = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
-                    _DMoviePlayerEvents_SinkHelper tempVar = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
-                    if (tempVar.m_ClickDelegate != null && ((_DMoviePlayerEvents_ClickEventHandler) (tempVar.m_ClickDelegate)).Equals(value))
+                    _DMoviePlayerEvents_SinkHelper helper = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
+                    if (helper.m_ClickDelegate != null && helper.m_ClickDelegate.Equals(value))
                     {
                         m_aEventSinkHelpers.RemoveAt(i);
-                        m_ConnectionPoint.Unadvise(tempVar.m_dwCookie);
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
 
                         if (count == 1)
                         {
@@ -293,11 +293,11 @@ namespace MOVIEPLAYERLib {
                 int count = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
-                    _DMoviePlayerEvents_SinkHelper tempVar = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
-                    if (tempVar.m_MouseMoveDelegate != null && ((_DMoviePlayerEvents_MouseMoveEventHandler) (tempVar.m_MouseMoveDelegate)).Equals(value))
+                    _DMoviePlayerEvents_SinkHelper helper = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
+                    if (helper.m_MouseMoveDelegate != null && helper.m_MouseMoveDelegate.Equals(value))
                     {
                         m_aEventSinkHelpers.RemoveAt(i);
-                        m_ConnectionPoint.Unadvise(tempVar.m_dwCookie);
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
 
                         if (count == 1)
                         {
@@ -338,11 +338,11 @@ namespace MOVIEPLAYERLib {
                 int count = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
-                    _DMoviePlayerEvents_SinkHelper tempVar = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
-                    if (tempVar.m_MouseDownDelegate != null && ((_DMoviePlayerEvents_MouseDownEventHandler) (tempVar.m_MouseDownDelegate)).Equals(value))
+                    _DMoviePlayerEvents_SinkHelper helper = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
+                    if (helper.m_MouseDownDelegate != null && helper.m_MouseDownDelegate.Equals(value))
                     {
                         m_aEventSinkHelpers.RemoveAt(i);
-                        m_ConnectionPoint.Unadvise(tempVar.m_dwCookie);
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
 
                         if (count == 1)
                         {
@@ -383,11 +383,11 @@ namespace MOVIEPLAYERLib {
                 int count = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
-                    _DMoviePlayerEvents_SinkHelper tempVar = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
-                    if (tempVar.m_MouseUpDelegate != null && ((_DMoviePlayerEvents_MouseUpEventHandler) (tempVar.m_MouseUpDelegate)).Equals(value))
+                    _DMoviePlayerEvents_SinkHelper helper = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
+                    if (helper.m_MouseUpDelegate != null && helper.m_MouseUpDelegate.Equals(value))
                     {
                         m_aEventSinkHelpers.RemoveAt(i);
-                        m_ConnectionPoint.Unadvise(tempVar.m_dwCookie);
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
 
                         if (count == 1)
                         {
@@ -428,11 +428,11 @@ namespace MOVIEPLAYERLib {
                 int count = m_aEventSinkHelpers.Count;
                 for (int i = 0; i < count; i++)
                 {
-                    _DMoviePlayerEvents_SinkHelper tempVar = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
-                    if (tempVar.m_OnPlayingDelegate != null && ((_DMoviePlayerEvents_OnPlayingEventHandler) (tempVar.m_OnPlayingDelegate)).Equals(value))
+                    _DMoviePlayerEvents_SinkHelper helper = (_DMoviePlayerEvents_SinkHelper) (m_aEventSinkHelpers[i]);
+                    if (helper.m_OnPlayingDelegate != null && helper.m_OnPlayingDelegate.Equals(value))
                     {
                         m_aEventSinkHelpers.RemoveAt(i);
-                        m_ConnectionPoint.Unadvise(tempVar.m_dwCookie);
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
 
                         if (count == 1)
                         {
