@@ -268,7 +268,7 @@ namespace MyHoverButton
 		private void Init()
 		{
 			IConnectionPoint connectionPoint = null;
-			Guid gUID = new Guid(new byte[]
+			Guid iid = new Guid(new byte[]
 			{
 				1,
 				8,
@@ -290,14 +290,14 @@ namespace MyHoverButton
 			// The byte array is the event interface IID passed to FindConnectionPoint. The
 			// connection point that comes back is what every Advise and Unadvise call in this
 			// class uses.
-			this.m_ConnectionPointContainer.FindConnectionPoint(ref gUID, out connectionPoint);
-			this.m_ConnectionPoint = (IConnectionPoint)connectionPoint;
+			this.m_ConnectionPointContainer.FindConnectionPoint(ref iid, out connectionPoint);
+			this.m_ConnectionPoint = connectionPoint;
 			// A new empty list replaces any earlier one. This is only reached when
 			// m_ConnectionPoint is null, which happens only before the first add or after the list
 			// was nulled.
 			this.m_aEventSinkHelpers = new ArrayList();
 		}
-		public void add_Click(__Button_ClickEventHandler obj0)
+		public void add_Click(__Button_ClickEventHandler value)
 		{
 			// Every add and remove locks on this provider instance. This stops Init, Advise and
 			// list changes from interleaving across threads. The lock is released in the finally
@@ -312,22 +312,22 @@ namespace MyHoverButton
 				// Each added handler gets its own sink and its own Advise cookie, even for the
 				// same event kind. Two Click handlers therefore mean two sinks, and the control
 				// calls each of them once per click.
-				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				__Button_SinkHelper helper = new __Button_SinkHelper();
 				int dwCookie;
 				// The cookie is stored on the sink and the sink is kept in the list. remove_* must
 				// find it there to pass the cookie to Unadvise. A sink that is advised but missing
 				// from the list could never be unadvised.
-				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
-				_Button_SinkHelper.m_dwCookie = dwCookie;
-				_Button_SinkHelper.m_ClickDelegate = obj0;
-				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+				this.m_ConnectionPoint.Advise(helper, out dwCookie);
+				helper.m_dwCookie = dwCookie;
+				helper.m_ClickDelegate = value;
+				this.m_aEventSinkHelpers.Add(helper);
 			}
 			finally
 			{
 				Monitor.Exit(this);
 			}
 		}
-		public void remove_Click(__Button_ClickEventHandler obj0)
+		public void remove_Click(__Button_ClickEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -337,22 +337,22 @@ namespace MyHoverButton
 				if (this.m_aEventSinkHelpers != null)
 				{
 					int count = this.m_aEventSinkHelpers.Count;
-					int num = 0;
+					int i = 0;
 					if (0 < count)
 					{
 						while (true)
 						{
-							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
+							__Button_SinkHelper helper = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
 							// Only the first sink whose Click delegate equals the handler is
 							// unadvised, so a handler added twice must be removed twice. Delegate
 							// equality compares target and method, so a new delegate built from
 							// the same method on the same object also matches.
-							if (_Button_SinkHelper.m_ClickDelegate != null && _Button_SinkHelper.m_ClickDelegate.Equals(obj0))
+							if (helper.m_ClickDelegate != null && helper.m_ClickDelegate.Equals(value))
 							{
 								break;
 							}
-							num++;
-							if (num >= count)
+							i++;
+							if (i >= count)
 							{
 								// If no sink matches, the method returns without touching the
 								// connection point. Removing a handler that was never added does
@@ -360,8 +360,8 @@ namespace MyHoverButton
 								return;
 							}
 						}
-						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-						this.m_aEventSinkHelpers.RemoveAt(num);
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+						this.m_aEventSinkHelpers.RemoveAt(i);
 						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
 						// count was read before RemoveAt, so count <= 1 means the list is now
 						// empty. The connection point is then released and both fields are nulled,
@@ -381,7 +381,7 @@ namespace MyHoverButton
 				Monitor.Exit(this);
 			}
 		}
-		public void add_KeyDown(__Button_KeyDownEventHandler obj0)
+		public void add_KeyDown(__Button_KeyDownEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -390,19 +390,19 @@ namespace MyHoverButton
 				{
 					this.Init();
 				}
-				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				__Button_SinkHelper helper = new __Button_SinkHelper();
 				int dwCookie;
-				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
-				_Button_SinkHelper.m_dwCookie = dwCookie;
-				_Button_SinkHelper.m_KeyDownDelegate = obj0;
-				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+				this.m_ConnectionPoint.Advise(helper, out dwCookie);
+				helper.m_dwCookie = dwCookie;
+				helper.m_KeyDownDelegate = value;
+				this.m_aEventSinkHelpers.Add(helper);
 			}
 			finally
 			{
 				Monitor.Exit(this);
 			}
 		}
-		public void remove_KeyDown(__Button_KeyDownEventHandler obj0)
+		public void remove_KeyDown(__Button_KeyDownEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -410,24 +410,24 @@ namespace MyHoverButton
 				if (this.m_aEventSinkHelpers != null)
 				{
 					int count = this.m_aEventSinkHelpers.Count;
-					int num = 0;
+					int i = 0;
 					if (0 < count)
 					{
 						while (true)
 						{
-							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-							if (_Button_SinkHelper.m_KeyDownDelegate != null && _Button_SinkHelper.m_KeyDownDelegate.Equals(obj0))
+							__Button_SinkHelper helper = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+							if (helper.m_KeyDownDelegate != null && helper.m_KeyDownDelegate.Equals(value))
 							{
 								break;
 							}
-							num++;
-							if (num >= count)
+							i++;
+							if (i >= count)
 							{
 								return;
 							}
 						}
-						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-						this.m_aEventSinkHelpers.RemoveAt(num);
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+						this.m_aEventSinkHelpers.RemoveAt(i);
 						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
 						if (count <= 1 && this.m_ConnectionPoint != null)
 						{
@@ -443,7 +443,7 @@ namespace MyHoverButton
 				Monitor.Exit(this);
 			}
 		}
-		public void add_KeyPress(__Button_KeyPressEventHandler obj0)
+		public void add_KeyPress(__Button_KeyPressEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -452,19 +452,19 @@ namespace MyHoverButton
 				{
 					this.Init();
 				}
-				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				__Button_SinkHelper helper = new __Button_SinkHelper();
 				int dwCookie;
-				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
-				_Button_SinkHelper.m_dwCookie = dwCookie;
-				_Button_SinkHelper.m_KeyPressDelegate = obj0;
-				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+				this.m_ConnectionPoint.Advise(helper, out dwCookie);
+				helper.m_dwCookie = dwCookie;
+				helper.m_KeyPressDelegate = value;
+				this.m_aEventSinkHelpers.Add(helper);
 			}
 			finally
 			{
 				Monitor.Exit(this);
 			}
 		}
-		public void remove_KeyPress(__Button_KeyPressEventHandler obj0)
+		public void remove_KeyPress(__Button_KeyPressEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -472,24 +472,24 @@ namespace MyHoverButton
 				if (this.m_aEventSinkHelpers != null)
 				{
 					int count = this.m_aEventSinkHelpers.Count;
-					int num = 0;
+					int i = 0;
 					if (0 < count)
 					{
 						while (true)
 						{
-							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-							if (_Button_SinkHelper.m_KeyPressDelegate != null && _Button_SinkHelper.m_KeyPressDelegate.Equals(obj0))
+							__Button_SinkHelper helper = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+							if (helper.m_KeyPressDelegate != null && helper.m_KeyPressDelegate.Equals(value))
 							{
 								break;
 							}
-							num++;
-							if (num >= count)
+							i++;
+							if (i >= count)
 							{
 								return;
 							}
 						}
-						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-						this.m_aEventSinkHelpers.RemoveAt(num);
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+						this.m_aEventSinkHelpers.RemoveAt(i);
 						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
 						if (count <= 1 && this.m_ConnectionPoint != null)
 						{
@@ -505,7 +505,7 @@ namespace MyHoverButton
 				Monitor.Exit(this);
 			}
 		}
-		public void add_KeyUp(__Button_KeyUpEventHandler obj0)
+		public void add_KeyUp(__Button_KeyUpEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -514,19 +514,19 @@ namespace MyHoverButton
 				{
 					this.Init();
 				}
-				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				__Button_SinkHelper helper = new __Button_SinkHelper();
 				int dwCookie;
-				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
-				_Button_SinkHelper.m_dwCookie = dwCookie;
-				_Button_SinkHelper.m_KeyUpDelegate = obj0;
-				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+				this.m_ConnectionPoint.Advise(helper, out dwCookie);
+				helper.m_dwCookie = dwCookie;
+				helper.m_KeyUpDelegate = value;
+				this.m_aEventSinkHelpers.Add(helper);
 			}
 			finally
 			{
 				Monitor.Exit(this);
 			}
 		}
-		public void remove_KeyUp(__Button_KeyUpEventHandler obj0)
+		public void remove_KeyUp(__Button_KeyUpEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -534,24 +534,24 @@ namespace MyHoverButton
 				if (this.m_aEventSinkHelpers != null)
 				{
 					int count = this.m_aEventSinkHelpers.Count;
-					int num = 0;
+					int i = 0;
 					if (0 < count)
 					{
 						while (true)
 						{
-							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-							if (_Button_SinkHelper.m_KeyUpDelegate != null && _Button_SinkHelper.m_KeyUpDelegate.Equals(obj0))
+							__Button_SinkHelper helper = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+							if (helper.m_KeyUpDelegate != null && helper.m_KeyUpDelegate.Equals(value))
 							{
 								break;
 							}
-							num++;
-							if (num >= count)
+							i++;
+							if (i >= count)
 							{
 								return;
 							}
 						}
-						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-						this.m_aEventSinkHelpers.RemoveAt(num);
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+						this.m_aEventSinkHelpers.RemoveAt(i);
 						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
 						if (count <= 1 && this.m_ConnectionPoint != null)
 						{
@@ -567,7 +567,7 @@ namespace MyHoverButton
 				Monitor.Exit(this);
 			}
 		}
-		public void add_MouseDown(__Button_MouseDownEventHandler obj0)
+		public void add_MouseDown(__Button_MouseDownEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -576,19 +576,19 @@ namespace MyHoverButton
 				{
 					this.Init();
 				}
-				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				__Button_SinkHelper helper = new __Button_SinkHelper();
 				int dwCookie;
-				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
-				_Button_SinkHelper.m_dwCookie = dwCookie;
-				_Button_SinkHelper.m_MouseDownDelegate = obj0;
-				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+				this.m_ConnectionPoint.Advise(helper, out dwCookie);
+				helper.m_dwCookie = dwCookie;
+				helper.m_MouseDownDelegate = value;
+				this.m_aEventSinkHelpers.Add(helper);
 			}
 			finally
 			{
 				Monitor.Exit(this);
 			}
 		}
-		public void remove_MouseDown(__Button_MouseDownEventHandler obj0)
+		public void remove_MouseDown(__Button_MouseDownEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -596,24 +596,24 @@ namespace MyHoverButton
 				if (this.m_aEventSinkHelpers != null)
 				{
 					int count = this.m_aEventSinkHelpers.Count;
-					int num = 0;
+					int i = 0;
 					if (0 < count)
 					{
 						while (true)
 						{
-							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-							if (_Button_SinkHelper.m_MouseDownDelegate != null && _Button_SinkHelper.m_MouseDownDelegate.Equals(obj0))
+							__Button_SinkHelper helper = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+							if (helper.m_MouseDownDelegate != null && helper.m_MouseDownDelegate.Equals(value))
 							{
 								break;
 							}
-							num++;
-							if (num >= count)
+							i++;
+							if (i >= count)
 							{
 								return;
 							}
 						}
-						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-						this.m_aEventSinkHelpers.RemoveAt(num);
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+						this.m_aEventSinkHelpers.RemoveAt(i);
 						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
 						if (count <= 1 && this.m_ConnectionPoint != null)
 						{
@@ -629,7 +629,7 @@ namespace MyHoverButton
 				Monitor.Exit(this);
 			}
 		}
-		public void add_MouseMove(__Button_MouseMoveEventHandler obj0)
+		public void add_MouseMove(__Button_MouseMoveEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -638,19 +638,19 @@ namespace MyHoverButton
 				{
 					this.Init();
 				}
-				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				__Button_SinkHelper helper = new __Button_SinkHelper();
 				int dwCookie;
-				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
-				_Button_SinkHelper.m_dwCookie = dwCookie;
-				_Button_SinkHelper.m_MouseMoveDelegate = obj0;
-				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+				this.m_ConnectionPoint.Advise(helper, out dwCookie);
+				helper.m_dwCookie = dwCookie;
+				helper.m_MouseMoveDelegate = value;
+				this.m_aEventSinkHelpers.Add(helper);
 			}
 			finally
 			{
 				Monitor.Exit(this);
 			}
 		}
-		public void remove_MouseMove(__Button_MouseMoveEventHandler obj0)
+		public void remove_MouseMove(__Button_MouseMoveEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -658,24 +658,24 @@ namespace MyHoverButton
 				if (this.m_aEventSinkHelpers != null)
 				{
 					int count = this.m_aEventSinkHelpers.Count;
-					int num = 0;
+					int i = 0;
 					if (0 < count)
 					{
 						while (true)
 						{
-							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-							if (_Button_SinkHelper.m_MouseMoveDelegate != null && _Button_SinkHelper.m_MouseMoveDelegate.Equals(obj0))
+							__Button_SinkHelper helper = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+							if (helper.m_MouseMoveDelegate != null && helper.m_MouseMoveDelegate.Equals(value))
 							{
 								break;
 							}
-							num++;
-							if (num >= count)
+							i++;
+							if (i >= count)
 							{
 								return;
 							}
 						}
-						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-						this.m_aEventSinkHelpers.RemoveAt(num);
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+						this.m_aEventSinkHelpers.RemoveAt(i);
 						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
 						if (count <= 1 && this.m_ConnectionPoint != null)
 						{
@@ -691,7 +691,7 @@ namespace MyHoverButton
 				Monitor.Exit(this);
 			}
 		}
-		public void add_MouseUp(__Button_MouseUpEventHandler obj0)
+		public void add_MouseUp(__Button_MouseUpEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -700,19 +700,19 @@ namespace MyHoverButton
 				{
 					this.Init();
 				}
-				__Button_SinkHelper _Button_SinkHelper = new __Button_SinkHelper();
+				__Button_SinkHelper helper = new __Button_SinkHelper();
 				int dwCookie;
-				this.m_ConnectionPoint.Advise(_Button_SinkHelper, out dwCookie);
-				_Button_SinkHelper.m_dwCookie = dwCookie;
-				_Button_SinkHelper.m_MouseUpDelegate = obj0;
-				this.m_aEventSinkHelpers.Add(_Button_SinkHelper);
+				this.m_ConnectionPoint.Advise(helper, out dwCookie);
+				helper.m_dwCookie = dwCookie;
+				helper.m_MouseUpDelegate = value;
+				this.m_aEventSinkHelpers.Add(helper);
 			}
 			finally
 			{
 				Monitor.Exit(this);
 			}
 		}
-		public void remove_MouseUp(__Button_MouseUpEventHandler obj0)
+		public void remove_MouseUp(__Button_MouseUpEventHandler value)
 		{
 			Monitor.Enter(this);
 			try
@@ -720,24 +720,24 @@ namespace MyHoverButton
 				if (this.m_aEventSinkHelpers != null)
 				{
 					int count = this.m_aEventSinkHelpers.Count;
-					int num = 0;
+					int i = 0;
 					if (0 < count)
 					{
 						while (true)
 						{
-							__Button_SinkHelper _Button_SinkHelper = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-							if (_Button_SinkHelper.m_MouseUpDelegate != null && _Button_SinkHelper.m_MouseUpDelegate.Equals(obj0))
+							__Button_SinkHelper helper = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+							if (helper.m_MouseUpDelegate != null && helper.m_MouseUpDelegate.Equals(value))
 							{
 								break;
 							}
-							num++;
-							if (num >= count)
+							i++;
+							if (i >= count)
 							{
 								return;
 							}
 						}
-						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[num];
-						this.m_aEventSinkHelpers.RemoveAt(num);
+						__Button_SinkHelper found = (__Button_SinkHelper)this.m_aEventSinkHelpers[i];
+						this.m_aEventSinkHelpers.RemoveAt(i);
 						this.m_ConnectionPoint.Unadvise(found.m_dwCookie);
 						if (count <= 1 && this.m_ConnectionPoint != null)
 						{
