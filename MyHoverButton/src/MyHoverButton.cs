@@ -7,7 +7,7 @@ using System.Threading;
 
 namespace MyHoverButton
 {
-	[ClassInterface((short)0), ComSourceInterfaces("MyHoverButton.__Button\0\0"), Guid("BB580800-DBD2-11D3-87C1-4C980CC10374"), TypeLibType((short)32), ComImport]
+	[ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("MyHoverButton.__Button\0\0"), Guid("BB580800-DBD2-11D3-87C1-4C980CC10374"), TypeLibType(TypeLibTypeFlags.FControl), ComImport]
 	public class ButtonClass : _Button, Button, __Button_Event
 	{
 		/// <summary>
@@ -71,7 +71,7 @@ namespace MyHoverButton
 	/// One .NET event per __Button method; __Button_EventProvider serves them through the
 	/// control's __Button connection point.
 	/// </summary>
-	[ComEventInterface(typeof(__Button), typeof(__Button_EventProvider)), TypeLibType((short)16), ComVisible(false)]
+	[ComEventInterface(typeof(__Button), typeof(__Button_EventProvider)), TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
 	public interface __Button_Event
 	{
 		event __Button_ClickEventHandler Click;
@@ -82,7 +82,7 @@ namespace MyHoverButton
 		event __Button_MouseMoveEventHandler MouseMove;
 		event __Button_MouseUpEventHandler MouseUp;
 	}
-	[ComImport, Guid("BB580801-DBD2-11D3-87C1-4C980CC10374"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType((short)4240)]
+	[ComImport, Guid("BB580801-DBD2-11D3-87C1-4C980CC10374"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
 	public interface __Button
 	{
 		/// <summary>
@@ -212,7 +212,7 @@ namespace MyHoverButton
 	public delegate void __Button_MouseMoveEventHandler([In, Out] ref short Button, [In, Out] ref short Shift, [In, Out] ref float X, [In, Out] ref float Y);
 	[ComVisible(false)]
 	public delegate void __Button_MouseUpEventHandler([In, Out] ref short Button, [In, Out] ref short Shift, [In, Out] ref float X, [In, Out] ref float Y);
-	[ComImport, Guid("BB5807FF-DBD2-11D3-87C1-4C980CC10374"), TypeLibType((short)4304)]
+	[ComImport, Guid("BB5807FF-DBD2-11D3-87C1-4C980CC10374"), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
 	public interface _Button
 	{
 		/// <summary>
