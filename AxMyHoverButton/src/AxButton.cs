@@ -18,26 +18,26 @@ namespace AxMyHoverButton
     public class AxButton : AxHost
     {
         /// <summary>
-        /// Single-letter fields hold the subscriber lists for the public events, one per event;
+        /// The *Handlers fields hold the subscriber lists for the public events, one per event;
         /// null means no subscriber.
         /// </summary>
-        private EventHandler a;
+        private EventHandler clickHandlers;
         /// <summary>
         /// Set only by AttachInterfaces; stays null until the control is created, or if the cast
         /// fails, and every member below throws while it is null.
         /// </summary>
         private _Button ocx;
-        private __Button_KeyDownEventHandler b;
-        private __Button_KeyPressEventHandler c;
-        private __Button_KeyUpEventHandler d;
+        private __Button_KeyDownEventHandler keyDownHandlers;
+        private __Button_KeyPressEventHandler keyPressHandlers;
+        private __Button_KeyUpEventHandler keyUpHandlers;
         /// <summary>
         /// Kept so DetachSink can disconnect the same connection point that CreateSink opened.
         /// </summary>
         private ConnectionPointCookie cookie;
         private AxButtonEventMulticaster eventMulticaster;
-        private __Button_MouseDownEventHandler f;
-        private __Button_MouseMoveEventHandler g;
-        private __Button_MouseUpEventHandler h;
+        private __Button_MouseDownEventHandler mouseDownHandlers;
+        private __Button_MouseMoveEventHandler mouseMoveHandlers;
+        private __Button_MouseUpEventHandler mouseUpHandlers;
 
         public AxButton() : base("bb580800-dbd2-11d3-87c1-4c980cc10374")
         {
@@ -103,9 +103,9 @@ namespace AxMyHoverButton
         /// </summary>
         internal void RaiseOnClickEvent(object sender, EventArgs e)
         {
-            if (this.a != null)
+            if (this.clickHandlers != null)
             {
-                this.a(sender, e);
+                this.clickHandlers(sender, e);
             }
         }
 
@@ -115,49 +115,49 @@ namespace AxMyHoverButton
         /// </summary>
         internal void RaiseOnKeyDownEvent(object sender, __Button_KeyDownEvent e)
         {
-            if (this.b != null)
+            if (this.keyDownHandlers != null)
             {
-                this.b(sender, e);
+                this.keyDownHandlers(sender, e);
             }
         }
 
         internal void RaiseOnKeyPressEvent(object sender, __Button_KeyPressEvent e)
         {
-            if (this.c != null)
+            if (this.keyPressHandlers != null)
             {
-                this.c(sender, e);
+                this.keyPressHandlers(sender, e);
             }
         }
 
         internal void RaiseOnKeyUpEvent(object sender, __Button_KeyUpEvent e)
         {
-            if (this.d != null)
+            if (this.keyUpHandlers != null)
             {
-                this.d(sender, e);
+                this.keyUpHandlers(sender, e);
             }
         }
 
         internal void RaiseOnMouseDownEvent(object sender, __Button_MouseDownEvent e)
         {
-            if (this.f != null)
+            if (this.mouseDownHandlers != null)
             {
-                this.f(sender, e);
+                this.mouseDownHandlers(sender, e);
             }
         }
 
         internal void RaiseOnMouseMoveEvent(object sender, __Button_MouseMoveEvent e)
         {
-            if (this.g != null)
+            if (this.mouseMoveHandlers != null)
             {
-                this.g(sender, e);
+                this.mouseMoveHandlers(sender, e);
             }
         }
 
         internal void RaiseOnMouseUpEvent(object sender, __Button_MouseUpEvent e)
         {
-            if (this.h != null)
+            if (this.mouseUpHandlers != null)
             {
-                this.h(sender, e);
+                this.mouseUpHandlers(sender, e);
             }
         }
 
@@ -286,12 +286,12 @@ namespace AxMyHoverButton
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.a = (EventHandler) Delegate.Combine(this.a, value);
+                this.clickHandlers = (EventHandler) Delegate.Combine(this.clickHandlers, value);
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.a = (EventHandler) Delegate.Remove(this.a, value);
+                this.clickHandlers = (EventHandler) Delegate.Remove(this.clickHandlers, value);
             }
         }
 
@@ -350,8 +350,7 @@ namespace AxMyHoverButton
                 {
                     throw new InvalidActiveXStateException("CtlFont", ActiveXInvokeKind.PropertyGet);
                 }
-                // The font conversion returns object, so the result is cast back to Font.
-                return (Font) GetFontFromIFont(this.ocx.Font);
+                return GetFontFromIFont(this.ocx.Font);
             }
             set
             {
@@ -494,12 +493,12 @@ namespace AxMyHoverButton
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.b = (__Button_KeyDownEventHandler) Delegate.Combine(this.b, value);
+                this.keyDownHandlers = (__Button_KeyDownEventHandler) Delegate.Combine(this.keyDownHandlers, value);
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.b = (__Button_KeyDownEventHandler) Delegate.Remove(this.b, value);
+                this.keyDownHandlers = (__Button_KeyDownEventHandler) Delegate.Remove(this.keyDownHandlers, value);
             }
         }
 
@@ -508,12 +507,12 @@ namespace AxMyHoverButton
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.c = (__Button_KeyPressEventHandler) Delegate.Combine(this.c, value);
+                this.keyPressHandlers = (__Button_KeyPressEventHandler) Delegate.Combine(this.keyPressHandlers, value);
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.c = (__Button_KeyPressEventHandler) Delegate.Remove(this.c, value);
+                this.keyPressHandlers = (__Button_KeyPressEventHandler) Delegate.Remove(this.keyPressHandlers, value);
             }
         }
 
@@ -522,12 +521,12 @@ namespace AxMyHoverButton
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.d = (__Button_KeyUpEventHandler) Delegate.Combine(this.d, value);
+                this.keyUpHandlers = (__Button_KeyUpEventHandler) Delegate.Combine(this.keyUpHandlers, value);
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.d = (__Button_KeyUpEventHandler) Delegate.Remove(this.d, value);
+                this.keyUpHandlers = (__Button_KeyUpEventHandler) Delegate.Remove(this.keyUpHandlers, value);
             }
         }
 
@@ -536,12 +535,12 @@ namespace AxMyHoverButton
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.f = (__Button_MouseDownEventHandler) Delegate.Combine(this.f, value);
+                this.mouseDownHandlers = (__Button_MouseDownEventHandler) Delegate.Combine(this.mouseDownHandlers, value);
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.f = (__Button_MouseDownEventHandler) Delegate.Remove(this.f, value);
+                this.mouseDownHandlers = (__Button_MouseDownEventHandler) Delegate.Remove(this.mouseDownHandlers, value);
             }
         }
 
@@ -550,12 +549,12 @@ namespace AxMyHoverButton
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.g = (__Button_MouseMoveEventHandler) Delegate.Combine(this.g, value);
+                this.mouseMoveHandlers = (__Button_MouseMoveEventHandler) Delegate.Combine(this.mouseMoveHandlers, value);
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.g = (__Button_MouseMoveEventHandler) Delegate.Remove(this.g, value);
+                this.mouseMoveHandlers = (__Button_MouseMoveEventHandler) Delegate.Remove(this.mouseMoveHandlers, value);
             }
         }
 
@@ -564,12 +563,12 @@ namespace AxMyHoverButton
             [MethodImpl(MethodImplOptions.Synchronized)]
             add
             {
-                this.h = (__Button_MouseUpEventHandler) Delegate.Combine(this.h, value);
+                this.mouseUpHandlers = (__Button_MouseUpEventHandler) Delegate.Combine(this.mouseUpHandlers, value);
             }
             [MethodImpl(MethodImplOptions.Synchronized)]
             remove
             {
-                this.h = (__Button_MouseUpEventHandler) Delegate.Remove(this.h, value);
+                this.mouseUpHandlers = (__Button_MouseUpEventHandler) Delegate.Remove(this.mouseUpHandlers, value);
             }
         }
 
