@@ -249,7 +249,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
 
 				// Converts the control's IPicture to a managed Image. The setter performs the
 				// reverse conversion and casts the result to StdPicture.
-				return (System.Drawing.Image)GetPictureFromIPicture(ocx.MouseIcon);
+				return GetPictureFromIPicture(ocx.MouseIcon);
 			}
 			set
 			{
@@ -504,9 +504,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
 			{
 				throw new AxHost.InvalidActiveXStateException("GetItem", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			string returnValue = default(string);
-			returnValue = ocx.GetItem(index);
-			return returnValue;
+			return ocx.GetItem(index);
 		}
 
 		public virtual void SetItem(int index, string item)
@@ -524,9 +522,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
 			{
 				throw new AxHost.InvalidActiveXStateException("GetSelected", AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			bool returnValue = default(Boolean);
-			returnValue = ocx.GetSelected(index);
-			return returnValue;
+			return ocx.GetSelected(index);
 		}
 
 		public virtual void SetSelected(int index, bool selected)
@@ -566,11 +562,11 @@ namespace AxMicrosoft.Office.Interop.Outlook
 			// Passes Missing.Value for the optional index, so COM receives the argument as not
 			// supplied rather than as an explicit value. Calling through reflection lets that
 			// placeholder reach the interop method unchanged.
-			object[] temp0 =
+			object[] args =
 				new object[] { itemText, System.Reflection.Missing.Value };
-			Type type0 = typeof(Microsoft.Office.Interop.Outlook._OlkListBox);
-			MethodInfo invokee0 = type0.GetMethod("AddItem");
-			invokee0.Invoke(ocx, temp0);
+			Type listBoxType = typeof(Microsoft.Office.Interop.Outlook._OlkListBox);
+			MethodInfo addItem = listBoxType.GetMethod("AddItem");
+			addItem.Invoke(ocx, args);
 		}
 
 		/// <summary>
