@@ -193,7 +193,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
 					throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertyGet);
 				// The COM picture is converted to a managed Image; setting it converts back to an
 				// OLE picture.
-				return (Image) GetPictureFromIPicture(ocx.MouseIcon);
+				return GetPictureFromIPicture(ocx.MouseIcon);
 			}
 			set 
 			{ 

@@ -57,7 +57,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MouseIcon", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -65,7 +65,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MouseIcon", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -78,7 +78,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MousePointer", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -86,7 +86,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MousePointer", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }

@@ -28,7 +28,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MouseIcon", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -38,7 +38,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MouseIcon", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }
@@ -56,7 +56,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
         {
             get
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MousePointer", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertyGet);
                 }
@@ -64,7 +64,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
             }
             set
             {
-                if ((object)this.ocx == null)
+                if (this.ocx == null)
                 {
                     throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("MousePointer", System.Windows.Forms.AxHost.ActiveXInvokeKind.PropertySet);
                 }

@@ -55,7 +55,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 if ((ocx == null)){
                     throw new AxHost.InvalidActiveXStateException("Accelerator", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.Accelerator = (System.String)value;
+                ocx.Accelerator = value;
             }
         }
 
@@ -78,7 +78,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 if ((ocx == null)){
                     throw new AxHost.InvalidActiveXStateException("CtlAutoSize", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.AutoSize = (System.Boolean)value;
+                ocx.AutoSize = value;
             }
         }
 
@@ -176,7 +176,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 if ((ocx == null)){
                     throw new AxHost.InvalidActiveXStateException("Caption", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.Caption = (System.String)value;
+                ocx.Caption = value;
             }
         }
 
@@ -204,7 +204,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
             set {
                 base.Enabled = value;
                 if ((ocx != null)){
-                    ocx.Enabled = (System.Boolean)value;
+                    ocx.Enabled = value;
                 }
             }
         }
@@ -282,7 +282,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                     throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 // Converts the control's picture into a managed image.
-                return ((System.Drawing.Image)(AxHost.GetPictureFromIPicture(ocx.MouseIcon)));
+                return AxHost.GetPictureFromIPicture(ocx.MouseIcon);
             }
             set {
                 if ((ocx == null)){
@@ -359,7 +359,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 if ((ocx == null)){
                     throw new AxHost.InvalidActiveXStateException("WordWrap", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.WordWrap = (System.Boolean)value;
+                ocx.WordWrap = value;
             }
         }
 
@@ -388,7 +388,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 if ((ocx == null)){
                     throw new AxHost.InvalidActiveXStateException("Value", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.Value = (System.Object)value;
+                ocx.Value = value;
             }
         }
 
@@ -411,7 +411,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 if ((ocx == null)){
                     throw new AxHost.InvalidActiveXStateException("UseHeaderColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                ocx.UseHeaderColor = (System.Boolean)value;
+                ocx.UseHeaderColor = value;
             }
         }
 

@@ -236,7 +236,7 @@ namespace AxMicrosoft.Office.Interop.Outlook {
                 if ((this.ocx == null)) {
                     throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return ((System.Drawing.Image)(AxHost.GetPictureFromIPicture(this.ocx.MouseIcon)));
+                return AxHost.GetPictureFromIPicture(this.ocx.MouseIcon);
             }
             set {
                 if ((this.ocx == null)) {
