@@ -64,7 +64,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
         public virtual void Exit(ref System.Boolean cancel){
             OlkTextBoxEvents_ExitEvent e = new OlkTextBoxEvents_ExitEvent(cancel);
             parent.RaiseOnExit(parent, e);
-            cancel = (System.Boolean)e.cancel;
+            cancel = e.cancel;
         }
 
         /// <summary>
@@ -73,7 +73,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
         public virtual void KeyDown(ref System.Int32 keyCode, Microsoft.Office.Interop.Outlook.OlShiftState shift){
             OlkTextBoxEvents_KeyDownEvent e = new OlkTextBoxEvents_KeyDownEvent(keyCode,shift);
             parent.RaiseOnKeyDownEvent(parent, e);
-            keyCode = (System.Int32)e.keyCode;
+            keyCode = e.keyCode;
         }
 
         /// <summary>
@@ -83,13 +83,13 @@ namespace AxMicrosoft.Office.Interop.Outlook
         public virtual void KeyPress(ref System.Int32 keyAscii){
             OlkTextBoxEvents_KeyPressEvent e = new OlkTextBoxEvents_KeyPressEvent(keyAscii);
             parent.RaiseOnKeyPressEvent(parent, e);
-            keyAscii = (System.Int32)e.keyAscii;
+            keyAscii = e.keyAscii;
         }
 
         public virtual void KeyUp(ref System.Int32 keyCode, Microsoft.Office.Interop.Outlook.OlShiftState shift){
             OlkTextBoxEvents_KeyUpEvent e = new OlkTextBoxEvents_KeyUpEvent(keyCode,shift);
             parent.RaiseOnKeyUpEvent(parent, e);
-            keyCode = (System.Int32)e.keyCode;
+            keyCode = e.keyCode;
         }
 
         public virtual void Change(){
@@ -109,7 +109,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
         public virtual void BeforeUpdate(ref System.Boolean cancel){
             OlkTextBoxEvents_BeforeUpdateEvent e = new OlkTextBoxEvents_BeforeUpdateEvent(cancel);
             parent.RaiseOnBeforeUpdate(parent, e);
-            cancel = (System.Boolean)e.cancel;
+            cancel = e.cancel;
         }
 	}
 }
