@@ -352,7 +352,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
 				// Any failure is swallowed, so the control still works but raises no events.
 				cookie = new AxHost.ConnectionPointCookie(ocx, eventMulticaster, typeof(Microsoft.Office.Interop.Outlook.OlkCheckBoxEvents));
 			}
-                        catch (System.Exception ex)
+                        catch (System.Exception)
 			{
 			}
 		}
@@ -366,7 +366,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
 				// If CreateSink failed, cookie is null and the resulting exception is swallowed.
 				cookie.Disconnect();
 			}
-                        catch (System.Exception ex)
+                        catch (System.Exception)
 			{
 			}
 		}
@@ -382,7 +382,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
 				// InvalidActiveXStateException.
 				ocx = (Microsoft.Office.Interop.Outlook._OlkCheckBox) GetOcx();
 			}
-                        catch (System.Exception ex)
+                        catch (System.Exception)
 			{
 			}
 		}

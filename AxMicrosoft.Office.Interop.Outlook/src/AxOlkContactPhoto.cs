@@ -257,7 +257,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 // error.
                 this.cookie = new System.Windows.Forms.AxHost.ConnectionPointCookie(this.ocx, this.eventMulticaster, typeof(Microsoft.Office.Interop.Outlook.OlkContactPhotoEvents));
             }
-            catch (System.Exception e)
+            catch (System.Exception)
             {
             }
         }
@@ -268,7 +268,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 // Throws when cookie was never set. The catch keeps disposal from failing.
                 this.cookie.Disconnect();
             }
-            catch (System.Exception e)
+            catch (System.Exception)
             {
             }
         }
@@ -280,7 +280,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 // properties throw.
                 this.ocx = ((Microsoft.Office.Interop.Outlook._OlkContactPhoto)(this.GetOcx()));
             }
-            catch (System.Exception e)
+            catch (System.Exception)
             {
             }
         }

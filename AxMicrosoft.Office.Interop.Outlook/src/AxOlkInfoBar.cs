@@ -160,7 +160,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 // nothing is reported, and cookie stays null.
                 this.cookie = new System.Windows.Forms.AxHost.ConnectionPointCookie(this.ocx, this.eventMulticaster, typeof(Microsoft.Office.Interop.Outlook.OlkInfoBarEvents));
             }
-            catch (System.Exception e)
+            catch (System.Exception)
             {
             }
         }
@@ -172,7 +172,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 // absorbs it, so teardown always carries on.
                 this.cookie.Disconnect();
             }
-            catch (System.Exception e)
+            catch (System.Exception)
             {
             }
         }
@@ -185,7 +185,7 @@ namespace AxMicrosoft.Office.Interop.Outlook
                 // source.
                 this.ocx = ((Microsoft.Office.Interop.Outlook._OlkInfoBar)(this.GetOcx()));
             }
-            catch (System.Exception e)
+            catch (System.Exception)
             {
             }
         }
