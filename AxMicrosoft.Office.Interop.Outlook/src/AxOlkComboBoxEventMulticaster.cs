@@ -4,13 +4,8 @@ namespace AxMicrosoft.Office.Interop.Outlook
 	using System.Runtime.CompilerServices;
 	using System;
 
-	using System.ComponentModel;
 	using Microsoft.Win32;
 	using System.Drawing.Design;
-	using System.Windows.Forms;
-	using System.Drawing;
-	using stdole;
-	using System.Reflection;
 
 	/// <summary>
 	/// Argument objects for the combo box events. Their fields are public so that handlers can read
