@@ -33,11 +33,11 @@ namespace WOW2Lib
         /// </summary>
         private void Init()
         {
-            IConnectionPoint tmp = null;
+            IConnectionPoint connectionPoint = null;
             // Names the outgoing interface the container is asked for. Under COM connection point
             // rules, Advise accepts only a sink that implements the interface this identifier
             // names.
-            Guid tmp_guid = new Guid(new byte[] { //{F09FABB6-55F9-4618-A7E5-924316B5A868}
+            Guid guid = new Guid(new byte[] { //{F09FABB6-55F9-4618-A7E5-924316B5A868}
                 182,
                 171, 159, 240, 249, 85, 24, 70, 167, 229, 146, 67, 22, 181, 168, 104
             });
@@ -45,8 +45,8 @@ namespace WOW2Lib
             // The ComTypes declaration of FindConnectionPoint turns a failing HRESULT into an
             // exception, so a container without this connection point throws here instead of
             // returning null.
-            m_ConnectionPointContainer.FindConnectionPoint(ref tmp_guid, out tmp);
-            m_ConnectionPoint = (IConnectionPoint)tmp;
+            m_ConnectionPointContainer.FindConnectionPoint(ref guid, out connectionPoint);
+            m_ConnectionPoint = connectionPoint;
             // Init runs only while the connection point is null, and at that time the list is also
             // null. So this line never discards a list that still holds cookies.
             m_aEventSinkHelpers = new ArrayList();
