@@ -12,7 +12,7 @@ namespace WOW2Lib
 	[ComImport]
 	[Guid("7BD82212-A89A-49EF-936A-5B286520D2C7")]
 	[DefaultMember("CurrentHTML")]
-	[TypeLibType(4160)]
+	[TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
 	public interface IWow2Ctl
 	{
 		/// <summary>
@@ -103,14 +103,14 @@ namespace WOW2Lib
 		void SetExternal([In, MarshalAs(UnmanagedType.IDispatch)] object pObj);
 
 		/// <summary>
-		/// Flag 64 hides this member from type-library browsers while leaving it callable.
+		/// FHidden hides this member from type-library browsers while leaving it callable.
 		/// </summary>
 		[DispId(14)]
 		[MethodImpl(MethodImplOptions.InternalCall)]
-		[TypeLibFunc(64)]
+		[TypeLibFunc(TypeLibFuncFlags.FHidden)]
 		void RaiseEvent([In, MarshalAs(UnmanagedType.IDispatch)] object pdispObj, [In, MarshalAs(UnmanagedType.Struct)] object vtParam1, [In, MarshalAs(UnmanagedType.Struct)] object vtParam2);
 
-		[TypeLibFunc(64)]
+		[TypeLibFunc(TypeLibFuncFlags.FHidden)]
 		[MethodImpl(MethodImplOptions.InternalCall)]
 		[DispId(15)]
 		void RaiseEvent2([In, MarshalAs(UnmanagedType.BStr)] string strParam1, [In, MarshalAs(UnmanagedType.BStr)] string strParam2);

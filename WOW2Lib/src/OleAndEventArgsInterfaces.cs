@@ -35,7 +35,7 @@ namespace WOW2Lib
     /// No file of this project gives its interface id or names a member of it, so it is declared
     /// without ComImport, Guid or members: .NET code can only hold it and pass it on.
     /// </summary>
-    [TypeLibTypeAttribute(((System.Int16)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IDispMsg
     {
     }
@@ -45,7 +45,7 @@ namespace WOW2Lib
     /// No file of this project gives its interface id or names a member of it, so it is declared
     /// without ComImport, Guid or members: .NET code can only hold it and pass it on.
     /// </summary>
-    [TypeLibTypeAttribute(((System.Int16)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IDispRect
     {
     }
@@ -67,7 +67,7 @@ namespace WOW2Lib
     /// No file of this project gives its interface id or names a member of it, so it is declared
     /// without ComImport, Guid or members: .NET code can only hold it and pass it on.
     /// </summary>
-    [TypeLibTypeAttribute(((System.Int16)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IFilterDataObjectEventArgs
     {
     }
@@ -77,7 +77,7 @@ namespace WOW2Lib
     /// No file of this project gives its interface id or names a member of it, so it is declared
     /// without ComImport, Guid or members: .NET code can only hold it and pass it on.
     /// </summary>
-    [TypeLibTypeAttribute(((System.Int16)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IGetDropTargetEventArgs
     {
     }
@@ -341,7 +341,7 @@ namespace WOW2Lib
     /// must stay unique and unchanged, while declaration order does not matter.
     /// </summary>
     [ComImportAttribute()]
-    [TypeLibTypeAttribute(((System.Int16)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     [GuidAttribute("64F6F86C-0216-498D-A89E-95F58DE9F5D9")]
     public interface IOnResizeBorderEventArgs
     {
@@ -380,7 +380,7 @@ namespace WOW2Lib
     /// This is bound through IDispatch by DispId, like IOnResizeBorderEventArgs.
     /// </summary>
     [ComImportAttribute()]
-    [TypeLibTypeAttribute(((System.Int16)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     [GuidAttribute("1B6014A1-1F13-4D1A-BB96-6424CC90057F")]
     public interface IOnShowUIEventArgs
     {

@@ -7,7 +7,7 @@ namespace WOW2Lib
     using System.Runtime.CompilerServices;
     using System.Threading;
 
-    [CompilerGenerated, TypeLibType(0x1010)]
+    [CompilerGenerated, TypeLibType(TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FHidden)]
     internal sealed partial class _DWow2CtlEvents_EventProvider : _DWow2CtlEvents_Event, IDisposable
     {
         /// <summary>
