@@ -86,50 +86,50 @@ namespace WOW2Lib
             this.m_dwCookie = 0;
         }
 
-        public void OnRaiseEvent(object a, object b, object c)
+        public void OnRaiseEvent(object pHtmlObj, object vtParam1, object vtParam2)
         {
             // The handler field is read twice, once for the check and once for the call, so if it
             // is cleared in between from another thread the call throws. Exceptions from a handler
             // are not caught here and pass back out to the caller of this method.
             if (this.m_OnRaiseEventDelegate != null)
             {
-                this.m_OnRaiseEventDelegate(a, b, c);
+                this.m_OnRaiseEventDelegate(pHtmlObj, vtParam1, vtParam2);
                 return;
             }
         }
 
-        public void OnRaiseEvent2(string a, string b)
+        public void OnRaiseEvent2(string strParam1, string strParam2)
         {
             if (this.m_OnRaiseEvent2Delegate != null)
             {
-                this.m_OnRaiseEvent2Delegate(a, b);
+                this.m_OnRaiseEvent2Delegate(strParam1, strParam2);
                 return;
             }
         }
 
-        public void OnChar(short a)
+        public void OnChar(short sChar)
         {
             if (this.m_OnCharDelegate != null)
             {
-                this.m_OnCharDelegate(a);
+                this.m_OnCharDelegate(sChar);
                 return;
             }
         }
 
-        public void OnKeyDown(short a, short b)
+        public void OnKeyDown(short sChar, short sKeyState)
         {
             if (this.m_OnKeyDownDelegate != null)
             {
-                this.m_OnKeyDownDelegate(a, b);
+                this.m_OnKeyDownDelegate(sChar, sKeyState);
                 return;
             }
         }
 
-        public void OnKeyUp(short a, short b)
+        public void OnKeyUp(short sChar, short sKeyState)
         {
             if (this.m_OnKeyUpDelegate != null)
             {
-                this.m_OnKeyUpDelegate(a, b);
+                this.m_OnKeyUpDelegate(sChar, sKeyState);
                 return;
             }
         }
@@ -138,11 +138,11 @@ namespace WOW2Lib
         /// The last argument is passed by ref so the handler can write a result back to the
         /// control. When no handler is attached, the control gets back whatever value it passed in.
         /// </summary>
-        public void OnShowContextMenu(uint a, int b, int c, ref int d)
+        public void OnShowContextMenu(uint dwID, int lx, int ly, ref int pRet)
         {
             if (this.m_OnShowContextMenuDelegate != null)
             {
-                this.m_OnShowContextMenuDelegate(a, b, c, ref d);
+                this.m_OnShowContextMenuDelegate(dwID, lx, ly, ref pRet);
                 return;
             }
         }
@@ -151,11 +151,11 @@ namespace WOW2Lib
         /// The structure and the int are both passed by ref, so the handler can fill in host
         /// settings and a result. Without a handler, both come back exactly as they went in.
         /// </summary>
-        public void OnGetHostInfo(ref WOWDOCHOSTUIINFO a, ref int b)
+        public void OnGetHostInfo(ref WOWDOCHOSTUIINFO pInfo, ref int pRet)
         {
             if (this.m_OnGetHostInfoDelegate != null)
             {
-                this.m_OnGetHostInfoDelegate(ref a, ref b);
+                this.m_OnGetHostInfoDelegate(ref pInfo, ref pRet);
                 return;
             }
         }
@@ -164,56 +164,56 @@ namespace WOW2Lib
         /// The four interface arguments are passed straight to the handler, and only the last int
         /// can carry a value back. Without a handler, that int is returned as it came in.
         /// </summary>
-        public void OnShowUI(uint a, IOleInPlaceActiveObject b, IOleCommandTarget c, IOleInPlaceFrame d, IOleInPlaceUIWindow e, ref int f)
+        public void OnShowUI(uint dwID, IOleInPlaceActiveObject pActiveObject, IOleCommandTarget pCommandTarget, IOleInPlaceFrame pFrame, IOleInPlaceUIWindow pDoc, ref int pRet)
         {
             if (this.m_OnShowUIDelegate != null)
             {
-                this.m_OnShowUIDelegate(a, b, c, d, e, ref f);
+                this.m_OnShowUIDelegate(dwID, pActiveObject, pCommandTarget, pFrame, pDoc, ref pRet);
                 return;
             }
         }
 
-        public void OnHideUI(ref int a)
+        public void OnHideUI(ref int pRet)
         {
             if (this.m_OnHideUIDelegate != null)
             {
-                this.m_OnHideUIDelegate(ref a);
+                this.m_OnHideUIDelegate(ref pRet);
                 return;
             }
         }
 
-        public void OnUpdateUI(ref int a)
+        public void OnUpdateUI(ref int pRet)
         {
             if (this.m_OnUpdateUIDelegate != null)
             {
-                this.m_OnUpdateUIDelegate(ref a);
+                this.m_OnUpdateUIDelegate(ref pRet);
                 return;
             }
         }
 
-        public void OnEnableModeless(bool a, ref int b)
+        public void OnEnableModeless(bool bEnable, ref int pRet)
         {
             if (this.m_OnEnableModelessDelegate != null)
             {
-                this.m_OnEnableModelessDelegate(a, ref b);
+                this.m_OnEnableModelessDelegate(bEnable, ref pRet);
                 return;
             }
         }
 
-        public void OnDocWindowActivate(bool a, ref int b)
+        public void OnDocWindowActivate(bool bActivate, ref int pRet)
         {
             if (this.m_OnDocWindowActivateDelegate != null)
             {
-                this.m_OnDocWindowActivateDelegate(a, ref b);
+                this.m_OnDocWindowActivateDelegate(bActivate, ref pRet);
                 return;
             }
         }
 
-        public void OnFrameWindowActivate(bool a, ref int b)
+        public void OnFrameWindowActivate(bool bActivate, ref int pRet)
         {
             if (this.m_OnFrameWindowActivateDelegate != null)
             {
-                this.m_OnFrameWindowActivateDelegate(a, ref b);
+                this.m_OnFrameWindowActivateDelegate(bActivate, ref pRet);
                 return;
             }
         }
@@ -222,11 +222,11 @@ namespace WOW2Lib
         /// The rectangle goes to the handler by ref, so the handler may change it, and the final
         /// int can carry a result back.
         /// </summary>
-        public void OnResizeBorder(ref tagRECT a, IOleInPlaceUIWindow b, bool c, ref int d)
+        public void OnResizeBorder(ref tagRECT prcBorder, IOleInPlaceUIWindow pUIWindow, bool bFrameWindow, ref int pRet)
         {
             if (this.m_OnResizeBorderDelegate != null)
             {
-                this.m_OnResizeBorderDelegate(ref a, b, c, ref d);
+                this.m_OnResizeBorderDelegate(ref prcBorder, pUIWindow, bFrameWindow, ref pRet);
                 return;
             }
         }
@@ -235,11 +235,11 @@ namespace WOW2Lib
         /// The message and the Guid are passed by ref together with the result int. The handler may
         /// change any of them, and each change is seen by the caller.
         /// </summary>
-        public void OnTranslateAccelerator(ref tagMSG a, ref Guid b, uint c, ref int d)
+        public void OnTranslateAccelerator(ref tagMSG pMsg, ref Guid pguidCmdGroup, uint nCmdID, ref int pRet)
         {
             if (this.m_OnTranslateAcceleratorDelegate != null)
             {
-                this.m_OnTranslateAcceleratorDelegate(ref a, ref b, c, ref d);
+                this.m_OnTranslateAcceleratorDelegate(ref pMsg, ref pguidCmdGroup, nCmdID, ref pRet);
                 return;
             }
         }
@@ -248,11 +248,11 @@ namespace WOW2Lib
         /// The path string is passed by ref, so the handler supplies the path by assigning to it.
         /// Without a handler the string is returned as it came in, which may be null.
         /// </summary>
-        public void OnGetOptionKeyPath(ref string a, uint b, ref int c)
+        public void OnGetOptionKeyPath(ref string pchKey, uint dw, ref int pRet)
         {
             if (this.m_OnGetOptionKeyPathDelegate != null)
             {
-                this.m_OnGetOptionKeyPathDelegate(ref a, b, ref c);
+                this.m_OnGetOptionKeyPathDelegate(ref pchKey, dw, ref pRet);
                 return;
             }
         }
@@ -261,20 +261,20 @@ namespace WOW2Lib
         /// The second string is input only. The third is passed by ref and takes any value the
         /// handler writes, and the int takes the result.
         /// </summary>
-        public void OnTranslateUrl(uint a, string b, ref string c, ref int d)
+        public void OnTranslateUrl(uint dwTranslate, string pchURLIn, ref string ppchURLOut, ref int pRet)
         {
             if (this.m_OnTranslateUrlDelegate != null)
             {
-                this.m_OnTranslateUrlDelegate(a, b, ref c, ref d);
+                this.m_OnTranslateUrlDelegate(dwTranslate, pchURLIn, ref ppchURLOut, ref pRet);
                 return;
             }
         }
 
-        public void OnGetOverrideKeyPath(ref string a, uint b, ref int c)
+        public void OnGetOverrideKeyPath(ref string pchKey, uint dw, ref int pRet)
         {
             if (this.m_OnGetOverrideKeyPathDelegate != null)
             {
-                this.m_OnGetOverrideKeyPathDelegate(ref a, b, ref c);
+                this.m_OnGetOverrideKeyPathDelegate(ref pchKey, dw, ref pRet);
                 return;
             }
         }
@@ -283,11 +283,11 @@ namespace WOW2Lib
         /// The handler supplies the object by assigning to the ref argument. When no handler is
         /// attached, that argument is left exactly as the caller passed it.
         /// </summary>
-        public void OnGetExternal(ref object a, ref int b)
+        public void OnGetExternal(ref object ppDispatch, ref int pRet)
         {
             if (this.m_OnGetExternalDelegate != null)
             {
-                this.m_OnGetExternalDelegate(ref a, ref b);
+                this.m_OnGetExternalDelegate(ref ppDispatch, ref pRet);
                 return;
             }
         }
@@ -296,11 +296,11 @@ namespace WOW2Lib
         /// The first drop target is the one passed in. The second is passed by ref and can be
         /// replaced by the handler, and if it is not replaced the caller keeps its own value.
         /// </summary>
-        public void OnGetDropTarget(IDropTarget a, ref IDropTarget b, ref int c)
+        public void OnGetDropTarget(IDropTarget pDropTarget, ref IDropTarget ppDropTarget, ref int pRet)
         {
             if (this.m_OnGetDropTargetDelegate != null)
             {
-                this.m_OnGetDropTargetDelegate(a, ref b, ref c);
+                this.m_OnGetDropTargetDelegate(pDropTarget, ref ppDropTarget, ref pRet);
                 return;
             }
         }
@@ -309,11 +309,11 @@ namespace WOW2Lib
         /// The second data object is passed by ref, so the handler can substitute a different one.
         /// Without a handler, nothing is substituted.
         /// </summary>
-        public void OnFilterDataObject(IDataObject a, ref IDataObject b, ref int c)
+        public void OnFilterDataObject(IDataObject pDataObject, ref IDataObject ppNewDataObject, ref int pRet)
         {
             if (this.m_OnFilterDataObjectDelegate != null)
             {
-                this.m_OnFilterDataObjectDelegate(a, ref b, ref c);
+                this.m_OnFilterDataObjectDelegate(pDataObject, ref ppNewDataObject, ref pRet);
                 return;
             }
         }
@@ -323,20 +323,20 @@ namespace WOW2Lib
         /// so a handler that sets it can influence whether the navigation proceeds; without a
         /// handler it keeps the value it came in with.
         /// </summary>
-        public void OnBeforeNavigate(object a, ref object b, ref object c, ref object d, ref object e, ref object f, ref bool g)
+        public void OnBeforeNavigate(object pDisp, ref object pvtURL, ref object pvtFlags, ref object pvtTargetFrameName, ref object pvtPostData, ref object pvtHeaders, ref bool pbCancel)
         {
             if (this.m_OnBeforeNavigateDelegate != null)
             {
-                this.m_OnBeforeNavigateDelegate(a, ref b, ref c, ref d, ref e, ref f, ref g);
+                this.m_OnBeforeNavigateDelegate(pDisp, ref pvtURL, ref pvtFlags, ref pvtTargetFrameName, ref pvtPostData, ref pvtHeaders, ref pbCancel);
                 return;
             }
         }
 
-        public void OnNavigateComplete(object a, ref object b)
+        public void OnNavigateComplete(object pDisp, ref object pvtURL)
         {
             if (this.m_OnNavigateCompleteDelegate != null)
             {
-                this.m_OnNavigateCompleteDelegate(a, ref b);
+                this.m_OnNavigateCompleteDelegate(pDisp, ref pvtURL);
                 return;
             }
         }
@@ -359,38 +359,38 @@ namespace WOW2Lib
             }
         }
 
-        public void OnDocumentComplete(object a, ref object b)
+        public void OnDocumentComplete(object pDisp, ref object pvtURL)
         {
             if (this.m_OnDocumentCompleteDelegate != null)
             {
-                this.m_OnDocumentCompleteDelegate(a, ref b);
+                this.m_OnDocumentCompleteDelegate(pDisp, ref pvtURL);
                 return;
             }
         }
 
-        public void OnStatusTextChange(string a)
+        public void OnStatusTextChange(string strText)
         {
             if (this.m_OnStatusTextChangeDelegate != null)
             {
-                this.m_OnStatusTextChangeDelegate(a);
+                this.m_OnStatusTextChangeDelegate(strText);
                 return;
             }
         }
 
-        public void OnCommandStateChange(int a, bool b)
+        public void OnCommandStateChange(int lCommand, bool bEnable)
         {
             if (this.m_OnCommandStateChangeDelegate != null)
             {
-                this.m_OnCommandStateChangeDelegate(a, b);
+                this.m_OnCommandStateChangeDelegate(lCommand, bEnable);
                 return;
             }
         }
 
-        public void OnProgressChange(int a, int b)
+        public void OnProgressChange(int lProgress, int lProgressMax)
         {
             if (this.m_OnProgressChangeDelegate != null)
             {
-                this.m_OnProgressChangeDelegate(a, b);
+                this.m_OnProgressChangeDelegate(lProgress, lProgressMax);
                 return;
             }
         }
@@ -399,11 +399,11 @@ namespace WOW2Lib
         /// The bool is passed by ref and returned to the caller. Whatever the handler sets it to is
         /// what the caller sees.
         /// </summary>
-        public void OnFileDownload(ref bool a)
+        public void OnFileDownload(ref bool pbCancel)
         {
             if (this.m_OnFileDownloadDelegate != null)
             {
-                this.m_OnFileDownloadDelegate(ref a);
+                this.m_OnFileDownloadDelegate(ref pbCancel);
                 return;
             }
         }
@@ -412,11 +412,11 @@ namespace WOW2Lib
         /// As with OnBeforeNavigate, the final bool passed by ref is returned to the caller. If
         /// there is no handler it is left as it came in.
         /// </summary>
-        public void OnNavigateError(object a, ref object b, ref object c, ref object d, ref bool e)
+        public void OnNavigateError(object pDisp, ref object pvtURL, ref object pvtTargetFrameName, ref object pvtStatusCode, ref bool pbCancel)
         {
             if (this.m_OnNavigateErrorDelegate != null)
             {
-                this.m_OnNavigateErrorDelegate(a, ref b, ref c, ref d, ref e);
+                this.m_OnNavigateErrorDelegate(pDisp, ref pvtURL, ref pvtTargetFrameName, ref pvtStatusCode, ref pbCancel);
                 return;
             }
         }
@@ -425,29 +425,29 @@ namespace WOW2Lib
         /// The handler may replace the object and set the bool. Both are passed by ref, and without
         /// a handler they keep the values the caller passed.
         /// </summary>
-        public void OnNewWindow(ref object a, ref bool b)
+        public void OnNewWindow(ref object ppDisp, ref bool pbCancel)
         {
             if (this.m_OnNewWindowDelegate != null)
             {
-                this.m_OnNewWindowDelegate(ref a, ref b);
+                this.m_OnNewWindowDelegate(ref ppDisp, ref pbCancel);
                 return;
             }
         }
 
-        public void OnPrivacyImpactedStateChange(bool a)
+        public void OnPrivacyImpactedStateChange(bool bPrivacyImpacted)
         {
             if (this.m_OnPrivacyImpactedStateChangeDelegate != null)
             {
-                this.m_OnPrivacyImpactedStateChangeDelegate(a);
+                this.m_OnPrivacyImpactedStateChangeDelegate(bPrivacyImpacted);
                 return;
             }
         }
 
-        public void OnSetSecureLockIcon(object a)
+        public void OnSetSecureLockIcon(object vtSecureLockIcon)
         {
             if (this.m_OnSetSecureLockIconDelegate != null)
             {
-                this.m_OnSetSecureLockIconDelegate(a);
+                this.m_OnSetSecureLockIconDelegate(vtSecureLockIcon);
                 return;
             }
         }
@@ -456,29 +456,29 @@ namespace WOW2Lib
         /// The two ints are passed by ref, so the handler can adjust them in place before they
         /// return to the caller.
         /// </summary>
-        public void OnClientToHostWindow(ref int a, ref int b)
+        public void OnClientToHostWindow(ref int pCX, ref int pCY)
         {
             if (this.m_OnClientToHostWindowDelegate != null)
             {
-                this.m_OnClientToHostWindowDelegate(ref a, ref b);
+                this.m_OnClientToHostWindowDelegate(ref pCX, ref pCY);
                 return;
             }
         }
 
-        public void OnFullScreen(bool a)
+        public void OnFullScreen(bool bFullScreen)
         {
             if (this.m_OnFullScreenDelegate != null)
             {
-                this.m_OnFullScreenDelegate(a);
+                this.m_OnFullScreenDelegate(bFullScreen);
                 return;
             }
         }
 
-        public void OnMenuBar(bool a)
+        public void OnMenuBar(bool bMenuBar)
         {
             if (this.m_OnMenuBarDelegate != null)
             {
-                this.m_OnMenuBarDelegate(a);
+                this.m_OnMenuBarDelegate(bMenuBar);
                 return;
             }
         }
@@ -492,56 +492,56 @@ namespace WOW2Lib
             }
         }
 
-        public void OnTheaterMode(bool a)
+        public void OnTheaterMode(bool bTheaterMode)
         {
             if (this.m_OnTheaterModeDelegate != null)
             {
-                this.m_OnTheaterModeDelegate(a);
+                this.m_OnTheaterModeDelegate(bTheaterMode);
                 return;
             }
         }
 
-        public void OnToolBar(bool a)
+        public void OnToolBar(bool bToolBar)
         {
             if (this.m_OnToolBarDelegate != null)
             {
-                this.m_OnToolBarDelegate(a);
+                this.m_OnToolBarDelegate(bToolBar);
                 return;
             }
         }
 
-        public void OnStatusBar(bool a)
+        public void OnStatusBar(bool bStatusBar)
         {
             if (this.m_OnStatusBarDelegate != null)
             {
-                this.m_OnStatusBarDelegate(a);
+                this.m_OnStatusBarDelegate(bStatusBar);
                 return;
             }
         }
 
-        public void OnVisible(bool a)
+        public void OnVisible(bool bVisible)
         {
             if (this.m_OnVisibleDelegate != null)
             {
-                this.m_OnVisibleDelegate(a);
+                this.m_OnVisibleDelegate(bVisible);
                 return;
             }
         }
 
-        public void OnPropertyChange(string a)
+        public void OnPropertyChange(string strProperty)
         {
             if (this.m_OnPropertyChangeDelegate != null)
             {
-                this.m_OnPropertyChangeDelegate(a);
+                this.m_OnPropertyChangeDelegate(strProperty);
                 return;
             }
         }
 
-        public void OnTitleChange(string a)
+        public void OnTitleChange(string strTitle)
         {
             if (this.m_OnTitleChangeDelegate != null)
             {
-                this.m_OnTitleChangeDelegate(a);
+                this.m_OnTitleChangeDelegate(strTitle);
                 return;
             }
         }
@@ -550,74 +550,74 @@ namespace WOW2Lib
         /// The first bool is input only. The second is passed by ref and returned to the caller, so
         /// a handler that sets it affects the closing.
         /// </summary>
-        public void OnWindowClosing(bool a, ref bool b)
+        public void OnWindowClosing(bool bIsChildWindow, ref bool pbCancel)
         {
             if (this.m_OnWindowClosingDelegate != null)
             {
-                this.m_OnWindowClosingDelegate(a, ref b);
+                this.m_OnWindowClosingDelegate(bIsChildWindow, ref pbCancel);
                 return;
             }
         }
 
-        public void OnWindowSetResizable(bool a)
+        public void OnWindowSetResizable(bool bResizable)
         {
             if (this.m_OnWindowSetResizableDelegate != null)
             {
-                this.m_OnWindowSetResizableDelegate(a);
+                this.m_OnWindowSetResizableDelegate(bResizable);
                 return;
             }
         }
 
-        public void OnWindowSetLeft(int a)
+        public void OnWindowSetLeft(int lLeft)
         {
             if (this.m_OnWindowSetLeftDelegate != null)
             {
-                this.m_OnWindowSetLeftDelegate(a);
+                this.m_OnWindowSetLeftDelegate(lLeft);
                 return;
             }
         }
 
-        public void OnWindowSetTop(int a)
+        public void OnWindowSetTop(int lTop)
         {
             if (this.m_OnWindowSetTopDelegate != null)
             {
-                this.m_OnWindowSetTopDelegate(a);
+                this.m_OnWindowSetTopDelegate(lTop);
                 return;
             }
         }
 
-        public void OnWindowSetWidth(int a)
+        public void OnWindowSetWidth(int lWidth)
         {
             if (this.m_OnWindowSetWidthDelegate != null)
             {
-                this.m_OnWindowSetWidthDelegate(a);
+                this.m_OnWindowSetWidthDelegate(lWidth);
                 return;
             }
         }
 
-        public void OnWindowSetHeight(int a)
+        public void OnWindowSetHeight(int lHeight)
         {
             if (this.m_OnWindowSetHeightDelegate != null)
             {
-                this.m_OnWindowSetHeightDelegate(a);
+                this.m_OnWindowSetHeightDelegate(lHeight);
                 return;
             }
         }
 
-        public void OnPrintTemplateInstantiation(object a)
+        public void OnPrintTemplateInstantiation(object pDisp)
         {
             if (this.m_OnPrintTemplateInstantiationDelegate != null)
             {
-                this.m_OnPrintTemplateInstantiationDelegate(a);
+                this.m_OnPrintTemplateInstantiationDelegate(pDisp);
                 return;
             }
         }
 
-        public void OnPrintTemplateTeardown(object a)
+        public void OnPrintTemplateTeardown(object pDisp)
         {
             if (this.m_OnPrintTemplateTeardownDelegate != null)
             {
-                this.m_OnPrintTemplateTeardownDelegate(a);
+                this.m_OnPrintTemplateTeardownDelegate(pDisp);
                 return;
             }
         }
@@ -626,11 +626,11 @@ namespace WOW2Lib
         /// The object and the bool are passed by ref as in OnNewWindow. The int and the two strings
         /// that follow are input only and carry extra details to the handler.
         /// </summary>
-        public void OnNewWindow3(ref object a, ref bool b, int c, string d, string e)
+        public void OnNewWindow3(ref object ppDisp, ref bool pbCancel, int nFlags, string bstrUrlContext, string bstrUrl)
         {
             if (this.m_OnNewWindow3Delegate != null)
             {
-                this.m_OnNewWindow3Delegate(ref a, ref b, c, d, e);
+                this.m_OnNewWindow3Delegate(ref ppDisp, ref pbCancel, nFlags, bstrUrlContext, bstrUrl);
                 return;
             }
         }

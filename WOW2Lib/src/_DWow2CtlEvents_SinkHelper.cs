@@ -82,55 +82,55 @@ namespace WOW2Lib
         /// unchanged. An exception thrown by a handler is not caught here; COM interop turns it
         /// into a failure HRESULT returned to the control.
         /// </summary>
-        public void OnRaiseEvent(object a, object b, object c)
+        public void OnRaiseEvent(object pHtmlObj, object vtParam1, object vtParam2)
         {
             if (this.m_OnRaiseEventDelegate != null)
             {
-                this.m_OnRaiseEventDelegate(a, b, c);
+                this.m_OnRaiseEventDelegate(pHtmlObj, vtParam1, vtParam2);
             }
         }
 
-        public void OnRaiseEvent2(string a, string b)
+        public void OnRaiseEvent2(string strParam1, string strParam2)
         {
             if (this.m_OnRaiseEvent2Delegate != null)
             {
-                this.m_OnRaiseEvent2Delegate(a, b);
+                this.m_OnRaiseEvent2Delegate(strParam1, strParam2);
             }
         }
 
-        public void OnChar(short a)
+        public void OnChar(short sChar)
         {
             if (this.m_OnCharDelegate != null)
             {
-                this.m_OnCharDelegate(a);
+                this.m_OnCharDelegate(sChar);
             }
         }
 
-        public void OnKeyDown(short a, short b)
+        public void OnKeyDown(short sChar, short sKeyState)
         {
             if (this.m_OnKeyDownDelegate != null)
             {
-                this.m_OnKeyDownDelegate(a, b);
+                this.m_OnKeyDownDelegate(sChar, sKeyState);
             }
         }
 
-        public void OnKeyUp(short a, short b)
+        public void OnKeyUp(short sChar, short sKeyState)
         {
             if (this.m_OnKeyUpDelegate != null)
             {
-                this.m_OnKeyUpDelegate(a, b);
+                this.m_OnKeyUpDelegate(sChar, sKeyState);
             }
         }
 
         /// <summary>
-        /// d is forwarded by reference, so the value the handler leaves in it is what the control
-        /// reads back. With no handler attached, d keeps the value the control passed in.
+        /// pRet is forwarded by reference, so the value the handler leaves in it is what the control
+        /// reads back. With no handler attached, pRet keeps the value the control passed in.
         /// </summary>
-        public void OnShowContextMenu(int a, int b, int c, ref int d)
+        public void OnShowContextMenu(int lID, int lx, int ly, ref int pRet)
         {
             if (this.m_OnShowContextMenuDelegate != null)
             {
-                this.m_OnShowContextMenuDelegate(a, b, c, ref d);
+                this.m_OnShowContextMenuDelegate(lID, lx, ly, ref pRet);
             }
         }
 
@@ -138,142 +138,142 @@ namespace WOW2Lib
         /// The interface argument is forwarded as is. This class keeps no reference to it once the
         /// call returns.
         /// </summary>
-        public void OnGetHostInfo(IWowDocHostUiInfo a, ref int b)
+        public void OnGetHostInfo(IWowDocHostUiInfo pInfo, ref int pRet)
         {
             if (this.m_OnGetHostInfoDelegate != null)
             {
-                this.m_OnGetHostInfoDelegate(a, ref b);
+                this.m_OnGetHostInfoDelegate(pInfo, ref pRet);
             }
         }
 
-        public void OnShowUI(IOnShowUIEventArgs a, ref int b)
+        public void OnShowUI(IOnShowUIEventArgs pOnShowUIEventArgs, ref int pRet)
         {
             if (this.m_OnShowUIDelegate != null)
             {
-                this.m_OnShowUIDelegate(a, ref b);
+                this.m_OnShowUIDelegate(pOnShowUIEventArgs, ref pRet);
             }
         }
 
         /// <summary>
-        /// With no handler, a stays as the control sent it, and the control reads that value back
+        /// With no handler, pRet stays as the control sent it, and the control reads that value back
         /// as the result.
         /// </summary>
-        public void OnHideUI(ref int a)
+        public void OnHideUI(ref int pRet)
         {
             if (this.m_OnHideUIDelegate != null)
             {
-                this.m_OnHideUIDelegate(ref a);
+                this.m_OnHideUIDelegate(ref pRet);
             }
         }
 
-        public void OnUpdateUI(ref int a)
+        public void OnUpdateUI(ref int pRet)
         {
             if (this.m_OnUpdateUIDelegate != null)
             {
-                this.m_OnUpdateUIDelegate(ref a);
+                this.m_OnUpdateUIDelegate(ref pRet);
             }
         }
 
-        public void OnEnableModeless(bool a, ref int b)
+        public void OnEnableModeless(bool bEnable, ref int pRet)
         {
             if (this.m_OnEnableModelessDelegate != null)
             {
-                this.m_OnEnableModelessDelegate(a, ref b);
+                this.m_OnEnableModelessDelegate(bEnable, ref pRet);
             }
         }
 
-        public void OnDocWindowActivate(bool a, ref int b)
+        public void OnDocWindowActivate(bool bActivate, ref int pRet)
         {
             if (this.m_OnDocWindowActivateDelegate != null)
             {
-                this.m_OnDocWindowActivateDelegate(a, ref b);
+                this.m_OnDocWindowActivateDelegate(bActivate, ref pRet);
             }
         }
 
-        public void OnFrameWindowActivate(bool a, ref int b)
+        public void OnFrameWindowActivate(bool bActivate, ref int pRet)
         {
             if (this.m_OnFrameWindowActivateDelegate != null)
             {
-                this.m_OnFrameWindowActivateDelegate(a, ref b);
+                this.m_OnFrameWindowActivateDelegate(bActivate, ref pRet);
             }
         }
 
-        public void OnResizeBorder(IOnResizeBorderEventArgs a, ref int b)
+        public void OnResizeBorder(IOnResizeBorderEventArgs pOnResizeBorderArgs, ref int pRet)
         {
             if (this.m_OnResizeBorderDelegate != null)
             {
-                this.m_OnResizeBorderDelegate(a, ref b);
+                this.m_OnResizeBorderDelegate(pOnResizeBorderArgs, ref pRet);
             }
         }
 
         /// <summary>
-        /// Only d goes back to the control; a, b and c are inputs.
+        /// Only pRet goes back to the control; pMsg, strGuidCmdGroup and lCmdID are inputs.
         /// </summary>
-        public void OnTranslateAccelerator(IDispMsg a, string b, int c, ref int d)
+        public void OnTranslateAccelerator(IDispMsg pMsg, string strGuidCmdGroup, int lCmdID, ref int pRet)
         {
             if (this.m_OnTranslateAcceleratorDelegate != null)
             {
-                this.m_OnTranslateAcceleratorDelegate(a, b, c, ref d);
+                this.m_OnTranslateAcceleratorDelegate(pMsg, strGuidCmdGroup, lCmdID, ref pRet);
             }
         }
 
         /// <summary>
-        /// Both a and c are in-out. The handler may replace either one, and the control reads both
+        /// Both pstrKey and pRet are in-out. The handler may replace either one, and the control reads both
         /// after the call. A string the handler leaves untouched returns as the control passed it.
         /// </summary>
-        public void OnGetOptionKeyPath(ref string a, int b, ref int c)
+        public void OnGetOptionKeyPath(ref string pstrKey, int lReserved, ref int pRet)
         {
             if (this.m_OnGetOptionKeyPathDelegate != null)
             {
-                this.m_OnGetOptionKeyPathDelegate(ref a, b, ref c);
+                this.m_OnGetOptionKeyPathDelegate(ref pstrKey, lReserved, ref pRet);
             }
         }
 
         /// <summary>
-        /// b is the input string. c is where a handler puts a replacement, and it returns to the
-        /// control along with d.
+        /// strURLIn is the input string. pstrURLOut is where a handler puts a replacement, and it
+        /// returns to the control along with pRet.
         /// </summary>
-        public void OnTranslateUrl(int a, string b, ref string c, ref int d)
+        public void OnTranslateUrl(int lTranslate, string strURLIn, ref string pstrURLOut, ref int pRet)
         {
             if (this.m_OnTranslateUrlDelegate != null)
             {
-                this.m_OnTranslateUrlDelegate(a, b, ref c, ref d);
+                this.m_OnTranslateUrlDelegate(lTranslate, strURLIn, ref pstrURLOut, ref pRet);
             }
         }
 
-        public void OnGetOverrideKeyPath(ref string a, int b, ref int c)
+        public void OnGetOverrideKeyPath(ref string pstrKey, int lReserved, ref int pRet)
         {
             if (this.m_OnGetOverrideKeyPathDelegate != null)
             {
-                this.m_OnGetOverrideKeyPathDelegate(ref a, b, ref c);
+                this.m_OnGetOverrideKeyPathDelegate(ref pstrKey, lReserved, ref pRet);
             }
         }
 
         /// <summary>
-        /// a is declared as an IDispatch reference. Whatever object a handler stores there is
+        /// ppDispatch is declared as an IDispatch reference. Whatever object a handler stores there is
         /// converted to an IDispatch pointer on the way back to the control.
         /// </summary>
-        public void OnGetExternal(ref object a, ref int b)
+        public void OnGetExternal(ref object ppDispatch, ref int pRet)
         {
             if (this.m_OnGetExternalDelegate != null)
             {
-                this.m_OnGetExternalDelegate(ref a, ref b);
+                this.m_OnGetExternalDelegate(ref ppDispatch, ref pRet);
             }
         }
 
-        public void OnGetDropTarget(IGetDropTargetEventArgs a, ref int b)
+        public void OnGetDropTarget(IGetDropTargetEventArgs pGetDropTargetArgs, ref int pRet)
         {
             if (this.m_OnGetDropTargetDelegate != null)
             {
-                this.m_OnGetDropTargetDelegate(a, ref b);
+                this.m_OnGetDropTargetDelegate(pGetDropTargetArgs, ref pRet);
             }
         }
 
-        public void OnFilterDataObject(IFilterDataObjectEventArgs a, ref int b)
+        public void OnFilterDataObject(IFilterDataObjectEventArgs pFilterDataObjectArgs, ref int pRet)
         {
             if (this.m_OnFilterDataObjectDelegate != null)
             {
-                this.m_OnFilterDataObjectDelegate(a, ref b);
+                this.m_OnFilterDataObjectDelegate(pFilterDataObjectArgs, ref pRet);
             }
         }
 
@@ -282,19 +282,19 @@ namespace WOW2Lib
         /// any of them changes what the control sees, and leaving them alone returns the control's
         /// own values.
         /// </summary>
-        public void OnBeforeNavigate(object a, ref object b, ref object c, ref object d, ref object e, ref object f, ref bool g)
+        public void OnBeforeNavigate(object pDisp, ref object pvtURL, ref object pvtFlags, ref object pvtTargetFrameName, ref object pvtPostData, ref object pvtHeaders, ref bool pbCancel)
         {
             if (this.m_OnBeforeNavigateDelegate != null)
             {
-                this.m_OnBeforeNavigateDelegate(a, ref b, ref c, ref d, ref e, ref f, ref g);
+                this.m_OnBeforeNavigateDelegate(pDisp, ref pvtURL, ref pvtFlags, ref pvtTargetFrameName, ref pvtPostData, ref pvtHeaders, ref pbCancel);
             }
         }
 
-        public void OnNavigateComplete(object a, ref object b)
+        public void OnNavigateComplete(object pDisp, ref object pvtURL)
         {
             if (this.m_OnNavigateCompleteDelegate != null)
             {
-                this.m_OnNavigateCompleteDelegate(a, ref b);
+                this.m_OnNavigateCompleteDelegate(pDisp, ref pvtURL);
             }
         }
 
@@ -317,86 +317,87 @@ namespace WOW2Lib
             }
         }
 
-        public void OnDocumentComplete(object a, ref object b)
+        public void OnDocumentComplete(object pDisp, ref object pvtURL)
         {
             if (this.m_OnDocumentCompleteDelegate != null)
             {
-                this.m_OnDocumentCompleteDelegate(a, ref b);
+                this.m_OnDocumentCompleteDelegate(pDisp, ref pvtURL);
             }
         }
 
-        public void OnStatusTextChange(string a)
+        public void OnStatusTextChange(string strText)
         {
             if (this.m_OnStatusTextChangeDelegate != null)
             {
-                this.m_OnStatusTextChangeDelegate(a);
+                this.m_OnStatusTextChangeDelegate(strText);
             }
         }
 
-        public void OnCommandStateChange(int a, bool b)
+        public void OnCommandStateChange(int lCommand, bool bEnable)
         {
             if (this.m_OnCommandStateChangeDelegate != null)
             {
-                this.m_OnCommandStateChangeDelegate(a, b);
+                this.m_OnCommandStateChangeDelegate(lCommand, bEnable);
             }
         }
 
-        public void OnProgressChange(int a, int b)
+        public void OnProgressChange(int lProgress, int lProgressMax)
         {
             if (this.m_OnProgressChangeDelegate != null)
             {
-                this.m_OnProgressChangeDelegate(a, b);
+                this.m_OnProgressChangeDelegate(lProgress, lProgressMax);
             }
         }
 
         /// <summary>
-        /// a is the only argument and it goes back to the control. With no handler, it stays as
+        /// pbCancel is the only argument and it goes back to the control. With no handler, it stays as
         /// passed in.
         /// </summary>
-        public void OnFileDownload(ref bool a)
+        public void OnFileDownload(ref bool pbCancel)
         {
             if (this.m_OnFileDownloadDelegate != null)
             {
-                this.m_OnFileDownloadDelegate(ref a);
+                this.m_OnFileDownloadDelegate(ref pbCancel);
             }
         }
 
         /// <summary>
-        /// a is an input. b, c, d and e are all read back by the control once the handler returns.
+        /// pDisp is an input. pvtURL, pvtTargetFrameName, pvtStatusCode and pbCancel are all read back
+        /// by the control once the handler returns.
         /// </summary>
-        public void OnNavigateError(object a, ref object b, ref object c, ref object d, ref bool e)
+        public void OnNavigateError(object pDisp, ref object pvtURL, ref object pvtTargetFrameName, ref object pvtStatusCode, ref bool pbCancel)
         {
             if (this.m_OnNavigateErrorDelegate != null)
             {
-                this.m_OnNavigateErrorDelegate(a, ref b, ref c, ref d, ref e);
+                this.m_OnNavigateErrorDelegate(pDisp, ref pvtURL, ref pvtTargetFrameName, ref pvtStatusCode, ref pbCancel);
             }
         }
 
         /// <summary>
-        /// Both a and b are returned to the control. A handler that sets one without the other
+        /// Both ppDisp and pbCancel are returned to the control. A handler that sets one without the other
         /// leaves the other at the control's value.
         /// </summary>
-        public void OnNewWindow(ref object a, ref bool b)
+        public void OnNewWindow(ref object ppDisp, ref bool pbCancel)
         {
             if (this.m_OnNewWindowDelegate != null)
             {
-                this.m_OnNewWindowDelegate(ref a, ref b);
+                this.m_OnNewWindowDelegate(ref ppDisp, ref pbCancel);
             }
         }
 
-        public void OnPrivacyImpactedStateChange(bool a)
+        public void OnPrivacyImpactedStateChange(bool bPrivacyImpacted)
         {
             if (this.m_OnPrivacyImpactedStateChangeDelegate != null)
             {
-                this.m_OnPrivacyImpactedStateChangeDelegate(a);
+                this.m_OnPrivacyImpactedStateChangeDelegate(bPrivacyImpacted);
             }
         }
 
-        public void OnSetSecureLockIcon(object a)
+        public void OnSetSecureLockIcon(object vtSecureLockIcon)
         {
             if (this.m_OnSetSecureLockIconDelegate != null)
             {
-                this.m_OnSetSecureLockIconDelegate(a);
+                this.m_OnSetSecureLockIconDelegate(vtSecureLockIcon);
             }
         }
 
@@ -404,27 +405,27 @@ namespace WOW2Lib
         /// Both values are in-out. A handler adjusts them in place, and the control reads the
         /// adjusted pair.
         /// </summary>
-        public void OnClientToHostWindow(ref int a, ref int b)
+        public void OnClientToHostWindow(ref int pCX, ref int pCY)
         {
             if (this.m_OnClientToHostWindowDelegate != null)
             {
-                this.m_OnClientToHostWindowDelegate(ref a, ref b);
+                this.m_OnClientToHostWindowDelegate(ref pCX, ref pCY);
             }
         }
 
-        public void OnFullScreen(bool a)
+        public void OnFullScreen(bool bFullScreen)
         {
             if (this.m_OnFullScreenDelegate != null)
             {
-                this.m_OnFullScreenDelegate(a);
+                this.m_OnFullScreenDelegate(bFullScreen);
             }
         }
 
-        public void OnMenuBar(bool a)
+        public void OnMenuBar(bool bMenuBar)
         {
             if (this.m_OnMenuBarDelegate != null)
             {
-                this.m_OnMenuBarDelegate(a);
+                this.m_OnMenuBarDelegate(bMenuBar);
             }
         }
 
@@ -436,70 +437,70 @@ namespace WOW2Lib
             }
         }
 
-        public void OnTheaterMode(bool a)
+        public void OnTheaterMode(bool bTheaterMode)
         {
             if (this.m_OnTheaterModeDelegate != null)
             {
-                this.m_OnTheaterModeDelegate(a);
+                this.m_OnTheaterModeDelegate(bTheaterMode);
             }
         }
 
-        public void OnToolBar(bool a)
+        public void OnToolBar(bool bToolBar)
         {
             if (this.m_OnToolBarDelegate != null)
             {
-                this.m_OnToolBarDelegate(a);
+                this.m_OnToolBarDelegate(bToolBar);
             }
         }
 
-        public void OnStatusBar(bool a)
+        public void OnStatusBar(bool bStatusBar)
         {
             if (this.m_OnStatusBarDelegate != null)
             {
-                this.m_OnStatusBarDelegate(a);
+                this.m_OnStatusBarDelegate(bStatusBar);
             }
         }
 
-        public void OnVisible(bool a)
+        public void OnVisible(bool bVisible)
         {
             if (this.m_OnVisibleDelegate != null)
             {
-                this.m_OnVisibleDelegate(a);
+                this.m_OnVisibleDelegate(bVisible);
             }
         }
 
-        public void OnPropertyChange(string a)
+        public void OnPropertyChange(string strProperty)
         {
             if (this.m_OnPropertyChangeDelegate != null)
             {
-                this.m_OnPropertyChangeDelegate(a);
+                this.m_OnPropertyChangeDelegate(strProperty);
             }
         }
 
-        public void OnTitleChange(string a)
+        public void OnTitleChange(string strTitle)
         {
             if (this.m_OnTitleChangeDelegate != null)
             {
-                this.m_OnTitleChangeDelegate(a);
+                this.m_OnTitleChangeDelegate(strTitle);
             }
         }
 
         /// <summary>
-        /// a is an input; only b is returned to the control.
+        /// bIsChildWindow is an input; only pbCancel is returned to the control.
         /// </summary>
-        public void OnWindowClosing(bool a, ref bool b)
+        public void OnWindowClosing(bool bIsChildWindow, ref bool pbCancel)
         {
             if (this.m_OnWindowClosingDelegate != null)
             {
-                this.m_OnWindowClosingDelegate(a, ref b);
+                this.m_OnWindowClosingDelegate(bIsChildWindow, ref pbCancel);
             }
         }
 
-        public void OnWindowSetResizable(bool a)
+        public void OnWindowSetResizable(bool bResizable)
         {
             if (this.m_OnWindowSetResizableDelegate != null)
             {
-                this.m_OnWindowSetResizableDelegate(a);
+                this.m_OnWindowSetResizableDelegate(bResizable);
             }
         }
 
@@ -507,63 +508,63 @@ namespace WOW2Lib
         /// The window position and size events each carry a single int and return nothing. A
         /// handler cannot refuse or alter the value through this call.
         /// </summary>
-        public void OnWindowSetLeft(int a)
+        public void OnWindowSetLeft(int lLeft)
         {
             if (this.m_OnWindowSetLeftDelegate != null)
             {
-                this.m_OnWindowSetLeftDelegate(a);
+                this.m_OnWindowSetLeftDelegate(lLeft);
             }
         }
 
-        public void OnWindowSetTop(int a)
+        public void OnWindowSetTop(int lTop)
         {
             if (this.m_OnWindowSetTopDelegate != null)
             {
-                this.m_OnWindowSetTopDelegate(a);
+                this.m_OnWindowSetTopDelegate(lTop);
             }
         }
 
-        public void OnWindowSetWidth(int a)
+        public void OnWindowSetWidth(int lWidth)
         {
             if (this.m_OnWindowSetWidthDelegate != null)
             {
-                this.m_OnWindowSetWidthDelegate(a);
+                this.m_OnWindowSetWidthDelegate(lWidth);
             }
         }
 
-        public void OnWindowSetHeight(int a)
+        public void OnWindowSetHeight(int lHeight)
         {
             if (this.m_OnWindowSetHeightDelegate != null)
             {
-                this.m_OnWindowSetHeightDelegate(a);
+                this.m_OnWindowSetHeightDelegate(lHeight);
             }
         }
 
-        public void OnPrintTemplateInstantiation(object a)
+        public void OnPrintTemplateInstantiation(object pDisp)
         {
             if (this.m_OnPrintTemplateInstantiationDelegate != null)
             {
-                this.m_OnPrintTemplateInstantiationDelegate(a);
+                this.m_OnPrintTemplateInstantiationDelegate(pDisp);
             }
         }
 
-        public void OnPrintTemplateTeardown(object a)
+        public void OnPrintTemplateTeardown(object pDisp)
         {
             if (this.m_OnPrintTemplateTeardownDelegate != null)
             {
-                this.m_OnPrintTemplateTeardownDelegate(a);
+                this.m_OnPrintTemplateTeardownDelegate(pDisp);
             }
         }
 
         /// <summary>
-        /// a and b go back to the control, while c, d and e are inputs. a crosses as an IDispatch
-        /// reference, like the argument in OnGetExternal.
+        /// ppDisp and pbCancel go back to the control, while nFlags, bstrUrlContext and bstrUrl are
+        /// inputs. ppDisp crosses as an IDispatch reference, like the argument in OnGetExternal.
         /// </summary>
-        public void OnNewWindow3(ref object a, ref bool b, int c, string d, string e)
+        public void OnNewWindow3(ref object ppDisp, ref bool pbCancel, int nFlags, string bstrUrlContext, string bstrUrl)
         {
             if (this.m_OnNewWindow3Delegate != null)
             {
-                this.m_OnNewWindow3Delegate(ref a, ref b, c, d, e);
+                this.m_OnNewWindow3Delegate(ref ppDisp, ref pbCancel, nFlags, bstrUrlContext, bstrUrl);
             }
         }
     }
