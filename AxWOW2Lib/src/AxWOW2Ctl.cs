@@ -1239,8 +1239,7 @@ namespace AxWOW2Lib
             }
             // Missing.Value cannot be passed through a ref object argument in a direct call, which
             // is why this overload invokes the method through reflection.
-            object[] objArray1 = new object[] { strUrl, Missing.Value, Missing.Value, Missing.Value, Missing.Value };
-            object[] objArray = objArray1;
+            object[] parameters = new object[] { strUrl, Missing.Value, Missing.Value, Missing.Value, Missing.Value };
             Type type = typeof(IWow2Ctl);
             // GetMethod("Navigate") assumes IWow2Ctl declares exactly one method with that name. A
             // second overload on the interface would make this lookup throw
@@ -1248,7 +1247,7 @@ namespace AxWOW2Lib
             MethodInfo info = type.GetMethod("Navigate");
             // Any exception thrown by the control reaches the caller wrapped in a
             // TargetInvocationException, unlike the direct-call overload.
-            info.Invoke(this.ocx, objArray);
+            info.Invoke(this.ocx, parameters);
         }
 
         /// <summary>
@@ -1261,7 +1260,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("Navigate", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).Navigate(strUrl, ref pvtFlags, ref pvtTargetFrameName, ref pvtPostData, ref pvtHeaders);
+            this.ocx.Navigate(strUrl, ref pvtFlags, ref pvtTargetFrameName, ref pvtPostData, ref pvtHeaders);
         }
 
         /// <summary>
@@ -1274,8 +1273,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("Navigate2", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object[] objArray1 = new object[] { pvtURL, Missing.Value, Missing.Value, Missing.Value, Missing.Value };
-            object[] parameters = objArray1;
+            object[] parameters = new object[] { pvtURL, Missing.Value, Missing.Value, Missing.Value, Missing.Value };
             Type type = typeof(IWow2Ctl);
             MethodInfo info = type.GetMethod("Navigate2");
             // Reflection writes ref results back into the parameters array, not into pvtURL
@@ -1296,7 +1294,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("Navigate2", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).Navigate2(ref pvtURL, ref pvtFlags, ref pvtTargetFrameName, ref pvtPostData, ref pvtHeaders);
+            this.ocx.Navigate2(ref pvtURL, ref pvtFlags, ref pvtTargetFrameName, ref pvtPostData, ref pvtHeaders);
         }
 
         public virtual void GoBack()
@@ -1305,7 +1303,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("GoBack", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).GoBack();
+            this.ocx.GoBack();
         }
 
         public virtual void GoForward()
@@ -1314,7 +1312,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("GoForward", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).GoForward();
+            this.ocx.GoForward();
         }
 
         public virtual void RefreshPage()
@@ -1323,7 +1321,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("RefreshPage", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).RefreshPage();
+            this.ocx.RefreshPage();
         }
 
         public virtual void Stop()
@@ -1332,7 +1330,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("Stop", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).Stop();
+            this.ocx.Stop();
         }
 
         /// <summary>
@@ -1344,7 +1342,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("PrintPage", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).PrintPage(eOpt);
+            this.ocx.PrintPage(eOpt);
         }
 
         /// <summary>
@@ -1357,7 +1355,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("PrintTemplate", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).PrintTemplate(strTemplatePath, eCmd, eOpt);
+            this.ocx.PrintTemplate(strTemplatePath, eCmd, eOpt);
         }
 
         /// <summary>
@@ -1369,7 +1367,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("InPlaceActivateCtl", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).InPlaceActivateCtl();
+            this.ocx.InPlaceActivateCtl();
         }
 
         /// <summary>
@@ -1382,8 +1380,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("GetProperty", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object obj2 = ((IWow2Ctl) this.ocx).GetProperty(strPropName);
-            return obj2;
+            return this.ocx.GetProperty(strPropName);
         }
 
         /// <summary>
@@ -1396,8 +1393,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("ShowHTMLDialog", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object obj2 = ((IWow2Ctl) this.ocx).ShowHTMLDialog(bstrUrl, ref pvarArgs, bstrOptions);
-            return obj2;
+            return this.ocx.ShowHTMLDialog(bstrUrl, ref pvarArgs, bstrOptions);
         }
 
         /// <summary>
@@ -1410,7 +1406,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("SetExternal", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).SetExternal(pObj);
+            this.ocx.SetExternal(pObj);
         }
 
         /// <summary>
@@ -1423,7 +1419,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("RaiseEvent", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).RaiseEvent(pdispObj, vtParam1, vtParam2);
+            this.ocx.RaiseEvent(pdispObj, vtParam1, vtParam2);
         }
 
         /// <summary>
@@ -1435,7 +1431,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("RaiseEvent2", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).RaiseEvent2(strParam1, strParam2);
+            this.ocx.RaiseEvent2(strParam1, strParam2);
         }
 
         /// <summary>
@@ -1448,7 +1444,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("EnableAccelerator", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).EnableAccelerator(lKeyCode, 0, true);
+            this.ocx.EnableAccelerator(lKeyCode, 0, true);
         }
 
         /// <summary>
@@ -1461,7 +1457,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("EnableAccelerator", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).EnableAccelerator(lKeyCode, lVirtExtKey, bState);
+            this.ocx.EnableAccelerator(lKeyCode, lVirtExtKey, bState);
         }
 
         /// <summary>
@@ -1473,7 +1469,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("SetWebBrowser", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).SetWebBrowser(pWebBrowser);
+            this.ocx.SetWebBrowser(pWebBrowser);
         }
 
         public virtual object GetWebBrowser()
@@ -1482,8 +1478,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("GetWebBrowser", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            object obj2 = ((IWow2Ctl) this.ocx).GetWebBrowser();
-            return obj2;
+            return this.ocx.GetWebBrowser();
         }
 
         public virtual void GoHome()
@@ -1492,7 +1487,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("GoHome", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).GoHome();
+            this.ocx.GoHome();
         }
 
         public virtual void GoSearch()
@@ -1501,7 +1496,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("GoSearch", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).GoSearch();
+            this.ocx.GoSearch();
         }
 
         /// <summary>
@@ -1514,7 +1509,7 @@ namespace AxWOW2Lib
             {
                 throw new AxHost.InvalidActiveXStateException("LoadHTML", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ((IWow2Ctl) this.ocx).LoadHTML(vtHTML);
+            this.ocx.LoadHTML(vtHTML);
         }
 
         /// <summary>
