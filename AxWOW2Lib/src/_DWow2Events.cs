@@ -1,4 +1,3 @@
-using System.Windows.Forms;
 namespace AxWOW2Lib
 {
 	/// <summary>
@@ -11,7 +10,7 @@ namespace AxWOW2Lib
 		public object vtParam1;
 		public object vtParam2;
 
-		public _DWow2CtlEvents_OnRaiseEventEvent(object pHtmlObj, object vtParam1, object vtParam2) : base()
+		public _DWow2CtlEvents_OnRaiseEventEvent(object pHtmlObj, object vtParam1, object vtParam2)
 		{
 			this.pHtmlObj = pHtmlObj;
 			this.vtParam1 = vtParam1;
@@ -27,7 +26,7 @@ namespace AxWOW2Lib
 		public string strParam1;
 		public string strParam2;
 
-		public _DWow2CtlEvents_OnRaiseEvent2Event(string strParam1, string strParam2) : base()
+		public _DWow2CtlEvents_OnRaiseEvent2Event(string strParam1, string strParam2)
 		{
 			this.strParam1 = strParam1;
 			this.strParam2 = strParam2;
@@ -41,7 +40,7 @@ namespace AxWOW2Lib
 	{
 		public short sChar;
 
-		public _DWow2CtlEvents_OnCharEvent(short sChar) : base()
+		public _DWow2CtlEvents_OnCharEvent(short sChar)
 		{
 			this.sChar = sChar;
 		}
@@ -56,7 +55,7 @@ namespace AxWOW2Lib
 		public short sChar;
 		public short sKeyState;
 
-		public _DWow2CtlEvents_OnKeyDownEvent(short sChar, short sKeyState) : base()
+		public _DWow2CtlEvents_OnKeyDownEvent(short sChar, short sKeyState)
 		{
 			this.sChar = sChar;
 			this.sKeyState = sKeyState;
@@ -68,7 +67,7 @@ namespace AxWOW2Lib
 		public short sChar;
 		public short sKeyState;
 
-		public _DWow2CtlEvents_OnKeyUpEvent(short sChar, short sKeyState) : base()
+		public _DWow2CtlEvents_OnKeyUpEvent(short sChar, short sKeyState)
 		{
 			this.sChar = sChar;
 			this.sKeyState = sKeyState;
@@ -85,7 +84,7 @@ namespace AxWOW2Lib
 		public int ly;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnShowContextMenuEvent(int lID, int lx, int ly, int pRet) : base()
+		public _DWow2CtlEvents_OnShowContextMenuEvent(int lID, int lx, int ly, int pRet)
 		{
 			this.lID = lID;
 			this.lx = lx;
@@ -104,7 +103,7 @@ namespace AxWOW2Lib
 		public WOW2Lib.IWowDocHostUiInfo pInfo;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnGetHostInfoEvent(WOW2Lib.IWowDocHostUiInfo pInfo, int pRet) : base()
+		public _DWow2CtlEvents_OnGetHostInfoEvent(WOW2Lib.IWowDocHostUiInfo pInfo, int pRet)
 		{
 			this.pInfo = pInfo;
 			this.pRet = pRet;
@@ -116,7 +115,7 @@ namespace AxWOW2Lib
 		public WOW2Lib.IOnShowUIEventArgs pOnShowUIEventArgs;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnShowUIEvent(WOW2Lib.IOnShowUIEventArgs pOnShowUIEventArgs, int pRet) : base()
+		public _DWow2CtlEvents_OnShowUIEvent(WOW2Lib.IOnShowUIEventArgs pOnShowUIEventArgs, int pRet)
 		{
 			this.pOnShowUIEventArgs = pOnShowUIEventArgs;
 			this.pRet = pRet;
@@ -127,7 +126,7 @@ namespace AxWOW2Lib
 	{
 		public int pRet;
 
-		public _DWow2CtlEvents_OnHideUIEvent(int pRet) : base()
+		public _DWow2CtlEvents_OnHideUIEvent(int pRet)
 		{
 			this.pRet = pRet;
 		}
@@ -137,7 +136,7 @@ namespace AxWOW2Lib
 	{
 		public int pRet;
 
-		public _DWow2CtlEvents_OnUpdateUIEvent(int pRet) : base()
+		public _DWow2CtlEvents_OnUpdateUIEvent(int pRet)
 		{
 			this.pRet = pRet;
 		}
@@ -148,7 +147,7 @@ namespace AxWOW2Lib
 		public bool bEnable;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnEnableModelessEvent(bool bEnable, int pRet) : base()
+		public _DWow2CtlEvents_OnEnableModelessEvent(bool bEnable, int pRet)
 		{
 			this.bEnable = bEnable;
 			this.pRet = pRet;
@@ -160,7 +159,7 @@ namespace AxWOW2Lib
 		public bool bActivate;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnDocWindowActivateEvent(bool bActivate, int pRet) : base()
+		public _DWow2CtlEvents_OnDocWindowActivateEvent(bool bActivate, int pRet)
 		{
 			this.bActivate = bActivate;
 			this.pRet = pRet;
@@ -172,7 +171,7 @@ namespace AxWOW2Lib
 		public bool bActivate;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnFrameWindowActivateEvent(bool bActivate, int pRet) : base()
+		public _DWow2CtlEvents_OnFrameWindowActivateEvent(bool bActivate, int pRet)
 		{
 			this.bActivate = bActivate;
 			this.pRet = pRet;
@@ -184,7 +183,7 @@ namespace AxWOW2Lib
 		public WOW2Lib.IOnResizeBorderEventArgs pOnResizeBorderArgs;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnResizeBorderEvent(WOW2Lib.IOnResizeBorderEventArgs pOnResizeBorderArgs, int pRet) : base()
+		public _DWow2CtlEvents_OnResizeBorderEvent(WOW2Lib.IOnResizeBorderEventArgs pOnResizeBorderArgs, int pRet)
 		{
 			this.pOnResizeBorderArgs = pOnResizeBorderArgs;
 			this.pRet = pRet;
@@ -202,7 +201,7 @@ namespace AxWOW2Lib
 		public int lCmdID;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnTranslateAcceleratorEvent(WOW2Lib.IDispMsg pMsg, string strGuidCmdGroup, int lCmdID, int pRet) : base()
+		public _DWow2CtlEvents_OnTranslateAcceleratorEvent(WOW2Lib.IDispMsg pMsg, string strGuidCmdGroup, int lCmdID, int pRet)
 		{
 			this.pMsg = pMsg;
 			this.strGuidCmdGroup = strGuidCmdGroup;
@@ -220,7 +219,7 @@ namespace AxWOW2Lib
 		public int lReserved;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnGetOptionKeyPathEvent(string pstrKey, int lReserved, int pRet) : base()
+		public _DWow2CtlEvents_OnGetOptionKeyPathEvent(string pstrKey, int lReserved, int pRet)
 		{
 			this.pstrKey = pstrKey;
 			this.lReserved = lReserved;
@@ -239,7 +238,7 @@ namespace AxWOW2Lib
 		public string pstrURLOut;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnTranslateUrlEvent(int lTranslate, string strURLIn, string pstrURLOut, int pRet) : base()
+		public _DWow2CtlEvents_OnTranslateUrlEvent(int lTranslate, string strURLIn, string pstrURLOut, int pRet)
 		{
 			this.lTranslate = lTranslate;
 			this.strURLIn = strURLIn;
@@ -254,7 +253,7 @@ namespace AxWOW2Lib
 		public int lReserved;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnGetOverrideKeyPathEvent(string pstrKey, int lReserved, int pRet) : base()
+		public _DWow2CtlEvents_OnGetOverrideKeyPathEvent(string pstrKey, int lReserved, int pRet)
 		{
 			this.pstrKey = pstrKey;
 			this.lReserved = lReserved;
@@ -271,7 +270,7 @@ namespace AxWOW2Lib
 		public object ppDispatch;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnGetExternalEvent(object ppDispatch, int pRet) : base()
+		public _DWow2CtlEvents_OnGetExternalEvent(object ppDispatch, int pRet)
 		{
 			this.ppDispatch = ppDispatch;
 			this.pRet = pRet;
@@ -283,7 +282,7 @@ namespace AxWOW2Lib
 		public WOW2Lib.IGetDropTargetEventArgs pGetDropTargetArgs;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnGetDropTargetEvent(WOW2Lib.IGetDropTargetEventArgs pGetDropTargetArgs, int pRet) : base()
+		public _DWow2CtlEvents_OnGetDropTargetEvent(WOW2Lib.IGetDropTargetEventArgs pGetDropTargetArgs, int pRet)
 		{
 			this.pGetDropTargetArgs = pGetDropTargetArgs;
 			this.pRet = pRet;
@@ -295,7 +294,7 @@ namespace AxWOW2Lib
 		public WOW2Lib.IFilterDataObjectEventArgs pFilterDataObjectArgs;
 		public int pRet;
 
-		public _DWow2CtlEvents_OnFilterDataObjectEvent(WOW2Lib.IFilterDataObjectEventArgs pFilterDataObjectArgs, int pRet) : base()
+		public _DWow2CtlEvents_OnFilterDataObjectEvent(WOW2Lib.IFilterDataObjectEventArgs pFilterDataObjectArgs, int pRet)
 		{
 			this.pFilterDataObjectArgs = pFilterDataObjectArgs;
 			this.pRet = pRet;
@@ -324,7 +323,7 @@ namespace AxWOW2Lib
 		/// </summary>
 		public bool pbCancel;
 
-		public _DWow2CtlEvents_OnBeforeNavigateEvent(object pDisp, object pvtURL, object pvtFlags, object pvtTargetFrameName, object pvtPostData, object pvtHeaders, bool pbCancel) : base()
+		public _DWow2CtlEvents_OnBeforeNavigateEvent(object pDisp, object pvtURL, object pvtFlags, object pvtTargetFrameName, object pvtPostData, object pvtHeaders, bool pbCancel)
 		{
 			this.pDisp = pDisp;
 			this.pvtURL = pvtURL;
@@ -341,7 +340,7 @@ namespace AxWOW2Lib
 		public object pDisp;
 		public object pvtURL;
 
-		public _DWow2CtlEvents_OnNavigateCompleteEvent(object pDisp, object pvtURL) : base()
+		public _DWow2CtlEvents_OnNavigateCompleteEvent(object pDisp, object pvtURL)
 		{
 			this.pDisp = pDisp;
 			this.pvtURL = pvtURL;
@@ -353,7 +352,7 @@ namespace AxWOW2Lib
 		public object pDisp;
 		public object pvtURL;
 
-		public _DWow2CtlEvents_OnDocumentCompleteEvent(object pDisp, object pvtURL) : base()
+		public _DWow2CtlEvents_OnDocumentCompleteEvent(object pDisp, object pvtURL)
 		{
 			this.pDisp = pDisp;
 			this.pvtURL = pvtURL;
@@ -364,7 +363,7 @@ namespace AxWOW2Lib
 	{
 		public string strText;
 
-		public _DWow2CtlEvents_OnStatusTextChangeEvent(string strText) : base()
+		public _DWow2CtlEvents_OnStatusTextChangeEvent(string strText)
 		{
 			this.strText = strText;
 		}
@@ -375,7 +374,7 @@ namespace AxWOW2Lib
 		public int lCommand;
 		public bool bEnable;
 
-		public _DWow2CtlEvents_OnCommandStateChangeEvent(int lCommand, bool bEnable) : base()
+		public _DWow2CtlEvents_OnCommandStateChangeEvent(int lCommand, bool bEnable)
 		{
 			this.lCommand = lCommand;
 			this.bEnable = bEnable;
@@ -392,7 +391,7 @@ namespace AxWOW2Lib
 		public int lProgress;
 		public int lProgressMax;
 
-		public _DWow2CtlEvents_OnProgressChangeEvent(int lProgress, int lProgressMax) : base()
+		public _DWow2CtlEvents_OnProgressChangeEvent(int lProgress, int lProgressMax)
 		{
 			this.lProgress = lProgress;
 			this.lProgressMax = lProgressMax;
@@ -403,7 +402,7 @@ namespace AxWOW2Lib
 	{
 		public bool pbCancel;
 
-		public _DWow2CtlEvents_OnFileDownloadEvent(bool pbCancel) : base()
+		public _DWow2CtlEvents_OnFileDownloadEvent(bool pbCancel)
 		{
 			this.pbCancel = pbCancel;
 		}
@@ -420,7 +419,7 @@ namespace AxWOW2Lib
 		public object pvtStatusCode;
 		public bool pbCancel;
 
-		public _DWow2CtlEvents_OnNavigateErrorEvent(object pDisp, object pvtURL, object pvtTargetFrameName, object pvtStatusCode, bool pbCancel) : base()
+		public _DWow2CtlEvents_OnNavigateErrorEvent(object pDisp, object pvtURL, object pvtTargetFrameName, object pvtStatusCode, bool pbCancel)
 		{
 			this.pDisp = pDisp;
 			this.pvtURL = pvtURL;
@@ -440,7 +439,7 @@ namespace AxWOW2Lib
 		public object ppDisp;
 		public bool pbCancel;
 
-		public _DWow2CtlEvents_OnNewWindowEvent(object ppDisp, bool pbCancel) : base()
+		public _DWow2CtlEvents_OnNewWindowEvent(object ppDisp, bool pbCancel)
 		{
 			this.ppDisp = ppDisp;
 			this.pbCancel = pbCancel;
@@ -451,7 +450,7 @@ namespace AxWOW2Lib
 	{
 		public bool bPrivacyImpacted;
 
-		public _DWow2CtlEvents_OnPrivacyImpactedStateChangeEvent(bool bPrivacyImpacted) : base()
+		public _DWow2CtlEvents_OnPrivacyImpactedStateChangeEvent(bool bPrivacyImpacted)
 		{
 			this.bPrivacyImpacted = bPrivacyImpacted;
 		}
@@ -461,7 +460,7 @@ namespace AxWOW2Lib
 	{
 		public object vtSecureLockIcon;
 
-		public _DWow2CtlEvents_OnSetSecureLockIconEvent(object vtSecureLockIcon) : base()
+		public _DWow2CtlEvents_OnSetSecureLockIconEvent(object vtSecureLockIcon)
 		{
 			this.vtSecureLockIcon = vtSecureLockIcon;
 		}
@@ -476,7 +475,7 @@ namespace AxWOW2Lib
 		public int pCX;
 		public int pCY;
 
-		public _DWow2CtlEvents_OnClientToHostWindowEvent(int pCX, int pCY) : base()
+		public _DWow2CtlEvents_OnClientToHostWindowEvent(int pCX, int pCY)
 		{
 			this.pCX = pCX;
 			this.pCY = pCY;
@@ -487,7 +486,7 @@ namespace AxWOW2Lib
 	{
 		public bool bFullScreen;
 
-		public _DWow2CtlEvents_OnFullScreenEvent(bool bFullScreen) : base()
+		public _DWow2CtlEvents_OnFullScreenEvent(bool bFullScreen)
 		{
 			this.bFullScreen = bFullScreen;
 		}
@@ -497,7 +496,7 @@ namespace AxWOW2Lib
 	{
 		public bool bMenuBar;
 
-		public _DWow2CtlEvents_OnMenuBarEvent(bool bMenuBar) : base()
+		public _DWow2CtlEvents_OnMenuBarEvent(bool bMenuBar)
 		{
 			this.bMenuBar = bMenuBar;
 		}
@@ -507,7 +506,7 @@ namespace AxWOW2Lib
 	{
 		public bool bTheaterMode;
 
-		public _DWow2CtlEvents_OnTheaterModeEvent(bool bTheaterMode) : base()
+		public _DWow2CtlEvents_OnTheaterModeEvent(bool bTheaterMode)
 		{
 			this.bTheaterMode = bTheaterMode;
 		}
@@ -517,7 +516,7 @@ namespace AxWOW2Lib
 	{
 		public bool bToolBar;
 
-		public _DWow2CtlEvents_OnToolBarEvent(bool bToolBar) : base()
+		public _DWow2CtlEvents_OnToolBarEvent(bool bToolBar)
 		{
 			this.bToolBar = bToolBar;
 		}
@@ -527,7 +526,7 @@ namespace AxWOW2Lib
 	{
 		public bool bStatusBar;
 
-		public _DWow2CtlEvents_OnStatusBarEvent(bool bStatusBar) : base()
+		public _DWow2CtlEvents_OnStatusBarEvent(bool bStatusBar)
 		{
 			this.bStatusBar = bStatusBar;
 		}
@@ -537,7 +536,7 @@ namespace AxWOW2Lib
 	{
 		public bool bVisible;
 
-		public _DWow2CtlEvents_OnVisibleEvent(bool bVisible) : base()
+		public _DWow2CtlEvents_OnVisibleEvent(bool bVisible)
 		{
 			this.bVisible = bVisible;
 		}
@@ -547,7 +546,7 @@ namespace AxWOW2Lib
 	{
 		public string strProperty;
 
-		public _DWow2CtlEvents_OnPropertyChangeEvent(string strProperty) : base()
+		public _DWow2CtlEvents_OnPropertyChangeEvent(string strProperty)
 		{
 			this.strProperty = strProperty;
 		}
@@ -557,7 +556,7 @@ namespace AxWOW2Lib
 	{
 		public string strTitle;
 
-		public _DWow2CtlEvents_OnTitleChangeEvent(string strTitle) : base()
+		public _DWow2CtlEvents_OnTitleChangeEvent(string strTitle)
 		{
 			this.strTitle = strTitle;
 		}
@@ -572,7 +571,7 @@ namespace AxWOW2Lib
 		public bool bIsChildWindow;
 		public bool pbCancel;
 
-		public _DWow2CtlEvents_OnWindowClosingEvent(bool bIsChildWindow, bool pbCancel) : base()
+		public _DWow2CtlEvents_OnWindowClosingEvent(bool bIsChildWindow, bool pbCancel)
 		{
 			this.bIsChildWindow = bIsChildWindow;
 			this.pbCancel = pbCancel;
@@ -583,7 +582,7 @@ namespace AxWOW2Lib
 	{
 		public bool bResizable;
 
-		public _DWow2CtlEvents_OnWindowSetResizableEvent(bool bResizable) : base()
+		public _DWow2CtlEvents_OnWindowSetResizableEvent(bool bResizable)
 		{
 			this.bResizable = bResizable;
 		}
@@ -597,7 +596,7 @@ namespace AxWOW2Lib
 	{
 		public int lLeft;
 
-		public _DWow2CtlEvents_OnWindowSetLeftEvent(int lLeft) : base()
+		public _DWow2CtlEvents_OnWindowSetLeftEvent(int lLeft)
 		{
 			this.lLeft = lLeft;
 		}
@@ -607,7 +606,7 @@ namespace AxWOW2Lib
 	{
 		public int lTop;
 
-		public _DWow2CtlEvents_OnWindowSetTopEvent(int lTop) : base()
+		public _DWow2CtlEvents_OnWindowSetTopEvent(int lTop)
 		{
 			this.lTop = lTop;
 		}
@@ -617,7 +616,7 @@ namespace AxWOW2Lib
 	{
 		public int lWidth;
 
-		public _DWow2CtlEvents_OnWindowSetWidthEvent(int lWidth) : base()
+		public _DWow2CtlEvents_OnWindowSetWidthEvent(int lWidth)
 		{
 			this.lWidth = lWidth;
 		}
@@ -627,7 +626,7 @@ namespace AxWOW2Lib
 	{
 		public int lHeight;
 
-		public _DWow2CtlEvents_OnWindowSetHeightEvent(int lHeight) : base()
+		public _DWow2CtlEvents_OnWindowSetHeightEvent(int lHeight)
 		{
 			this.lHeight = lHeight;
 		}
@@ -637,7 +636,7 @@ namespace AxWOW2Lib
 	{
 		public object pDisp;
 
-		public _DWow2CtlEvents_OnPrintTemplateInstantiationEvent(object pDisp) : base()
+		public _DWow2CtlEvents_OnPrintTemplateInstantiationEvent(object pDisp)
 		{
 			this.pDisp = pDisp;
 		}
@@ -647,7 +646,7 @@ namespace AxWOW2Lib
 	{
 		public object pDisp;
 
-		public _DWow2CtlEvents_OnPrintTemplateTeardownEvent(object pDisp) : base()
+		public _DWow2CtlEvents_OnPrintTemplateTeardownEvent(object pDisp)
 		{
 			this.pDisp = pDisp;
 		}
@@ -665,7 +664,7 @@ namespace AxWOW2Lib
 		public string bstrUrlContext;
 		public string bstrUrl;
 
-		public _DWow2CtlEvents_OnNewWindow3Event(object ppDisp, bool pbCancel, int nFlags, string bstrUrlContext, string bstrUrl) : base()
+		public _DWow2CtlEvents_OnNewWindow3Event(object ppDisp, bool pbCancel, int nFlags, string bstrUrlContext, string bstrUrl)
 		{
 			this.ppDisp = ppDisp;
 			this.pbCancel = pbCancel;
