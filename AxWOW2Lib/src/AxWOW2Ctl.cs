@@ -1,10 +1,8 @@
 namespace AxWOW2Lib
 {
-    using Microsoft.Win32;
     using System;
     using System.ComponentModel;
     using System.Drawing;
-    using System.Drawing.Design;
     using System.Reflection;
     using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
