@@ -94,7 +94,6 @@ namespace WOW2Lib
             if (this.m_OnRaiseEventDelegate != null)
             {
                 this.m_OnRaiseEventDelegate(pHtmlObj, vtParam1, vtParam2);
-                return;
             }
         }
 
@@ -103,7 +102,6 @@ namespace WOW2Lib
             if (this.m_OnRaiseEvent2Delegate != null)
             {
                 this.m_OnRaiseEvent2Delegate(strParam1, strParam2);
-                return;
             }
         }
 
@@ -112,7 +110,6 @@ namespace WOW2Lib
             if (this.m_OnCharDelegate != null)
             {
                 this.m_OnCharDelegate(sChar);
-                return;
             }
         }
 
@@ -121,7 +118,6 @@ namespace WOW2Lib
             if (this.m_OnKeyDownDelegate != null)
             {
                 this.m_OnKeyDownDelegate(sChar, sKeyState);
-                return;
             }
         }
 
@@ -130,7 +126,6 @@ namespace WOW2Lib
             if (this.m_OnKeyUpDelegate != null)
             {
                 this.m_OnKeyUpDelegate(sChar, sKeyState);
-                return;
             }
         }
 
@@ -143,7 +138,6 @@ namespace WOW2Lib
             if (this.m_OnShowContextMenuDelegate != null)
             {
                 this.m_OnShowContextMenuDelegate(dwID, lx, ly, ref pRet);
-                return;
             }
         }
 
@@ -156,7 +150,6 @@ namespace WOW2Lib
             if (this.m_OnGetHostInfoDelegate != null)
             {
                 this.m_OnGetHostInfoDelegate(ref pInfo, ref pRet);
-                return;
             }
         }
 
@@ -169,7 +162,6 @@ namespace WOW2Lib
             if (this.m_OnShowUIDelegate != null)
             {
                 this.m_OnShowUIDelegate(dwID, pActiveObject, pCommandTarget, pFrame, pDoc, ref pRet);
-                return;
             }
         }
 
@@ -178,7 +170,6 @@ namespace WOW2Lib
             if (this.m_OnHideUIDelegate != null)
             {
                 this.m_OnHideUIDelegate(ref pRet);
-                return;
             }
         }
 
@@ -187,7 +178,6 @@ namespace WOW2Lib
             if (this.m_OnUpdateUIDelegate != null)
             {
                 this.m_OnUpdateUIDelegate(ref pRet);
-                return;
             }
         }
 
@@ -196,7 +186,6 @@ namespace WOW2Lib
             if (this.m_OnEnableModelessDelegate != null)
             {
                 this.m_OnEnableModelessDelegate(bEnable, ref pRet);
-                return;
             }
         }
 
@@ -205,7 +194,6 @@ namespace WOW2Lib
             if (this.m_OnDocWindowActivateDelegate != null)
             {
                 this.m_OnDocWindowActivateDelegate(bActivate, ref pRet);
-                return;
             }
         }
 
@@ -214,7 +202,6 @@ namespace WOW2Lib
             if (this.m_OnFrameWindowActivateDelegate != null)
             {
                 this.m_OnFrameWindowActivateDelegate(bActivate, ref pRet);
-                return;
             }
         }
 
@@ -227,7 +214,6 @@ namespace WOW2Lib
             if (this.m_OnResizeBorderDelegate != null)
             {
                 this.m_OnResizeBorderDelegate(ref prcBorder, pUIWindow, bFrameWindow, ref pRet);
-                return;
             }
         }
 
@@ -240,7 +226,6 @@ namespace WOW2Lib
             if (this.m_OnTranslateAcceleratorDelegate != null)
             {
                 this.m_OnTranslateAcceleratorDelegate(ref pMsg, ref pguidCmdGroup, nCmdID, ref pRet);
-                return;
             }
         }
 
@@ -253,7 +238,6 @@ namespace WOW2Lib
             if (this.m_OnGetOptionKeyPathDelegate != null)
             {
                 this.m_OnGetOptionKeyPathDelegate(ref pchKey, dw, ref pRet);
-                return;
             }
         }
 
@@ -266,7 +250,6 @@ namespace WOW2Lib
             if (this.m_OnTranslateUrlDelegate != null)
             {
                 this.m_OnTranslateUrlDelegate(dwTranslate, pchURLIn, ref ppchURLOut, ref pRet);
-                return;
             }
         }
 
@@ -275,7 +258,6 @@ namespace WOW2Lib
             if (this.m_OnGetOverrideKeyPathDelegate != null)
             {
                 this.m_OnGetOverrideKeyPathDelegate(ref pchKey, dw, ref pRet);
-                return;
             }
         }
 
@@ -288,7 +270,6 @@ namespace WOW2Lib
             if (this.m_OnGetExternalDelegate != null)
             {
                 this.m_OnGetExternalDelegate(ref ppDispatch, ref pRet);
-                return;
             }
         }
 
@@ -301,7 +282,6 @@ namespace WOW2Lib
             if (this.m_OnGetDropTargetDelegate != null)
             {
                 this.m_OnGetDropTargetDelegate(pDropTarget, ref ppDropTarget, ref pRet);
-                return;
             }
         }
 
@@ -314,7 +294,6 @@ namespace WOW2Lib
             if (this.m_OnFilterDataObjectDelegate != null)
             {
                 this.m_OnFilterDataObjectDelegate(pDataObject, ref ppNewDataObject, ref pRet);
-                return;
             }
         }
 
@@ -328,7 +307,6 @@ namespace WOW2Lib
             if (this.m_OnBeforeNavigateDelegate != null)
             {
                 this.m_OnBeforeNavigateDelegate(pDisp, ref pvtURL, ref pvtFlags, ref pvtTargetFrameName, ref pvtPostData, ref pvtHeaders, ref pbCancel);
-                return;
             }
         }
 
@@ -337,7 +315,6 @@ namespace WOW2Lib
             if (this.m_OnNavigateCompleteDelegate != null)
             {
                 this.m_OnNavigateCompleteDelegate(pDisp, ref pvtURL);
-                return;
             }
         }
 
@@ -346,7 +323,6 @@ namespace WOW2Lib
             if (this.m_OnDownloadCompleteDelegate != null)
             {
                 this.m_OnDownloadCompleteDelegate();
-                return;
             }
         }
 
@@ -355,7 +331,6 @@ namespace WOW2Lib
             if (this.m_OnDownloadBeginDelegate != null)
             {
                 this.m_OnDownloadBeginDelegate();
-                return;
             }
         }
 
@@ -364,7 +339,6 @@ namespace WOW2Lib
             if (this.m_OnDocumentCompleteDelegate != null)
             {
                 this.m_OnDocumentCompleteDelegate(pDisp, ref pvtURL);
-                return;
             }
         }
 
@@ -373,7 +347,6 @@ namespace WOW2Lib
             if (this.m_OnStatusTextChangeDelegate != null)
             {
                 this.m_OnStatusTextChangeDelegate(strText);
-                return;
             }
         }
 
@@ -382,7 +355,6 @@ namespace WOW2Lib
             if (this.m_OnCommandStateChangeDelegate != null)
             {
                 this.m_OnCommandStateChangeDelegate(lCommand, bEnable);
-                return;
             }
         }
 
@@ -391,7 +363,6 @@ namespace WOW2Lib
             if (this.m_OnProgressChangeDelegate != null)
             {
                 this.m_OnProgressChangeDelegate(lProgress, lProgressMax);
-                return;
             }
         }
 
@@ -404,7 +375,6 @@ namespace WOW2Lib
             if (this.m_OnFileDownloadDelegate != null)
             {
                 this.m_OnFileDownloadDelegate(ref pbCancel);
-                return;
             }
         }
 
@@ -417,7 +387,6 @@ namespace WOW2Lib
             if (this.m_OnNavigateErrorDelegate != null)
             {
                 this.m_OnNavigateErrorDelegate(pDisp, ref pvtURL, ref pvtTargetFrameName, ref pvtStatusCode, ref pbCancel);
-                return;
             }
         }
 
@@ -430,7 +399,6 @@ namespace WOW2Lib
             if (this.m_OnNewWindowDelegate != null)
             {
                 this.m_OnNewWindowDelegate(ref ppDisp, ref pbCancel);
-                return;
             }
         }
 
@@ -439,7 +407,6 @@ namespace WOW2Lib
             if (this.m_OnPrivacyImpactedStateChangeDelegate != null)
             {
                 this.m_OnPrivacyImpactedStateChangeDelegate(bPrivacyImpacted);
-                return;
             }
         }
 
@@ -448,7 +415,6 @@ namespace WOW2Lib
             if (this.m_OnSetSecureLockIconDelegate != null)
             {
                 this.m_OnSetSecureLockIconDelegate(vtSecureLockIcon);
-                return;
             }
         }
 
@@ -461,7 +427,6 @@ namespace WOW2Lib
             if (this.m_OnClientToHostWindowDelegate != null)
             {
                 this.m_OnClientToHostWindowDelegate(ref pCX, ref pCY);
-                return;
             }
         }
 
@@ -470,7 +435,6 @@ namespace WOW2Lib
             if (this.m_OnFullScreenDelegate != null)
             {
                 this.m_OnFullScreenDelegate(bFullScreen);
-                return;
             }
         }
 
@@ -479,7 +443,6 @@ namespace WOW2Lib
             if (this.m_OnMenuBarDelegate != null)
             {
                 this.m_OnMenuBarDelegate(bMenuBar);
-                return;
             }
         }
 
@@ -488,7 +451,6 @@ namespace WOW2Lib
             if (this.m_OnQuitDelegate != null)
             {
                 this.m_OnQuitDelegate();
-                return;
             }
         }
 
@@ -497,7 +459,6 @@ namespace WOW2Lib
             if (this.m_OnTheaterModeDelegate != null)
             {
                 this.m_OnTheaterModeDelegate(bTheaterMode);
-                return;
             }
         }
 
@@ -506,7 +467,6 @@ namespace WOW2Lib
             if (this.m_OnToolBarDelegate != null)
             {
                 this.m_OnToolBarDelegate(bToolBar);
-                return;
             }
         }
 
@@ -515,7 +475,6 @@ namespace WOW2Lib
             if (this.m_OnStatusBarDelegate != null)
             {
                 this.m_OnStatusBarDelegate(bStatusBar);
-                return;
             }
         }
 
@@ -524,7 +483,6 @@ namespace WOW2Lib
             if (this.m_OnVisibleDelegate != null)
             {
                 this.m_OnVisibleDelegate(bVisible);
-                return;
             }
         }
 
@@ -533,7 +491,6 @@ namespace WOW2Lib
             if (this.m_OnPropertyChangeDelegate != null)
             {
                 this.m_OnPropertyChangeDelegate(strProperty);
-                return;
             }
         }
 
@@ -542,7 +499,6 @@ namespace WOW2Lib
             if (this.m_OnTitleChangeDelegate != null)
             {
                 this.m_OnTitleChangeDelegate(strTitle);
-                return;
             }
         }
 
@@ -555,7 +511,6 @@ namespace WOW2Lib
             if (this.m_OnWindowClosingDelegate != null)
             {
                 this.m_OnWindowClosingDelegate(bIsChildWindow, ref pbCancel);
-                return;
             }
         }
 
@@ -564,7 +519,6 @@ namespace WOW2Lib
             if (this.m_OnWindowSetResizableDelegate != null)
             {
                 this.m_OnWindowSetResizableDelegate(bResizable);
-                return;
             }
         }
 
@@ -573,7 +527,6 @@ namespace WOW2Lib
             if (this.m_OnWindowSetLeftDelegate != null)
             {
                 this.m_OnWindowSetLeftDelegate(lLeft);
-                return;
             }
         }
 
@@ -582,7 +535,6 @@ namespace WOW2Lib
             if (this.m_OnWindowSetTopDelegate != null)
             {
                 this.m_OnWindowSetTopDelegate(lTop);
-                return;
             }
         }
 
@@ -591,7 +543,6 @@ namespace WOW2Lib
             if (this.m_OnWindowSetWidthDelegate != null)
             {
                 this.m_OnWindowSetWidthDelegate(lWidth);
-                return;
             }
         }
 
@@ -600,7 +551,6 @@ namespace WOW2Lib
             if (this.m_OnWindowSetHeightDelegate != null)
             {
                 this.m_OnWindowSetHeightDelegate(lHeight);
-                return;
             }
         }
 
@@ -609,7 +559,6 @@ namespace WOW2Lib
             if (this.m_OnPrintTemplateInstantiationDelegate != null)
             {
                 this.m_OnPrintTemplateInstantiationDelegate(pDisp);
-                return;
             }
         }
 
@@ -618,7 +567,6 @@ namespace WOW2Lib
             if (this.m_OnPrintTemplateTeardownDelegate != null)
             {
                 this.m_OnPrintTemplateTeardownDelegate(pDisp);
-                return;
             }
         }
 
@@ -631,7 +579,6 @@ namespace WOW2Lib
             if (this.m_OnNewWindow3Delegate != null)
             {
                 this.m_OnNewWindow3Delegate(ref ppDisp, ref pbCancel, nFlags, bstrUrlContext, bstrUrl);
-                return;
             }
         }
     }
